@@ -1,0 +1,40 @@
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Data.Linq
+Imports System.Data.Linq.Mapping
+Imports System.Linq.Expressions
+
+
+<System.Data.Linq.Mapping.DatabaseAttribute(Name:="BrivaNo_Test")>  _
+Public Class AssetPersonalPropertyComplete_DCDataContext
+    Inherits System.Data.Linq.DataContext
+    
+    Private Shared mappingSource As System.Data.Linq.Mapping.MappingSource = New AttributeMappingSource
+    
+    Public Sub New()
+        MyBase.New(My.MySettings.Default.BrivaNo_TestConnectionString7, mappingSource)
+    End Sub
+    
+    Public Sub New(ByVal connection As String)
+        MyBase.New(connection, mappingSource)
+    End Sub
+    
+    Public Sub New(ByVal connection As System.Data.IDbConnection)
+        MyBase.New(connection, mappingSource)
+    End Sub
+    
+    Public Sub New(ByVal connection As String, ByVal mappingSource As System.Data.Linq.Mapping.MappingSource)
+        MyBase.New(connection, mappingSource)
+    End Sub
+    
+    Public Sub New(ByVal connection As System.Data.IDbConnection, ByVal mappingSource As System.Data.Linq.Mapping.MappingSource)
+        MyBase.New(connection, mappingSource)
+    End Sub
+    
+    Public ReadOnly Property tblAssetPersonalPropertyComplete_Alls() As System.Data.Linq.Table(Of tblAssetPersonalPropertyComplete_All)
+        Get
+            Return Me.GetTable(Of tblAssetPersonalPropertyComplete_All)
+        End Get
+    End Property
+End Class

@@ -1,0 +1,45 @@
+<Global.System.Data.Linq.Mapping.DatabaseAttribute(Name:="BrivaNo_Test")> _
+Public Class Incident_DCDataContext
+	Inherits System.Data.Linq.DataContext
+	
+	Private Shared mappingSource As System.Data.Linq.Mapping.MappingSource = New System.Data.Linq.Mapping.AttributeMappingSource()
+	
+	Public Sub New()
+		MyBase.New(My.MySettings.Default.BrivaNo_TestConnectionString3, mappingSource)
+	End Sub
+	
+	Public Sub New(ByVal connection As String)
+		MyBase.New(connection, mappingSource)
+	End Sub
+	
+	Public Sub New(ByVal connection As System.Data.IDbConnection)
+		MyBase.New(connection, mappingSource)
+	End Sub
+	
+	Public Sub New(ByVal connection As String, ByVal mappingSource As System.Data.Linq.Mapping.MappingSource)
+		MyBase.New(connection, mappingSource)
+	End Sub
+	
+	Public Sub New(ByVal connection As System.Data.IDbConnection, ByVal mappingSource As System.Data.Linq.Mapping.MappingSource)
+		MyBase.New(connection, mappingSource)
+	End Sub
+	
+	Public ReadOnly Property tblIncident_Infos() As System.Data.Linq.Table(Of tblIncident_Info)
+		Get
+			Return Me.GetTable(Of tblIncident_Info)
+		End Get
+	End Property
+	
+	Public ReadOnly Property tblIncident_Alls() As System.Data.Linq.Table(Of tblIncident_All)
+		Get
+			Return Me.GetTable(Of tblIncident_All)
+		End Get
+	End Property
+	
+	Public ReadOnly Property tblIncident_Lists() As System.Data.Linq.Table(Of tblIncident_List)
+		Get
+			Return Me.GetTable(Of tblIncident_List)
+		End Get
+	End Property
+	
+End Class

@@ -1,0 +1,45 @@
+Imports System
+Imports HL = HelperLibrary
+
+''' <summary>
+''' Status-only result for saving notification settings. No settings are returned, only the code and
+''' the message.
+''' </summary>
+Public Class Result_CompanyNotifications_Save
+
+#Region "Class Level Variables"
+
+    Private intStatusCode As Integer
+    Private strStatusMessage As String
+
+#End Region
+
+#Region "Class Properties"
+
+    <System.Runtime.Serialization.DataMemberAttribute()>
+    Public Property StatusCode() As Integer
+        Get
+            Return intStatusCode
+        End Get
+        Set(ByVal value As Integer)
+            intStatusCode = value
+        End Set
+    End Property
+
+    <System.Runtime.Serialization.DataMemberAttribute()>
+    Public Property StatusMessage() As String
+        Get
+            Return strStatusMessage
+        End Get
+        Set(ByVal value As String)
+            strStatusMessage = value
+        End Set
+    End Property
+
+#End Region
+
+#Region "Class Methods"
+
+#End Region
+
+End Class

@@ -1,0 +1,43 @@
+Imports System
+Imports HL = HelperLibrary
+
+''' <summary>
+''' Status-only result for a forgot-password request. No token or user data travels back, only the
+''' code and the message.
+''' </summary>
+Public Class Result_ForgotPassword
+
+#Region "Class Level Variables"
+
+    Private intStatusCode As Integer
+    Private strStatusMessage As String
+
+#End Region
+
+#Region "Class Properties"
+
+    Public Property StatusCode() As Integer
+        Get
+            Return intStatusCode
+        End Get
+        Set(ByVal value As Integer)
+            intStatusCode = value
+        End Set
+    End Property
+
+    Public Property StatusMessage() As String
+        Get
+            Return strStatusMessage
+        End Get
+        Set(ByVal value As String)
+            strStatusMessage = value
+        End Set
+    End Property
+
+#End Region
+
+#Region "Class Methods"
+
+#End Region
+
+End Class
