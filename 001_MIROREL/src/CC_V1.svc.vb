@@ -516,6 +516,9 @@ Public Class CC_V1
         Return Results_VendorManagement_Load
     End Function
 
+    Public Function SharedClasses(pModel_Validation As Model_Validation) As Integer Implements ICC_V1.SharedClasses
+        Return 0
+    End Function
 
 #End Region
 

@@ -1,0 +1,13 @@
+#!/usr/bin/env bash
+# Builds every project and runs the Visual Basic tests under Mono with xunit's console runner.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build BackEnd.slnx -nologo -v:q
+out=$(mktemp)
+set +e
+mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" Tests/bin/Debug/Tests.dll -noshadow -parallel none | tee "$out"
+rc=${PIPESTATUS[0]}
+set -e
+total=$(grep -oP 'Total: \K\d+' "$out" | tail -1); failed=$(grep -oP 'Failed: \K\d+' "$out" | tail -1); errors=$(grep -oP 'Errors: \K\d+' "$out" | tail -1)
+echo "$(( ${total:-0} - ${failed:-0} )) passed, $(( ${failed:-0} + ${errors:-0} )) failed"
+exit $rc
