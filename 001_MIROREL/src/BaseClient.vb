@@ -11,4 +11,13 @@ Public MustInherit Class BaseClient
     ''' </summary>
     Public Property CallingChannel As ComponentModel.BackgroundWorker
 
+    ''' <summary>
+    ''' Drops the reference to the worker. The worker belongs to the caller that assigned it, so it
+    ''' is not disposed here.
+    ''' </summary>
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        CallingChannel = Nothing
+        GC.SuppressFinalize(Me)
+    End Sub
+
 End Class

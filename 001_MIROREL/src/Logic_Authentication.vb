@@ -143,8 +143,8 @@ Public Class Logic_Authentication
                     blnAccessModule = fn_ModuleAccess(objRequest.ModuleID, tblUser.lUsersID)
                     If Not blnAccessModule Then
                         With objResult
-                            .StatusCode = Enums_SoltaZo.AuthenticateResult.ModuleAccessDenied
-                            .StatusMessage = Helper_SharedFunctions.fn_HSF_GetEnumDescription(Enums_SoltaZo.AuthenticateResult.ModuleAccessDenied)
+                            .StatusCode = Enums_SoltaZo.AuthenticateResult.NoModuleAccess
+                            .StatusMessage = Helper_SharedFunctions.fn_HSF_GetEnumDescription(Enums_SoltaZo.AuthenticateResult.NoModuleAccess)
                         End With
                         Return objResult
                     End If
@@ -167,7 +167,7 @@ Public Class Logic_Authentication
                 strQueryString.Append(blnAccessModule & ";")
                 strQueryString.Append(If(objRequest.ModuleID <> 0, objRequest.ModuleID, 1000) & ";")
                 strQueryString.Append(False & ";")
-                If tblUser.szLoginID.ToUpper.EndsWith("CALMETEC") Or tblUser.lUserTypeID = Enums_SoltaZo.UserType.PortalCalmeTecAdmin Then
+                If tblUser.szLoginID.ToUpper.EndsWith("CALMETEC") Or tblUser.lUserTypeID = Enums_SoltaZo.UserType.CalmeTecAdmin Then
                     strQueryString.Append(True & ";")
                 Else
                     strQueryString.Append(False & ";")
@@ -195,7 +195,7 @@ Public Class Logic_Authentication
         Dim arrRoles As String() = pstrRoles.Split(New Char() {","c})
 
         If objLoginResponse.FirstTimeUsers Then
-            Return Enums_SoltaZo.RCListbarItem.frmAutoSignUp
+            Return Enums_SoltaZo.RCListbarItem.InitialSetup
         End If
 
         If objLoginResponse.CompanyID = 1 Then
@@ -351,7 +351,7 @@ Public Class Logic_Authentication
             Select Case intAuthentication
                 Case Enums_SoltaZo.AuthenticateResult.AuthenticationSuccessful,
                      Enums_SoltaZo.AuthenticateResult.PasswordExpired,
-                     Enums_SoltaZo.AuthenticateResult.PasswordChangeFirstLogin
+                     Enums_SoltaZo.AuthenticateResult.MustChangePassword
 
                     'Check Impersonatate Settings
                     If objRequest_Authenticate.ModuleID = Enums_SoltaZo.Modules.PDA Or objRequest_Authenticate.ModuleID = Enums_SoltaZo.Modules.PDA_V2 Then
@@ -374,8 +374,8 @@ Public Class Logic_Authentication
 
                         If objUserToken IsNot Nothing Then
                             'Return Access Denied If Token Present
-                            objResult.StatusCode = Enums_SoltaZo.AuthenticateResult.UserLoggedInElsewhere
-                            objResult.StatusMessage = Helper_SharedFunctions.fn_HSF_GetEnumDescription(Enums_SoltaZo.AuthenticateResult.UserLoggedInElsewhere)
+                            objResult.StatusCode = Enums_SoltaZo.AuthenticateResult.MultiLogin
+                            objResult.StatusMessage = Helper_SharedFunctions.fn_HSF_GetEnumDescription(Enums_SoltaZo.AuthenticateResult.MultiLogin)
                             Return objResult
                         End If
                     End If
@@ -408,7 +408,7 @@ Public Class Logic_Authentication
                     End With
 
                     ' Check if user is CalmeTec employee
-                    If objResult.LoginName.ToUpper.EndsWith("CALMETEC") Or objResult.UserTypeID = Enums_SoltaZo.UserType.PortalCalmeTecAdmin Then
+                    If objResult.LoginName.ToUpper.EndsWith("CALMETEC") Or objResult.UserTypeID = Enums_SoltaZo.UserType.CalmeTecAdmin Then
                         objResult.CalmeTecAdmin = True
                     End If
 
@@ -472,7 +472,7 @@ Public Class Logic_Authentication
                                     objResult.UserRatingNotification = resultUserFeedback.UserRatingNotification
                                 End If
                             End If
-                        Case Enums_SoltaZo.AuthenticateResult.PasswordExpired, Enums_SoltaZo.AuthenticateResult.PasswordChangeFirstLogin
+                        Case Enums_SoltaZo.AuthenticateResult.PasswordExpired, Enums_SoltaZo.AuthenticateResult.MustChangePassword
                             objResult.StatusCode = intAuthentication
                             objResult.StatusMessage = "Password Must Be Changed"
                     End Select
@@ -488,13 +488,13 @@ Public Class Logic_Authentication
                         Case Enums_SoltaZo.AuthenticateResult.ManualLockoutUsers
                             objResult.StatusMessage = "Contact CalmeTec"
 
-                        Case Enums_SoltaZo.AuthenticateResult.AutoLockoutUsers
+                        Case Enums_SoltaZo.AuthenticateResult.Inactivity
                             objResult.StatusMessage = "Contact CalmeTec"
 
-                        Case Enums_SoltaZo.AuthenticateResult.UserLoadedIBAAgent
+                        Case Enums_SoltaZo.AuthenticateResult.DisabledForLogin
                             objResult.StatusMessage = "User Disabled For Login"
 
-                        Case Enums_SoltaZo.AuthenticateResult.UnsuccessfulLoginAttempts
+                        Case Enums_SoltaZo.AuthenticateResult.PasswordLockout
                             objResult.StatusMessage = "Contact System Administrator or CalmeTec Support."
 
                         Case Else
@@ -630,21 +630,21 @@ Public Class Logic_Authentication
                         Return objResult
                     ElseIf .sPassword.Trim = "4012CB930CDAA07A0672F37F2C3B598E23016C36" Or DateDiff(DateInterval.Day, .dtLastLoginDate, Now.ToUniversalTime) > 45 Then
                         With objResult
-                            .StatusCode = Enums_SoltaZo.AuthenticateResult.AutoLockoutUsers
+                            .StatusCode = Enums_SoltaZo.AuthenticateResult.Inactivity
                             .StatusMessage = "Contact CalmeTec"
                         End With
 
                         Return objResult
                     ElseIf .sPassword.Trim = "DISABLEDFORLOGIN" Then 'Disabled For Login Accounts
                         With objResult
-                            .StatusCode = Enums_SoltaZo.AuthenticateResult.UserLoadedIBAAgent
+                            .StatusCode = Enums_SoltaZo.AuthenticateResult.DisabledForLogin
                             .StatusMessage = "User Disabled For Login"
                         End With
 
                         Return objResult
                     ElseIf .sPassword.Trim = "PASSWORDLOCKOUT" Then 'Password Lockout (Incorrect Password Entered)
                         With objResult
-                            .StatusCode = Enums_SoltaZo.AuthenticateResult.UnsuccessfulLoginAttempts
+                            .StatusCode = Enums_SoltaZo.AuthenticateResult.PasswordLockout
                             .StatusMessage = "Contact System Administrator or CalmeTec Support."
                         End With
 
@@ -852,7 +852,7 @@ Public Class Logic_Authentication
                     End With
                 End If
 
-            Case Enums_SoltaZo.EditMode.Save
+            Case Enums_SoltaZo.EditMode.Update
                 With objUserToken
                     .szAuthenticationToken = pstrAuthenticationToken
                     .dtLastUpdateDate = Now.ToUniversalTime
@@ -920,13 +920,13 @@ Public Class Logic_Authentication
                     intAuthentication = Enums_SoltaZo.AuthenticateResult.ManualLockoutUsers
                     Return intAuthentication
                 ElseIf .sPassword.Trim = "4012CB930CDAA07A0672F37F2C3B598E23016C36" Then
-                    intAuthentication = Enums_SoltaZo.AuthenticateResult.AutoLockoutUsers
+                    intAuthentication = Enums_SoltaZo.AuthenticateResult.Inactivity
                     Return intAuthentication
                 ElseIf .sPassword.Trim = "DISABLEDFORLOGIN" Then
-                    intAuthentication = Enums_SoltaZo.AuthenticateResult.UserLoadedIBAAgent
+                    intAuthentication = Enums_SoltaZo.AuthenticateResult.DisabledForLogin
                     Return intAuthentication
                 ElseIf .sPassword.Trim = "PASSWORDLOCKOUT" Then
-                    intAuthentication = Enums_SoltaZo.AuthenticateResult.UnsuccessfulLoginAttempts
+                    intAuthentication = Enums_SoltaZo.AuthenticateResult.PasswordLockout
                     Return intAuthentication
 
                 End If
@@ -940,7 +940,7 @@ Public Class Logic_Authentication
                         If .bytPasswordMustChangeAtLogin = 0 Then
                             If .bytPasswordNeverExpires = 0 Then
                                 If .dtPasswordDate Is Nothing Then
-                                    If .szLoginID.ToUpper.EndsWith("CALMETEC") Or .lUserTypeID = Enums_SoltaZo.UserType.PortalCalmeTecAdmin Then
+                                    If .szLoginID.ToUpper.EndsWith("CALMETEC") Or .lUserTypeID = Enums_SoltaZo.UserType.CalmeTecAdmin Then
                                         intAuthentication = Enums_SoltaZo.AuthenticateResult.AuthenticationSuccessful
                                     Else
                                         intAuthentication = Enums_SoltaZo.AuthenticateResult.PasswordExpired
@@ -970,7 +970,7 @@ Public Class Logic_Authentication
                                 End If
                             End If
                         Else
-                            intAuthentication = Enums_SoltaZo.AuthenticateResult.PasswordChangeFirstLogin
+                            intAuthentication = Enums_SoltaZo.AuthenticateResult.MustChangePassword
                             If tblLogicLoginEvents.Count = 1 Then
                                 objLoginEventDataContext.tblLoginEvent_ALLs.DeleteOnSubmit(tblLogicLoginEvents.First)
                                 objLoginEventDataContext.SubmitChanges()
@@ -1015,7 +1015,7 @@ Public Class Logic_Authentication
                                     Dim obj As New Helper_SharedFunctions(Me.mstrConnectionString)
                                     objResultEmail = obj.fn_HSF_SendEmail(objRequest_SendEmail)
 
-                                    intAuthentication = Enums_SoltaZo.AuthenticateResult.UnsuccessfulLoginAttempts
+                                    intAuthentication = Enums_SoltaZo.AuthenticateResult.PasswordLockout
                                 End If
                             End With
                         Else
@@ -1073,7 +1073,7 @@ Public Class Logic_Authentication
             End If
         End If
 
-        If objResult_Authenticate.UserTypeID = Enums_SoltaZo.UserType.PortalCalmeTecAdmin Then
+        If objResult_Authenticate.UserTypeID = Enums_SoltaZo.UserType.CalmeTecAdmin Then
             objResult_Authenticate.Notifications = True
         Else
             If objResult_Authenticate.AccessModule Then
@@ -1083,7 +1083,7 @@ Public Class Logic_Authentication
         End If
 
         Dim objLogicUserSettings As New Logic_UserSettings(Me.mstrConnectionString)
-        Dim intSettings() As Integer = {Enums_SoltaZo.SettingsBrowserDetail.RCSettings}
+        Dim intSettings() As Integer = {Enums_SoltaZo.MasterSettings.WindowSettings}
         objResult_Authenticate.Col_UserSettings = New ObservableCollection(Of tblRCSetting_List)((From Settings In objLogicUserSettings.fn_Load(objResult_Authenticate.UsersID).Col_UserSettings
                                                                                             Where intSettings.Contains(Settings.lMasterSettingID)).ToList())
 
@@ -1112,7 +1112,7 @@ Public Class Logic_Authentication
         'Load Clients for primary tab
         Dim tblCompany_ListBox As tblCompany_ListBox
         Dim tblGridCompany = (From Company In CompanyDC.tblCompany_ListBoxes
-                              Where Company.lCompanyTypeID = Enums_SoltaZo.CompanyType.MasterClient
+                              Where Company.lCompanyTypeID = Enums_SoltaZo.CompanyType.IRepoClient
                               Order By Company.szCompanyName
                               Select Company)
 
@@ -1125,7 +1125,7 @@ Public Class Logic_Authentication
 
         ''Load Clients for primary tab
         Dim tblGridCompanyFiltered = (From Company In CompanyDC.tblCompany_ListBoxes
-                                      Where Company.lCompanyTypeID = Enums_SoltaZo.CompanyType.CollectionAgency And Company.lOCID = Convert.ToInt32(objResult_Authenticate.CompanyID)
+                                      Where Company.lCompanyTypeID = Enums_SoltaZo.CompanyType.Client And Company.lOCID = Convert.ToInt32(objResult_Authenticate.CompanyID)
                                       Order By Company.szCompanyName
                                       Select Company)
 
@@ -1138,7 +1138,7 @@ Public Class Logic_Authentication
 
         'Load Clients for primary tab
         Dim tblGridTransportCompanyFiltered = (From Company In CompanyDC.tblCompany_ListBoxes
-                                               Where Company.lCompanyTypeID = Enums_SoltaZo.CompanyType.TransportCompany And Company.lOCID = Convert.ToInt32(objResult_Authenticate.CompanyID)
+                                               Where Company.lCompanyTypeID = Enums_SoltaZo.CompanyType.Transport And Company.lOCID = Convert.ToInt32(objResult_Authenticate.CompanyID)
                                                Order By Company.szCompanyName
                                                Select Company)
 
@@ -1264,7 +1264,7 @@ Public Class Logic_Authentication
         Dim objUserOptionDetailEntity = objUserOptionsDetail_DCDataContext.tblUserOptionsDetail_Options
         Dim objUserOptionDetailCount As Integer = (From UserOption In objUserOptionDetailEntity
                                                   Where UserOption.lOCID = objResult_Authenticate.CompanyID _
-                                                    And UserOption.lUserOptionsTypeID = Enums_SoltaZo.UserOptions.EnableSelectionForAuthPhoneNumber _
+                                                    And UserOption.lUserOptionsTypeID = Enums_SoltaZo.UserOptionsType.EnableSelectionForAuthPhoneNumber _
                                                     And UserOption.bytOptionEnabled = 1).Count
 
         'Else selection code will work only if data has been added in Phone number validation instance table

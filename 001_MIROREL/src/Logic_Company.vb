@@ -119,7 +119,7 @@ Public Class Logic_Company
         Dim objResult As New Result_CompanyBalance_Load
         Try
             Dim intBillOCID As String = String.Empty
-            Dim rcb_TB As New HelperLibrary.TransactionBillingCompany_DCDataContext(mstrConnectionString)
+            Dim rcb_TB As New TransactionBillingCompany_DCDataContext(mstrConnectionString)
 
             Dim objQuery = (From TransactionBillingCompany In rcb_TB.tblTransactionBillingCompany_Balances
                 Where TransactionBillingCompany.lOCID = pintCompanyID
@@ -263,7 +263,7 @@ Public Class Logic_Company
                 Dim rcbRelationship = (From Relationship In dcRelationship.tblCompanyRelationship_Alls
                                       Where _
                                              Relationship.lOCID = pintCompanyID _
-                                             And Relationship.lIntegrationPartnerID = IntegrationPartner.Vendor).FirstOrDefault
+                                             And Relationship.lIntegrationPartnerID = IntegrationPartner.VendorWebServices).FirstOrDefault
 
                 If Not rcbRelationship Is Nothing Then
                     boolHaveIntegrationPartnerID = True
@@ -304,8 +304,8 @@ Public Class Logic_Company
             .CompanyNameTooltip = "The company's legal name (50 characters max)"
             .AddressTooltip = "Your company's address"
             .CompanyPhoneTooltip = "Main Company Phone Number"
-            .FirstNameTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.PersonName)
-            .LastNameTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.PersonName)
+            .FirstNameTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.Name)
+            .LastNameTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.Name)
             .PhoneTypeTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.PhoneType)
             .ContactPhoneTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.Phone)
             .EmailTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.Email)
@@ -485,6 +485,11 @@ Public Class Logic_Company
                 .StateCode = objstateQuery
                 .ZipCode = pobjRequest_Company_Save.Company.szZipcode
             End With
+
+            Dim strMelissaKey As String = (From key In New SoftwareKey_DCDataContext(mstrConnectionString).tblSoftwareKey_Lists
+                                           Where key.lSoftwareKeyID = SoftwareKey.MelissaData
+                                           Select key.szKey).FirstOrDefault
+            objAddressResult = New HelperLibrary.Helper_Address(mstrConnectionString, strMelissaKey, enumAddress.addresscheck).fn_HA_AddressCheck(objAddressRequest)
 
             If objAddressResult.StatusCode = 1 Then
                 'Apply Address 

@@ -109,7 +109,7 @@ Partial Public Class Logic_CompanyPasswordRestrictions
             Next
             If col_UserPasswordRstriction.Count <> 0 Then
                 For Each objUserPasswordRules In col_UserPasswordRstriction
-                    If objUserPasswordRules.lPasswordOptionID = enmPasswordAttribute.PasswordChangeDuration Then
+                    If objUserPasswordRules.lPasswordOptionID = PasswordOptions.PasswordDuration Then
                         objResult_PasswordRules.Duration = CInt(objUserPasswordRules.szValue)
                     Else
                         strRules.Append(String.Concat(vbCrLf & "- ", objUserPasswordRules.szPasswordOption))
@@ -145,13 +145,13 @@ Partial Public Class Logic_CompanyPasswordRestrictions
             Dim Col_Rules As ObservableCollection(Of ViewPasswordRestriction_All) = fn_PasswordRules().Col_Rules
             Dim Result As Boolean = False
             For Each PR In Col_Rules
-                If PR.lPasswordOptionID = enmPasswordAttribute.GCNL And pstrloginID <> String.Empty Then
+                If PR.lPasswordOptionID = PasswordOptions.NoLoginID And pstrloginID <> String.Empty Then
                     Dim regularExpression = PR.szRegex.ToString().Trim()
                     Result = Regex.Match(pstrPassword, regularExpression.Replace("x", Regex.Escape(pstrloginID))).Success
-                ElseIf PR.lPasswordOptionID = enmPasswordAttribute.MAXLENGHT Then
+                ElseIf PR.lPasswordOptionID = PasswordOptions.PasswordLength Then
                     Dim regularExpression = PR.szRegex.ToString().Trim()
                     Result = Regex.Match(pstrPassword, regularExpression.Replace("x", PR.szValue)).Success
-                ElseIf PR.lPasswordOptionID = enmPasswordAttribute.RECYCLE_HISTORY_PERIOD Then
+                ElseIf PR.lPasswordOptionID = PasswordOptions.PasswordReuseDays Then
                     Dim objUserPasswowrdDataContext As New UserPasswordHistory_DCDataContext(mstrConnectionString)
                     Dim HashedPassword As String = System.Web.Security.FormsAuthentication.HashPasswordForStoringInConfigFile(pstrPassword, "SHA1")
                     Dim col_UserPassword = From Passowrd In objUserPasswowrdDataContext.tblUserPasswordHistory_Lists
@@ -165,7 +165,7 @@ Partial Public Class Logic_CompanyPasswordRestrictions
                         Return objResult_Status
                     End If
                     Result = True
-                ElseIf PR.lPasswordOptionID = enmPasswordAttribute.SUCCESIVE_PASSWORD_PERIOD Then
+                ElseIf PR.lPasswordOptionID = PasswordOptions.DoNotChangePwdTwice Then
                     Dim objUserPasswowrdDataContext As New UserPasswordHistory_DCDataContext(mstrConnectionString)
                     Dim col_UserPassword = From PasswordHistory In objUserPasswowrdDataContext.tblUserPasswordHistory_Lists
                                            Where PasswordHistory.lUsersID = pintUserID And PasswordHistory.dtPasswordHistoryDate >= Now.ToUniversalTime.AddDays(-CInt(PR.szValue))
@@ -247,11 +247,11 @@ Partial Public Class Logic_CompanyPasswordRestrictions
 
 
                 Select Case item.lPasswordOptionID
-                    Case enmPasswordAttribute.MAXLENGHT
+                    Case PasswordOptions.PasswordLength
                         item.szPasswordOption = item.szPasswordOption & " is " & item.szValue & " characters"
-                    Case enmPasswordAttribute.RECYCLE_HISTORY_PERIOD, enmPasswordAttribute.SUCCESIVE_PASSWORD_PERIOD
+                    Case PasswordOptions.PasswordReuseDays, PasswordOptions.DoNotChangePwdTwice
                         item.szPasswordOption = item.szPasswordOption & " is " & item.szValue
-                    Case enmPasswordAttribute.PasswordChangeDuration
+                    Case PasswordOptions.PasswordDuration
                         item.szPasswordOption = item.szPasswordOption & " is " & item.szValue & " days"
                 End Select
 
@@ -285,7 +285,7 @@ Partial Public Class Logic_CompanyPasswordRestrictions
         With objNewHistoryItem
             .lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID
             .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
-            .lCompanyOptionsGroupID = enmCompanyOptionsGroup.CompanyPasswordRestriction
+            .lCompanyOptionsGroupID = CompanyOptionsGroup.PasswordRestrictions
             .szDescription = pstrDesctipion
             .dtInsertDate = Now.ToUniversalTime
             .dtLastSyncDate = Now.ToUniversalTime

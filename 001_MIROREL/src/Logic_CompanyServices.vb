@@ -109,7 +109,7 @@ Public Class Logic_CompanyServices
 
         Select Case pobjRequest_CompanyServices_Save.EditMode
 
-            Case Common.Enums_SoltaZo.EditMode.Insert 'INSERT
+            Case Common.Enums_SoltaZo.EditMode.Add 'INSERT
 
                 If odoIQ_Exists.Count = 0 then
 

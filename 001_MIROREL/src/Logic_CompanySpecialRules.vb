@@ -45,7 +45,7 @@ Public Class Logic_CompanySpecialRules
         objResult_CompanySpecialRules_Load.ShowCompanySpecialRules = True
         objCompany = objCompanyDC.tblCompany_ListBoxes.Where(Function(Company) Company.lCompanyID = pobjRequest_CompanySpecialRules_Load.CompanyID).FirstOrDefault()
         If Not objCompany Is Nothing Then
-            If Not objCompany.lCompanyTypeID = Common.Enums_SoltaZo.CompanyType.ClientCare Then
+            If Not objCompany.lCompanyTypeID = Common.Enums_SoltaZo.CompanyType.Client Then
                 objResult_CompanySpecialRules_Load.ShowCompanySpecialRules = False
                 objResult_CompanySpecialRules_Load.StatusCode = 1
                 objResult_CompanySpecialRules_Load.StatusMessage = "Success"
@@ -56,7 +56,7 @@ Public Class Logic_CompanySpecialRules
             objResult_CompanySpecialRules_Load.StatusMessage = "Failed to locate information for the selected company."
             Return objResult_CompanySpecialRules_Load
         End If
-        objValidSpecialRuleTypes = New ObservableCollection(Of tblValidSpecialRuleType_ListBox)(objValidSpecialRuleTypeDC.tblValidSpecialRuleType_ListBoxes.Where(Function(RuleType) (New Common.Enums_SoltaZo.SpecialRuleType() {Common.Enums_SoltaZo.SpecialRuleType.PurchaseRule, Common.Enums_SoltaZo.SpecialRuleType.WaitingPeriod}).Contains(RuleType.lSpecialRuleTypeID)).ToList)
+        objValidSpecialRuleTypes = New ObservableCollection(Of tblValidSpecialRuleType_ListBox)(objValidSpecialRuleTypeDC.tblValidSpecialRuleType_ListBoxes.Where(Function(RuleType) (New Common.Enums_SoltaZo.SpecialRuleType() {Common.Enums_SoltaZo.SpecialRuleType.RCMAssignment, Common.Enums_SoltaZo.SpecialRuleType.RCForceRecovery}).Contains(RuleType.lSpecialRuleTypeID)).ToList)
         objCompanySpecialRule_Alls = objCompanySpecialRuleDC.tblCompanySpecialRule_Alls.Where(Function(SpecialRule) SpecialRule.lOCID = objCompany.lCompanyID)
         objCompanySpecialRule_Alls = objCompanySpecialRule_Alls.Where(Function(x) x.lSpecialRuleTypeID = 1 Or x.lSpecialRuleTypeID = 3)
         objCompanySpecialRules = New ObservableCollection(Of tblCompanySpecialRule_All)(objCompanySpecialRule_Alls.ToList)

@@ -56,7 +56,7 @@ Public Class Logic_Logs
                 .LoginID = mobjLogic_VerifyAuthenticationTolen.strLoginID
                 .CompanyID = mobjLogic_VerifyAuthenticationTolen.intCompanyID
                 .LocationID = mobjLogic_VerifyAuthenticationTolen.intLocationID
-                .EmailType = enumEmailType.RCLogs
+                .EmailType = Common.Enums_SoltaZo.EmailType.EmailLogs
                 .PrimaryKey = mobjLogic_VerifyAuthenticationTolen.intUserID
             End With
 

@@ -39,10 +39,10 @@ Partial Public Class Logic_MainMenu
             If pintListBarGroup = 130 Then
 
                 Dim objTicket = New Ticket()
-                ' The proxy URI comes from the description of RC_URL.Qlik and the user directory
+                ' The proxy URI comes from the description of RC_URL.MBSIQ_Ticket and the user directory
                 ' from its default value, so changing that enum member changes both.
-                objTicket.ProxyRestUri = fn_HSF_GetEnumDescription(Enums_SoltaZo.RC_URL.Qlik)
-                objTicket.UserDirectory = fn_HSF_GetEnumDefaultValue(Enums_SoltaZo.RC_URL.Qlik)
+                objTicket.ProxyRestUri = fn_HSF_GetEnumDescription(Enums_SoltaZo.RC_URL.MBSIQ_Ticket)
+                objTicket.UserDirectory = fn_HSF_GetEnumDefaultValue(Enums_SoltaZo.RC_URL.MBSIQ_Ticket)
                 ' The ticket is issued for the login ID from the verified authentication token.
                 objTicket.UserId = mobjLogic_VerifyAuthenticationToken.strLoginID
 

@@ -109,7 +109,7 @@ Public Class Logic_Modules
                                             pintCompanyID As Integer) As ModuleCompanyType
 
         If pintCompanyType = CompanyType.Client Then
-            Return ModuleCompanyType.Client
+            Return ModuleCompanyType.Lender
         ElseIf pintCompanyType = CompanyType.Forwarder Then
             Dim objLogic_Company As New Logic_Company(mstrConnectionString)
             ' The forwarder subtype depends on fn_Co_Forwarder. False maps to

@@ -50,7 +50,7 @@ Public Class Logic_Police
         Dim strPoliceFee As String = (From key In objDataContext_SoftwareKey.tblSoftwareKey_Lists
                                       Where key.lSoftwareKeyID = 1
                                       Select key.szKey).FirstOrDefault
-        objAddress = New Helper_Address(mstrConnectionString, strPoliceFee)
+        objAddress = New Helper_Address(mstrConnectionString, strPoliceFee, Common.Enums_SoltaZo.enumAddress.zipcode)
         ' Resolves the request ZIP code to a state ID. Only departments in that state are
         ' considered.
         intCalcState = objAddress.fn_HA_StateLookUp(pobjRequest.ZipCode)

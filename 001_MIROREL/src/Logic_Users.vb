@@ -146,7 +146,7 @@ Partial Public Class Logic_Users
         Dim objState_List As New System.Collections.ObjectModel.ObservableCollection(Of tblUsers_ListBox)(IQueryable_Users)
 
         ' Add the all option.
-        If pFilter = DropDownFilter.ShowAllOption Then
+        If pFilter = DropDownFilter.All Then
             Dim objtblUsers_ListBox As New tblUsers_ListBox()
             objtblUsers_ListBox.lUsersID = 0
             objtblUsers_ListBox.szFullName = "All Users"
@@ -154,7 +154,7 @@ Partial Public Class Logic_Users
         End If
 
         ' Select the na option.
-        If pFilter = DropDownFilter.ShowNAOption Then
+        If pFilter = DropDownFilter.Select_ Then
             Dim objtblUsers_ListBox As New tblUsers_ListBox()
             objtblUsers_ListBox.lUsersID = 0
             objtblUsers_ListBox.szFullName = "Select User"
@@ -175,7 +175,7 @@ Partial Public Class Logic_Users
 
             With objResult
 
-                .EnableSettingsButton = mobjLogic_VerifyAuthenticationToken.strRolesID.Split(",").Contains(Common.Enums_SoltaZo.MenuItem.SuperAdmin)
+                .EnableSettingsButton = mobjLogic_VerifyAuthenticationToken.strRolesID.Split(",").Contains(Common.Enums_SoltaZo.Roles.SuperAdmin)
                 .SettingsTooltip = If(objResult.EnableSettingsButton = True, "Click to edit this user's settings.", "You do not have access to change this user's settings.")
                 .Col_Users = fn_LoadUsers(pobjRequest_Users_Load)
 
@@ -430,13 +430,13 @@ Partial Public Class Logic_Users
                     .StatusCode = 1
                     .StatusMessage = "Success"
                 End With
-            ElseIf pobjRequest_UserInfo_Load.EditMode = Common.Enums_SoltaZo.EditMode.Edit Then
+            ElseIf pobjRequest_UserInfo_Load.EditMode = Common.Enums_SoltaZo.EditMode.Update Then
                 ' Load the information needed to edit a user.
                 objResult_UserInfo_Load = fn_LoadUserInfo(pobjRequest_UserInfo_Load.UserID)
             End If
 
             With objResult_UserInfo_Load
-                .EmailTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.UserEmail)
+                .EmailTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.Email)
                 .ConfirmPasswordTooltip = "Re-enter the password for verification"
                 .PasswordDurationTooltip = "Enter a number to set the amount of days that the password will be valid before it must be reset."
                 .SSNTooltip = "Last 4 of the user's Social Security # is used by CalmeTec as a 3rd identifier in a multi-level user authentication process"
@@ -467,7 +467,7 @@ Partial Public Class Logic_Users
             strBullet.Append(vbCrLf)
             objResult_UserInfo_Load.LoginIDRules = strBullet.ToString()
 
-            objResult_UserInfo_Load.EmailTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.UserEmail)
+            objResult_UserInfo_Load.EmailTooltip = Helper_SharedFunctions.fn_HSF_GetEnumDescription(RC_ToolTip.Email)
 
         Catch ex As Exception
             objResult_UserInfo_Load.StatusCode = 999
@@ -944,7 +944,7 @@ Partial Public Class Logic_Users
                                   Where Users.bytUserDisabled <> 1
         End If
 
-        If mobjLogic_VerifyAuthenticationToken.intCompanyType <> Enums_SoltaZo.CompanyType.CalmeTecInternal Then
+        If mobjLogic_VerifyAuthenticationToken.intCompanyType <> Enums_SoltaZo.CompanyType.Administration Then
 
             ' Leave out the users of the related client companies.
             Dim objr As New ViewIRepoClientBrivaNoClientRelationship_DCDataContext(mstrConnectionString)
@@ -1062,7 +1062,7 @@ Partial Public Class Logic_Users
         objRequest_SendEmail.LoginID = mobjLogic_VerifyAuthenticationToken.strLoginID
         objRequest_SendEmail.CompanyID = mobjLogic_VerifyAuthenticationToken.intCompanyID
         objRequest_SendEmail.LocationID = mobjLogic_VerifyAuthenticationToken.intLocationID
-        objRequest_SendEmail.EmailType = Enums_SoltaZo.EmailTypes.UserResetPassword
+        objRequest_SendEmail.EmailType = Enums_SoltaZo.EmailType.ResetPassword
         objRequest_SendEmail.PrimaryKey = pintUserID.ToString
 
         Dim objResult_SendEmail As New Result_SendEmail
@@ -1175,7 +1175,7 @@ Partial Public Class Logic_Users
         objRequest_SendEmail.LoginID = mobjLogic_VerifyAuthenticationToken.strLoginID
         objRequest_SendEmail.CompanyID = mobjLogic_VerifyAuthenticationToken.intCompanyID
         objRequest_SendEmail.LocationID = mobjLogic_VerifyAuthenticationToken.intLocationID
-        objRequest_SendEmail.EmailType = Enums_SoltaZo.EmailTypes.UserAccountDisable
+        objRequest_SendEmail.EmailType = Enums_SoltaZo.EmailType.AccountDisabled
         objRequest_SendEmail.PrimaryKey = pintUserID.ToString
 
         Dim objResult_SendEmail As New Result_SendEmail
@@ -1273,7 +1273,7 @@ Partial Public Class Logic_Users
             .UserStatus = If(objtblUsers_All.lStatus Is Nothing OrElse objtblUsers_All.lStatus = Enums_SoltaZo.UserStatus.Active,
                              String.Empty,
                              Helper_SharedFunctions.fn_HSF_GetEnumDescription(CType(objtblUsers_All.lStatus, Enums_SoltaZo.UserStatus)))
-            .PasswordMustChangeAtLogin = If(objtblUsers_All.bytPasswordMustChangeAtLogin = Enums_SoltaZo.PasswordMustChange.Yes, True, False)
+            .PasswordMustChangeAtLogin = If(objtblUsers_All.bytPasswordMustChangeAtLogin = Enums_SoltaZo.YesNo.Yes, True, False)
             .PasswordDuration = objtblUsers_All.iPasswordDuration
             .MiddleName = objtblUsers_All.szMiddleName
             .LastName = objtblUsers_All.szLastName
@@ -1301,7 +1301,7 @@ Partial Public Class Logic_Users
         Dim IQueryable_viewUserOption_All = From UserOption In objViewUserOptions_DCDataContext.viewUserOption_Alls
                                             Where UserOption.bytOptionEnabled = 1 And
                                                   UserOption.lUsersID = pintUserID And
-                                                  UserOption.lUserOptionsTypeID = UserOptionsType.AutoEmailDisabled
+                                                  UserOption.lUserOptionsTypeID = UserOptionsType.DisableAutoEMail
         If IQueryable_viewUserOption_All.Count <> 0 Then
             objModel_UserInfo.DisableAutoEmail = True
         End If
@@ -1425,7 +1425,7 @@ Partial Public Class Logic_Users
                     End With
                     Return objResult_UserPhone_Save
                 End If
-            Case Enums_SoltaZo.EditMode.Edit
+            Case Enums_SoltaZo.EditMode.Update
                 Dim objtblUsersPhoneNumber_All As tblUsersPhoneNumber_All
                 objtblUsersPhoneNumber_All = (From UserPhone In objUsersPhoneNumber_DCDataContext.tblUsersPhoneNumber_Alls
                                               Where UserPhone.lUsersPhoneNumberID = pobjRequest_UserPhone_Save.PhoneNumberID
@@ -1551,7 +1551,7 @@ Partial Public Class Logic_Users
         objRequest_SendEmail.LoginID = mobjLogic_VerifyAuthenticationToken.strLoginID
         objRequest_SendEmail.CompanyID = mobjLogic_VerifyAuthenticationToken.intCompanyID
         objRequest_SendEmail.LocationID = mobjLogic_VerifyAuthenticationToken.intLocationID
-        objRequest_SendEmail.EmailType = Enums_SoltaZo.EmailTypes.UserAccountCreation
+        objRequest_SendEmail.EmailType = Enums_SoltaZo.EmailType.CreateUser
         objRequest_SendEmail.PrimaryKey = pintUserID.ToString
 
         Dim objResult_SendEmail As New Result_SendEmail
@@ -1589,7 +1589,7 @@ Partial Public Class Logic_Users
             ' Load the user option.
             Dim objviewUserOption_All As viewUserOption_All = (From UserOption In objViewUserOptions_DCDataContext.viewUserOption_Alls
                                                                Where UserOption.lUsersID = pintUserID And
-                                                                     UserOption.lUserOptionsTypeID = UserOptionsType.AutoEmailDisabled).FirstOrDefault
+                                                                     UserOption.lUserOptionsTypeID = UserOptionsType.DisableAutoEMail).FirstOrDefault
 
 
             If objviewUserOption_All IsNot Nothing Then
@@ -1619,7 +1619,7 @@ Partial Public Class Logic_Users
                         .lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID
                         .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
                         .lUserOptionsMasterID = intUserOptionsMasterID
-                        .lUserOptionsTypeID = UserOptionsType.AutoEmailDisabled
+                        .lUserOptionsTypeID = UserOptionsType.DisableAutoEMail
                         .bytOptionEnabled = If(pboolDisableAutoEmail = False, 0, 1)
                         .dtLastUpdateDate = Now.ToUniversalTime
                         .dtLastSyncDate = Now.ToUniversalTime
@@ -1656,7 +1656,7 @@ Partial Public Class Logic_Users
                         .lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID
                         .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
                         .lUserOptionsMasterID = intUserOptionsMasterID
-                        .lUserOptionsTypeID = UserOptionsType.AutoEmailDisabled
+                        .lUserOptionsTypeID = UserOptionsType.DisableAutoEMail
                         .bytOptionEnabled = If(pboolDisableAutoEmail = False, 0, 1)
                         .dtLastUpdateDate = Now.ToUniversalTime
                         .dtLastSyncDate = Now.ToUniversalTime

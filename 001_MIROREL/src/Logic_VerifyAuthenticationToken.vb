@@ -145,8 +145,8 @@ Public Class Logic_VerifyAuthenticationToken
 
         If IsNothing(usertoken) Then                                                                 'If they have no user, error they're Autologed out
             With objResult
-                .StatusCode = CType(Enums_SoltaZo.WCFErrorCodes.ERROR_AuthenticationToken_Not_Found, Integer)
-                .StatusMessage = Helper_SharedFunctions.fn_HSF_GetEnumDescription(Enums_SoltaZo.WCFErrorCodes.ERROR_AuthenticationToken_Not_Found)
+                .StatusCode = CType(Enums_SoltaZo.WCFErrorCodes.AuthenticationTokenCheck, Integer)
+                .StatusMessage = Helper_SharedFunctions.fn_HSF_GetEnumDescription(Enums_SoltaZo.WCFErrorCodes.AuthenticationTokenCheck)
             End With
             Return objResult
         End If
@@ -161,7 +161,7 @@ Public Class Logic_VerifyAuthenticationToken
         End If
 
         With objResult
-            .StatusCode = CType(Enums_SoltaZo.WCFErrorCodes.GEN_Success, Integer)
+            .StatusCode = CType(Enums_SoltaZo.WCFErrorCodes.Success, Integer)
             .StatusMessage = "Success"
         End With
 

@@ -44,9 +44,9 @@ Public Class UserPasswordHistory_DCDataContext
 		End Get
 	End Property
 	
-	Public ReadOnly Property tblUserPasswordHistory_Lists() As System.Data.Linq.Table(Of tblUserPasswordHistory_List)
+	Public ReadOnly Property tblUserPasswordHistory_Lists() As System.Data.Linq.Table(Of tblUserPasswordHistory_All)
 		Get
-			Return Me.GetTable(Of tblUserPasswordHistory_List)
+			Return Me.GetTable(Of tblUserPasswordHistory_All)
 		End Get
 	End Property
 End Class

@@ -46,9 +46,9 @@ Public Class ValidChildBusinessRules_DCDataContext
         End Get
     End Property
 
-    Public ReadOnly Property tblValidChildBusinessRule_Lists() As System.Data.Linq.Table(Of tblValidChildBusinessRule_List)
+    Public ReadOnly Property tblValidChildBusinessRule_Lists() As System.Data.Linq.Table(Of tblValidChildBusinessRule_ALL)
         Get
-            Return Me.GetTable(Of tblValidChildBusinessRule_List)
+            Return Me.GetTable(Of tblValidChildBusinessRule_ALL)
         End Get
     End Property
 End Class

@@ -45,9 +45,9 @@ Public Class UsersPhoneNumber_DCDataContext
 		End Get
 	End Property
 	
-	Public ReadOnly Property tblUsersPhoneNumber_Phones() As System.Data.Linq.Table(Of tblUsersPhoneNumber_Phone)
+	Public ReadOnly Property tblUsersPhoneNumber_Phones() As System.Data.Linq.Table(Of tblUsersPhoneNumber_All)
 		Get
-			Return Me.GetTable(Of tblUsersPhoneNumber_Phone)()
+			Return Me.GetTable(Of tblUsersPhoneNumber_All)()
 		End Get
 	End Property
 End Class

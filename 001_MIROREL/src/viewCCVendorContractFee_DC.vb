@@ -7,200 +7,12 @@ Imports System.Data.Linq
 ''' objects as read-only. It does not track changes to them, and SubmitChanges never writes them
 ''' back. This class maps every fee column, including cFeeManager.
 ''' </summary>
-<Table(Name:="dbo.viewCCVendorContractedFee")> _
-Public Class viewCCVendorContractedFee_All
-    Private _lCCVendorContractedFeeID As Int32
-
-    Private _lClientID As Int32
-
-    Private _ClientLocationID As Int32
-
-    Private _VendorCompanyID As Int32
-
-    Private _VendorLocationID As Int32
-
-    Private _lInvoiceServiceTypeID As Int32
-
-    Private _szInvoiceServiceTypeName As String
-
-    Private _szServiceUnitName As String
-
-    Private _lAssignmentTypeID As Int32
-
-    Private _lAssignmentStatusID As Int32
-
-    ''' <summary>
-    ''' Money maps to Decimal. Nothing here means the view returned NULL for the fee, so callers
-    ''' must check HasValue before reading Value, which throws when the fee is empty.
-    ''' </summary>
-    Private _cFee As System.Nullable(Of Decimal)
-
+Partial Public Class viewCCVendorContractedFee_All
     ''' <summary>
     ''' Only this class maps cFeeManager. viewCCVendorContractedFee_List leaves it out, so queries
     ''' through that class never select the column.
     ''' </summary>
     Private _cFeeManager As System.Nullable(Of Decimal)
-
-    Private _lTierLevel As Int32
-
-    Public Sub New()
-    End Sub
-
-    ''' <summary>
-    ''' Storage names the private field, so LINQ to SQL writes straight into
-    ''' _lCCVendorContractedFeeID when it builds a row and does not run this setter. If the field is
-    ''' renamed, Storage must be renamed with it, or mapping fails when the context first reads the
-    ''' type.
-    ''' </summary>
-    <Column(Storage:="_lCCVendorContractedFeeID", DbType:="Int NOT NULL")> _
-    Public Property lCCVendorContractedFeeID() As Int32
-        Get
-            Return Me._lCCVendorContractedFeeID
-        End Get
-        Set(value As Int32)
-            ' The equality check only skips a redundant assignment. Nothing raises change
-            ' notification, so the end state is the same as assigning directly.
-            If ((Me._lCCVendorContractedFeeID = value) _
-                        = False) Then
-                Me._lCCVendorContractedFeeID = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_lClientID", DbType:="Int NOT NULL")> _
-    Public Property lClientID() As Int32
-        Get
-            Return Me._lClientID
-        End Get
-        Set(value As Int32)
-            If ((Me._lClientID = value) _
-                        = False) Then
-                Me._lClientID = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_ClientLocationID", DbType:="Int NOT NULL")> _
-    Public Property ClientLocationID() As Int32
-        Get
-            Return Me._ClientLocationID
-        End Get
-        Set(value As Int32)
-            If ((Me._ClientLocationID = value) _
-                        = False) Then
-                Me._ClientLocationID = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_VendorCompanyID", DbType:="Int NOT NULL")> _
-    Public Property VendorCompanyID() As Int32
-        Get
-            Return Me._VendorCompanyID
-        End Get
-        Set(value As Int32)
-            If ((Me._VendorCompanyID = value) _
-                        = False) Then
-                Me._VendorCompanyID = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_VendorLocationID", DbType:="Int NOT NULL")> _
-    Public Property VendorLocationID() As Int32
-        Get
-            Return Me._VendorLocationID
-        End Get
-        Set(value As Int32)
-            If ((Me._VendorLocationID = value) _
-                        = False) Then
-                Me._VendorLocationID = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_lInvoiceServiceTypeID", DbType:="Int NOT NULL")> _
-    Public Property lInvoiceServiceTypeID() As Int32
-        Get
-            Return Me._lInvoiceServiceTypeID
-        End Get
-        Set(value As Int32)
-            If ((Me._lInvoiceServiceTypeID = value) _
-                        = False) Then
-                Me._lInvoiceServiceTypeID = value
-            End If
-        End Set
-    End Property
-
-    ''' <summary>
-    ''' The view holds at most 50 characters here. Nothing checks the length on assignment, because
-    ''' these rows are only read.
-    ''' </summary>
-    <Column(Storage:="_szInvoiceServiceTypeName", DbType:="VarChar(50)")> _
-    Public Property szInvoiceServiceTypeName() As String
-        Get
-            Return Me._szInvoiceServiceTypeName
-        End Get
-        Set(value As String)
-            ' The shared String.Equals accepts Nothing on either side without throwing. It
-            ' compares ordinally, so "Desk" and "desk" count as different values.
-            If (String.Equals(Me._szInvoiceServiceTypeName, value) = False) Then
-                Me._szInvoiceServiceTypeName = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_szServiceUnitName", DbType:="VarChar(50)")> _
-    Public Property szServiceUnitName() As String
-        Get
-            Return Me._szServiceUnitName
-        End Get
-        Set(value As String)
-            If (String.Equals(Me._szServiceUnitName, value) = False) Then
-                Me._szServiceUnitName = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_lAssignmentTypeID", DbType:="Int NOT NULL")> _
-    Public Property lAssignmentTypeID() As Int32
-        Get
-            Return Me._lAssignmentTypeID
-        End Get
-        Set(value As Int32)
-            If ((Me._lAssignmentTypeID = value) _
-                        = False) Then
-                Me._lAssignmentTypeID = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_lAssignmentStatusID", DbType:="Int NOT NULL")> _
-    Public Property lAssignmentStatusID() As Int32
-        Get
-            Return Me._lAssignmentStatusID
-        End Get
-        Set(value As Int32)
-            If ((Me._lAssignmentStatusID = value) _
-                        = False) Then
-                Me._lAssignmentStatusID = value
-            End If
-        End Set
-    End Property
-
-    <Column(Storage:="_cFee", DbType:="Money")> _
-    Public Property cFee() As System.Nullable(Of Decimal)
-        Get
-            Return Me._cFee
-        End Get
-        Set(value As System.Nullable(Of Decimal))
-            ' Nullable Equals treats two Nothing values as equal and Nothing against any amount as
-            ' unequal. Clearing a fee that is already empty is therefore a no-op.
-            If (Me._cFee.Equals(value) = False) Then
-                Me._cFee = value
-            End If
-        End Set
-    End Property
 
     <Column(Storage:="_cFeeManager", DbType:="Money")> _
     Public Property cFeeManager() As System.Nullable(Of Decimal)
@@ -214,25 +26,12 @@ Public Class viewCCVendorContractedFee_All
         End Set
     End Property
 
-    <Column(Storage:="_lTierLevel", DbType:="INT")> _
-    Public Property lTierLevel() As Int32
-        Get
-            Return Me._lTierLevel
-        End Get
-        Set(value As Int32)
-            If ((Me._lTierLevel = value) _
-                        = False) Then
-                Me._lTierLevel = value
-            End If
-        End Set
-    End Property
-
 End Class
 
 ''' <summary>
-''' This is a narrower mapping of the same view for list queries. It has the same columns as
-''' viewCCVendorContractedFee_All minus cFeeManager. Column names and Storage values must stay in
-''' step with that class, because both read the same view.
+''' This is a narrower mapping of the same view for list queries. It maps fewer columns than
+''' viewCCVendorContractedFee_All and leaves out cFeeManager. Column names and Storage values must
+''' stay in step with that class, because both read the same view.
 ''' </summary>
 <Table(Name:="dbo.viewCCVendorContractedFee")> _
 Public Class viewCCVendorContractedFee_List

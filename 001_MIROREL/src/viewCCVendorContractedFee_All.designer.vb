@@ -9,7 +9,7 @@ Imports System.Linq.Expressions
 
 
 <Table(Name:="dbo.viewCCVendorContractedFee")>  _
-Public Class viewCCVendorContractedFee_All
+Partial Public Class viewCCVendorContractedFee_All
 	
 	Private _lCCVendorContractedFeeID As Integer
 	

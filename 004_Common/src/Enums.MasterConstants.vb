@@ -1051,7 +1051,7 @@ Public Class Enums_SoltaZo
     End Enum
 
     ''' <summary>
-    ''' Two members name a successful login: 0 and 13. MultiLogin and EULA carry full prompt
+    ''' Three members name a successful login: 0, 13 and 17. MultiLogin and EULA carry full prompt
     ''' sentences as their Description rather than short labels.
     ''' </summary>
     Public Enum AuthenticateResult
@@ -1076,6 +1076,15 @@ Public Class Enums_SoltaZo
         <Description("Admin Challange")> AdminChallange = 14
         <Description("Not An Enabled Client Version")> DisabledClientVersion = 15
         <Description("App access denied.")> NoModuleAccess = 16
+        ''' <summary>
+        ''' AdminBypassUser is the successful login of a CalmeTec admin. Exception is 999, the
+        ''' StatusCode the other Logic classes give a caught exception.
+        ''' </summary>
+        <Description("Admin Bypass User")> AdminBypassUser = 17
+        <Description("IP address not allowed.")> AuthenticationIPRestriction = 18
+        <Description("Manual Lockout")> ManualLockoutUsers = 19
+        <Description("Signup Transfer")> SignupTransfer = 20
+        <Description("Exception")> Exception = 999
     End Enum
 
     Public Enum AutoBillingFeeCategory
@@ -1112,6 +1121,13 @@ Public Class Enums_SoltaZo
         Complete_Mapped = 4
         ManualArchive = 5
         AutoArchive = 6
+    End Enum
+
+    ''' <summary>
+    ''' The lCompletedStep of a tblAutoSignupUser.
+    ''' </summary>
+    Public Enum AutoSignupStep
+        SubmitQuery = 1
     End Enum
 
     Public Enum AutoSignupFeeType
@@ -1398,6 +1414,8 @@ Public Class Enums_SoltaZo
         NonIRepoUser = 9
         PARVendor = 10
         PARClient = 11
+        Forwarder = 12
+        Bailiff = 13
 
     End Enum
 
@@ -1811,6 +1829,10 @@ Public Class Enums_SoltaZo
         <Description("K - O")> K_O = 3
         <Description("P - T")> P_T = 4
         <Description("U - Z")> U_Z = 5
+        ''' <summary>
+        ''' Not a letter range: the parent company's locations.
+        ''' </summary>
+        Parent = 6
 
     End Enum
 
@@ -2454,7 +2476,8 @@ Public Class Enums_SoltaZo
     ''' <summary>
     ''' Auction (4) matches CompanyType.Auction, and Transaport (5) matches CompanyType's 5. But
     ''' Lender 1, Forwarder 2 and Vendor 3 don't line up with CompanyType, where 1 is Recovery
-    ''' and 2 is Client.
+    ''' and 2 is Client. Agent 6 and Bailiff 7 stand for CompanyType's 8 and 13; ElleTraForwarder 8
+    ''' and BellaDorForwarder 9 are the two kinds of forwarder.
     ''' </summary>
     Public Enum ModuleCompanyType
 
@@ -2464,6 +2487,10 @@ Public Class Enums_SoltaZo
         Vendor = 3
         Auction = 4
         Transaport = 5
+        Agent = 6
+        Bailiff = 7
+        ElleTraForwarder = 8
+        BellaDorForwarder = 9
 
     End Enum
 
@@ -2494,7 +2521,8 @@ Public Class Enums_SoltaZo
 
     ''' <summary>
     ''' Apps are numbered 1 to 37. ExternalModule (1000) is marked in its own Description as a
-    ''' dummy app, so it lies outside that run.
+    ''' dummy app, so it lies outside that run. PDA (42) and PDA_V2 (43), the handheld apps, come
+    ''' after RC_Common's last app, 41.
     ''' </summary>
     Public Enum Modules
 
@@ -2535,6 +2563,8 @@ Public Class Enums_SoltaZo
         <Description("Assignment Outsource")> AssignmentOutsource = 35
         <Description("CalmeTecQ Import")> CalmeTecQImport = 36
         <Description("Asset Condition Audit")> ACA = 37
+        <Description("PDA")> PDA = 42
+        <Description("PDA V2")> PDA_V2 = 43
 
         <Description("External Program that want to integrate with the RC Web Services. This is a dummy app.")> ExternalModule = 1000
 
@@ -2831,6 +2861,13 @@ Public Class Enums_SoltaZo
 
     End Enum
 
+    ''' <summary>
+    ''' A lPhoneNumberTypeID after PhoneNumberType's 0 to 8.
+    ''' </summary>
+    Public Enum PhoneType
+        InstanceOfCalmeTec = 9
+    End Enum
+
     Public Enum PictureStatus
 
         NotTaken = 1
@@ -2871,6 +2908,16 @@ Public Class Enums_SoltaZo
         PlateNotFound = 1
         PlateFound = 2
 
+    End Enum
+
+    ''' <summary>
+    ''' The lPlatformID of a login, a rating or an exception (tblValidPlatformID). Web and
+    ''' Android_Phone keep PlatformTypeID's 2 and 3; the tablet takes 5, as iOS is 4 there.
+    ''' </summary>
+    Public Enum Platform
+        Web = 2
+        Android_Phone = 3
+        Android_Tablet = 5
     End Enum
 
     Public Enum PlatformTypeID As Integer
@@ -2960,6 +3007,17 @@ Public Class Enums_SoltaZo
         DNU = 32
         AssignemntInformation = 33
 
+        ''' <summary>
+        ''' Landing pages, in a block of their own (101 to 107) clear of RC_Common's items.
+        ''' </summary>
+        frmAssignment = 101
+        frmDashboard = 102
+        frmDispatch = 103
+        frmInvoiceReports = 104
+        frmQueueStatistics = 105
+        frmTakeBack = 106
+        frmUserLoginActivityBrowser = 107
+
         SiteConstruction = 10000
         <Description("Initial Setup")> InitialSetup = 10001
         <Description("Roles does not exist for this user or user does not have access to SoltaZo Desktop")>
@@ -3023,6 +3081,7 @@ Public Class Enums_SoltaZo
         MenuItems = 2
         Actions = 3
         Notifications = 4
+        AdminChalllange = 5
 
     End Enum
 
@@ -3194,6 +3253,23 @@ Public Class Enums_SoltaZo
         <Description("Redemption")> Redemption = 3
         <Description("Reinstatement")> Reinstatement = 4
 
+    End Enum
+
+    ''' <summary>
+    ''' More lRCRoleID values: they share RCRoles' numbering, so they start after its 40.
+    ''' </summary>
+    Public Enum Roles
+        CalmeTecAdminStatsScreen = 41
+        Disputes = 42
+        ImpoundInventory = 43
+        InvoiceReports = 44
+        QueueStats = 45
+        RCNotificationTypeAssignment = 46
+        StatusBrowser = 47
+        TakeBackQueue = 48
+        TripSheet = 49
+        UserLoginActivity = 50
+        SuperAdmin = 51
     End Enum
 
     ''' <summary>
@@ -3644,7 +3720,18 @@ Public Class Enums_SoltaZo
         AddEditVendorAddedAddress = 72
         DoNotCall = 73
         DisableARNotificationCalc = 74
+        ''' <summary>
+        ''' RC_Common's list runs to 86, so this takes 87.
+        ''' </summary>
+        EnableSelectionForAuthPhoneNumber = 87
 
+    End Enum
+
+    ''' <summary>
+    ''' The lUserRatingStatus of a tblRCUserRating; a new rating starts at None.
+    ''' </summary>
+    Public Enum UserRatingStatus
+        None = 0
     End Enum
 
     ''' <summary>
@@ -3654,6 +3741,10 @@ Public Class Enums_SoltaZo
     ''' </summary>
     Public Enum UserStatus
 
+        ''' <summary>
+        ''' No status: the user is not held from logging in.
+        ''' </summary>
+        Active = 0
         <Description("User has been disabled from logging into the system.")> LoginDisabled = 1
         <Description("User has been disabled for too many failed login attempts.")> PasswordLockout = 2
         <Description("User has been manually disabled.")> UserDisabled = 3
@@ -3690,6 +3781,7 @@ Public Class Enums_SoltaZo
         RCMGuest = 23
         WSUser = 24
         CalmeTecAdmin = 25
+        HandheldCalmeTecAdmin = 26
 
     End Enum
 
@@ -3728,6 +3820,13 @@ Public Class Enums_SoltaZo
         <Description("Invalid")> Invalid = 3
         <Description("Duplicate")> Duplicate = 4
 
+    End Enum
+
+    ''' <summary>
+    ''' A lValidAddressSourceID of tblValidAddressSource.
+    ''' </summary>
+    Public Enum ValidAddressSource
+        ReprocessInput_Employers = 20
     End Enum
 
     Public Enum ValidAddressValidationResponses
@@ -3842,7 +3941,8 @@ Public Class Enums_SoltaZo
 
     ''' <summary>
     ''' Only some members have explicit values. Every other member takes the previous value plus
-    ''' one, so the codes fall into runs: Failed 0 to RoleCheck 18, UnknownError 999,
+    ''' one, so the codes fall into runs: Failed 0 to RoleCheck 18, the lone
+    ''' ERROR_AuthenticationToken_AutoLogout 26 (RC_Common's codes run to 25), UnknownError 999,
     ''' InvoiceCheck 1000 to ConcurrencyIDCheck 1015, NOIQueueCheck 2000 to NOIRecoveryItemCheck
     ''' 2002, and AssetRecoveryRepoFeesRequired 3001 to StorageLotCheckOverOneMile 3008.
     ''' Inserting or removing a line inside a run shifts the number of every later member in
@@ -3883,6 +3983,8 @@ Public Class Enums_SoltaZo
         <Description("Asset Recovery not found")> AssetRecoveryCheck
 
         <Description("Do not have access to perform action.")> RoleCheck
+
+        <Description("Auto Logout")> ERROR_AuthenticationToken_AutoLogout = 26
 
         UnknownError = 999
 

@@ -27,6 +27,34 @@ Public Class Helper_Address
         End If
     End Sub
 
+    ''' <summary>
+    ''' Needs the addresscheck constructor. StatusCode 1 when the address is found, with the
+    ''' corrected address; otherwise 0 and a message.
+    ''' </summary>
+    Public Function fn_HA_AddressCheck(ByVal pobjRequest As Request_AddressCheck) As Result_AddressCheck
+        Dim objResult As New Result_AddressCheck
+        With mobjAddressCheck
+            .Address = pobjRequest.Address1
+            .Address2 = pobjRequest.Address2
+            .City = pobjRequest.City
+            .State = pobjRequest.StateCode
+            .Zip = pobjRequest.ZipCode
+            If .VerifyAddress() Then
+                objResult.StatusCode = 1
+                objResult.StatusMessage = "Success"
+                objResult.Address1 = .Address
+                objResult.Address2 = .Address2
+                objResult.City = .City
+                objResult.StateCode = .State
+                objResult.ZipCode = .Zip
+            Else
+                objResult.StatusCode = 0
+                objResult.StatusMessage = "Address not found."
+            End If
+        End With
+        Return objResult
+    End Function
+
     'Use this function to calculate the diatance between two Lat Long points
     Public Function fn_HA_ComputeDistance(ByVal pstrLat1 As String, ByVal pstrLong1 As String, ByVal pstrLat2 As String, ByVal pstrLong2 As String) As Double
         Dim decDist As Decimal = 0

@@ -21,7 +21,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNoConnectionString() As String
             Get
                 Return CType(Me("BrivaNoConnectionString"), String)
@@ -31,7 +31,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNoConnectionString2() As String
             Get
                 Return CType(Me("BrivaNoConnectionString2"), String)
@@ -41,7 +41,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property DataSourceConnectionString() As String
             Get
                 Return CType(Me("DataSourceConnectionString"), String)
@@ -51,7 +51,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString"), String)
@@ -61,7 +61,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString1() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString1"), String)
@@ -71,7 +71,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString11() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString11"), String)
@@ -81,7 +81,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString2() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString2"), String)
@@ -91,7 +91,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString3() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString3"), String)
@@ -101,7 +101,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString4() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString4"), String)
@@ -111,7 +111,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString5() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString5"), String)
@@ -121,7 +121,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString6() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString6"), String)
@@ -131,7 +131,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString7() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString7"), String)
@@ -141,7 +141,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
-         Global.System.Configuration.DefaultSettingValueAttribute("@@CONN@@")>
+         Global.System.Configuration.DefaultSettingValueAttribute("/ZoeNbLvdlAIYnz2RIHTtnr7AKuJHZ+DZxspNObojbb6qDAtnj3g1KcPPD1jQmhMDa/ofT5RckHHL5i+hiRvabMeQz9BQBh8GT5kE1+N562gIAQgV2TIzi/5MvxBMDb5")>
         Public ReadOnly Property BrivaNo_TestConnectionString8() As String
             Get
                 Return CType(Me("BrivaNo_TestConnectionString8"), String)

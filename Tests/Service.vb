@@ -1,0 +1,29 @@
+Imports System.Data.SqlClient
+Imports System.ServiceModel
+
+''' <summary>
+''' What every test of a job shares: a WCF channel to CC_V1 as start.sh hosts it (basicHttpBinding, the ICC_V1
+''' contract), and SQL run through the SQL Server stand-in for the test's own rows.
+''' </summary>
+Public Module Service
+    Public Const Address As String = "http://127.0.0.1:8080/CC_V1.svc"
+    Public Const ConnectionString As String = "Data Source=127.0.0.1,1433;Initial Catalog=BrivaNo;User ID=sa;Password=StandIn1"
+
+    Public Function Client() As MIROREL.ICC_V1
+        Dim objBinding As New BasicHttpBinding With {.MaxReceivedMessageSize = 104857600, .SendTimeout = TimeSpan.FromMinutes(2)}
+        Return New ChannelFactory(Of MIROREL.ICC_V1)(objBinding, New EndpointAddress(Address)).CreateChannel()
+    End Function
+
+    ''' <summary>Runs one statement with @p0, @p1, ... bound to the values; returns the first column of the first row.</summary>
+    Public Function Sql(strSql As String, ParamArray values() As Object) As Object
+        Using objConnection As New SqlConnection(ConnectionString)
+            objConnection.Open()
+            Using objCommand As New SqlCommand(strSql, objConnection)
+                For i = 0 To values.Length - 1
+                    objCommand.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
+                Next
+                Return objCommand.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+End Module
