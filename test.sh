@@ -1,8 +1,11 @@
 #!/usr/bin/env bash
-# Builds every project and runs the Visual Basic tests under Mono with xunit's console runner.
+# Builds every project, starts the service (start.sh) and runs the Visual Basic tests under Mono with xunit's
+# console runner; stops the service at the end.
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build BackEnd.slnx -nologo -v:q
+bash start.sh
+trap 'bash stop.sh' EXIT
 out=$(mktemp)
 set +e
 mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" Tests/bin/Debug/Tests.dll -noshadow -parallel none | tee "$out"

@@ -271,7 +271,7 @@ Public Class CustomMessageBox
         xProc = Process.Start("mailto:" & xRun.Text)
     End Sub
 
-    Private Sub CustomMessageBox_KeyUp(sender As Object, e As Windows.Input.KeyEventArgs)
+    Private Sub CustomMessageBox_KeyUp(sender As Object, e As Windows.Input.KeyEventArgs) Handles Me.KeyUp
         'https://msdn.microsoft.com/en-us/library/system.windows.input.key(v=vs.110).aspx
         Select Case e.Key
             Case Input.Key.Escape
@@ -324,21 +324,21 @@ Public Class CustomMessageBox
         End Select
     End Sub
 
-    Private Sub CustomMessageBox_Loaded(sender As Object, e As RoutedEventArgs)
+    Private Sub CustomMessageBox_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
         ' The 10 units below the work area keep the window on screen. Longer messages scroll in
         ' the RichTextBox instead.
         Me.MaxHeight = SystemParameters.WorkArea.Height - 10
         Me.Topmost = True
     End Sub
 
-    Private Sub CustomMessageBox_Activated(sender As Object, e As EventArgs)
+    Private Sub CustomMessageBox_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         brdMain.BorderBrush = Me.FindResource("RCPrimaryColor1")
         ' The window is topmost only while active. Deactivated clears it so other windows can
         ' cover it.
         Me.Topmost = True
     End Sub
 
-    Private Sub CustomMessageBox_Deactivated(sender As Object, e As EventArgs)
+    Private Sub CustomMessageBox_Deactivated(sender As Object, e As EventArgs) Handles Me.Deactivated
         brdMain.BorderBrush = Me.FindResource("RCPrimaryColor5")
         Me.Topmost = False
     End Sub

@@ -16,15 +16,23 @@ Public Class HelperWindowCC
     Private mboolPopout As Boolean
     Private mboolNoResize As Boolean
 
-    Private Sub HelperWindow_Activated(sender As Object, e As EventArgs)
+    Public Sub New(ppgPage As Page, pstrTitle As String, pintWindowState As Integer, pboolPopout As Boolean)
+        MyBase.New(pstrTitle)
+        InitializeComponent()
+        mpgPageToTransfer = ppgPage
+        mintWindowState = pintWindowState
+        mboolPopout = pboolPopout
+    End Sub
+
+    Private Sub HelperWindow_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         brdMain.BorderBrush = Me.FindResource("RCPrimaryColor1")
     End Sub
 
-    Private Sub HelperWindow_Deactivated(sender As Object, e As EventArgs)
+    Private Sub HelperWindow_Deactivated(sender As Object, e As EventArgs) Handles Me.Deactivated
         brdMain.BorderBrush = Me.FindResource("RCPrimaryColor5")
     End Sub
 
-    Private Sub HelperWindow_Loaded(sender As Object, e As RoutedEventArgs)
+    Private Sub HelperWindow_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
         ' Tag and Name mark this window with the HelperWindow entry of the shared window list.
         Me.Tag = CCSharedLibrary.WindowsList.HelperWindow
         Me.Name = CCSharedLibrary.GetEnumDescription(CCSharedLibrary.WindowsList.HelperWindow)
@@ -53,7 +61,7 @@ Public Class HelperWindowCC
         End If
     End Sub
 
-    Private Sub HelperWindow_LocationChanged(sender As Object, e As EventArgs)
+    Private Sub HelperWindow_LocationChanged(sender As Object, e As EventArgs) Handles Me.LocationChanged
         ' Moving the window puts keyboard focus back on the window itself.
         Input.FocusManager.SetFocusedElement(Me, Me)
     End Sub
@@ -85,7 +93,7 @@ Public Class HelperWindowCC
         End Try
     End Sub
 
-    Private Sub HelperWindow_SizeChanged(sender As Object, e As SizeChangedEventArgs)
+    Private Sub HelperWindow_SizeChanged(sender As Object, e As SizeChangedEventArgs) Handles Me.SizeChanged
         ' ResizeMode is locked on size change, after SizeToContent from Loaded has taken effect.
         If mboolNoResize = True Then
             Me.ResizeMode = ResizeMode.NoResize

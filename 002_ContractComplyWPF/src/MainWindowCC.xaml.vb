@@ -10,20 +10,20 @@ Imports System.Windows
 Imports System.Windows.Input
 Class MainWindowCC
 
-    Private Sub MainWindow_Activated(sender As Object, e As EventArgs)
+    Private Sub MainWindow_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
         brdMain.BorderBrush = FindResource("RCPrimaryColor1")
 
     End Sub
 
-    Private Sub MainWindow_Deactivated(sender As Object, e As EventArgs)
+    Private Sub MainWindow_Deactivated(sender As Object, e As EventArgs) Handles Me.Deactivated
 
         'Removes Focus Borders
         FocusManager.SetFocusedElement(Me, Me)
 
     End Sub
 
-    Private Sub MainWindow_LocationChanged(sender As Object, e As EventArgs)
+    Private Sub MainWindow_LocationChanged(sender As Object, e As EventArgs) Handles Me.LocationChanged
 
         'Removes Focus Borders
         FocusManager.SetFocusedElement(Me, Me)
@@ -76,6 +76,9 @@ Class MainWindowCC
             Dim objMainDashboardWPF As New MainPageCC
 
             CCSharedLibrary.MainWindow.MainFrame.Navigate(objMainDashboardWPF)
+
+            ' The start (Application) has signed the user in; the menu loads with the window's parts in place.
+            CCSharedLibrary.MainMenu.sub_Mm_Load()
 
         Catch ex As Exception
             Dim intError As Integer = 0

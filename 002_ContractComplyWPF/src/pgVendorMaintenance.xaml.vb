@@ -49,7 +49,7 @@ Public Class pgVendorMaintenance
 
         ' The load must finish before filtering, otherwise the grid would be built from an empty
         ' list.
-        Await Task.WhenAll(Load_VendorManagementData())
+        Await Task.WhenAll(Load_VendorManagement())
         Call FilterResults()
 
     End Sub

@@ -7,7 +7,7 @@ Imports System.Collections.ObjectModel
 
 Public Class ucMenuCC
 
-    Dim WithEvents objCCV1 As CC_V1.CC_V1Client
+    Dim WithEvents objCCV1 As New CC_V1.CC_V1Client
     Dim boolisExpanded As Boolean
     Dim boolDock As Boolean
 
@@ -48,12 +48,12 @@ Public Class ucMenuCC
 
     End Sub
 
-    Private Sub sub_Mm_ItemsLoad()
+    Private Async Sub sub_Mm_ItemsLoad()
         spMenu.Children.Clear()
         biMenu.IsBusy = True
         Try
 
-            sub_Mn_ProcessLoadComplete(Nothing)
+            sub_Mn_ProcessLoadComplete(Await objCCV1.MainMenu_LoadAsync(New Request_MainMenu_Load With {.AuthenticationToken = AuthenticationToken}))
 
             ' The menu fades in first, then docks according to its current parent.
             isExpanded = True
@@ -74,8 +74,16 @@ Public Class ucMenuCC
         Dim objMenuGroups As New ObservableCollection(Of Model_ListBarGroup)
         Dim objMenuItems As New ObservableCollection(Of Model_ListBarItem)
 
+        ' The service's groups and items come first. A failed load shows its message and adds none.
+        If pobjResult_MainMenu.StatusCode = 1 Then
+            objMenuGroups = pobjResult_MainMenu.Col_Model_ListBarGroup
+            objMenuItems = pobjResult_MainMenu.Col_Model_ListBarItem
+        Else
+            CustomMessageBox.Show(pobjResult_MainMenu.StatusMessage, "Information", MessageBoxButton.OK, MessageBoxImage.Information)
+        End If
+
         ' Vendor Management is added for every company type except VendorProgram. For that type
-        ' the menu has no entries.
+        ' the menu has only the service's entries.
         If intCompanyTypeID <> RC_Common.Enums_SoltaZo.RCCompany.VendorProgram Then
 
             Dim VendorGroup As New Model_ListBarGroup

@@ -152,7 +152,7 @@ Partial Public Class ucMultiLineText
     ''' The focus border appears only when valid, so an invalid editor keeps its mandatory border on
     ''' focus.
     ''' </summary>
-    Private Sub ucMultiLineText_GotFocus(sender As Object, e As RoutedEventArgs)
+    Private Sub ucMultiLineText_GotFocus(sender As Object, e As RoutedEventArgs) Handles Me.GotFocus
         If Valid Then brdMain.Style = FindResource("brdFocus")
     End Sub
 
@@ -160,7 +160,7 @@ Partial Public Class ucMultiLineText
 
     End Sub
 
-    Private Sub ucMultiLineText_LostFocus(sender As Object, e As RoutedEventArgs)
+    Private Sub ucMultiLineText_LostFocus(sender As Object, e As RoutedEventArgs) Handles Me.LostFocus
         brdMain.Style = FindResource("brdNormal")
     End Sub
 #End Region

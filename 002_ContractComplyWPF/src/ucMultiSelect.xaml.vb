@@ -22,7 +22,7 @@ Public Class ucMultiSelect
     Dim blnChangingSelections As Boolean
     Dim Col_Full As System.Collections.ObjectModel.ObservableCollection(Of Object)
     Dim Col_Filtered As System.Collections.ObjectModel.ObservableCollection(Of Object)
-    Private Sub ucMultiSelect2_Loaded(sender As Object, e As System.Windows.RoutedEventArgs)
+    Private Sub ucMultiSelect2_Loaded(sender As Object, e As System.Windows.RoutedEventArgs) Handles Me.Loaded
         blnLoaded = True
     End Sub
     Public Property ItemsSource() As System.Collections.IEnumerable
@@ -418,7 +418,7 @@ Public Class ucMultiSelect
             End If
         End Set
     End Property
-    Private Sub ucMultiSelect_LostFocus(sender As Object, e As System.Windows.RoutedEventArgs)
+    Private Sub ucMultiSelect_LostFocus(sender As Object, e As System.Windows.RoutedEventArgs) Handles Me.LostFocus
         brdMain.Style = Me.FindResource("brdNormal")
         ' Keep the popup open while focus moves onto a list item or the template check box.
         Dim FocusItem As Object = System.Windows.Input.Keyboard.FocusedElement

@@ -210,7 +210,7 @@ Partial Public Class ucPassword
     End Property
 
     'Apply Highlighted style when focus is given to control - requires that we know what the control is before applying the style.
-    Private Sub ucPassword_GotFocus(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs)
+    Private Sub ucPassword_GotFocus(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs) Handles Me.GotFocus
         ' The focus style is applied only when the field is valid, so an invalid field keeps its
         ' mandatory border while focused.
         If Valid = True Then
@@ -220,7 +220,7 @@ Partial Public Class ucPassword
         pwCustom.SelectAll()
     End Sub
 
-    Private Sub ucPassword_LostFocus(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs)
+    Private Sub ucPassword_LostFocus(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs) Handles Me.LostFocus
         If Valid Then
             brdMain.Style = Me.FindResource("brdNormal")
         Else

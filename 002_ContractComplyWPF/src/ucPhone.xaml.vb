@@ -212,14 +212,14 @@ Public Class ucPhone
         txtValue.Text = txtCountryCode.Text.Trim + txtAreaCode.Text.Trim + txtPrefix.Text.Trim + txtNumber.Text.Trim
     End Sub
 
-    Private Sub ucPhone_GotFocus(sender As Object, e As Windows.RoutedEventArgs)
+    Private Sub ucPhone_GotFocus(sender As Object, e As Windows.RoutedEventArgs) Handles Me.GotFocus
         ' The focus style is applied only while valid, so it does not hide the mandatory style.
         If Valid Then
             Me.brdMain.Style = Me.FindResource("brdFocus")
         End If
     End Sub
 
-    Private Sub ucPhone_LostFocus(sender As Object, e As Windows.RoutedEventArgs)
+    Private Sub ucPhone_LostFocus(sender As Object, e As Windows.RoutedEventArgs) Handles Me.LostFocus
         txtValue.Text = txtCountryCode.Text.Trim + txtAreaCode.Text.Trim + txtPrefix.Text.Trim + txtNumber.Text.Trim
 
         If Valid Then
@@ -241,7 +241,7 @@ Public Class ucPhone
         e.Handled = objRegex.IsMatch(e.Text)
     End Sub
 
-    Private Sub ucPhone_MouseEnter(sender As Object, e As Input.MouseEventArgs)
+    Private Sub ucPhone_MouseEnter(sender As Object, e As Input.MouseEventArgs) Handles Me.MouseEnter
         ' blnIsEnabled starts as False, so the delete button appears only after IsEnabled has been
         ' set to True.
         If blnIsEnabled Then
@@ -250,7 +250,7 @@ Public Class ucPhone
     End Sub
 
 
-    Private Sub ucPhone_MouseLeave(sender As Object, e As Input.MouseEventArgs)
+    Private Sub ucPhone_MouseLeave(sender As Object, e As Input.MouseEventArgs) Handles Me.MouseLeave
         tbDelete.Visibility = Windows.Visibility.Collapsed
     End Sub
 

@@ -54,7 +54,7 @@ Public Class ucPopoutCC
     ' *-------------------------------------------------------------------*
     ' | Form Load Event                                                   |
     ' *-------------------------------------------------------------------*
-    Private Sub ucPopout_Loaded(sender As Object, e As RoutedEventArgs)
+    Private Sub ucPopout_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
 
         If DesignerProperties.GetIsInDesignMode(Me) Then Exit Sub
 

@@ -11,12 +11,6 @@ Partial Public Class ucStatusBarCC
 
 #Region " Constructor "
 
-    Public Sub New()
-        ' This call is required by the designer.
-        InitializeComponent()
-        ' Add any initialization after the InitializeComponent() call.
-    End Sub
-
 #End Region
 
 #Region " Control Events "

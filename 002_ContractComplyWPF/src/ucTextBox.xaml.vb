@@ -397,14 +397,14 @@ Partial Public Class ucTextBox
         rgxFormat = "^5[1-5][0-9]{14}$"         'Check for MasterCard
         rgxMatch = Regex.Match(txtCustom.Text.Trim(), rgxFormat)
         If rgxMatch.Success Then
-            CreditCardType = RC_Common.Enums_SoltaZo.CardType.MasterCard
+            CreditCardType = RC_Common.Enums_SoltaZo.CardType.Master
             Return True
         End If
 
         rgxFormat = "^3[47][0-9]{13}$"         'Check for American Express
         rgxMatch = Regex.Match(txtCustom.Text.Trim(), rgxFormat)
         If rgxMatch.Success Then
-            CreditCardType = RC_Common.Enums_SoltaZo.CardType.AmericanExpress
+            CreditCardType = RC_Common.Enums_SoltaZo.CardType.Amex
             Return True
         End If
 

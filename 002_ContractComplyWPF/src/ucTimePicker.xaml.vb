@@ -13,7 +13,7 @@ Public Class ucTimePicker
 
     End Sub
 
-    Private Sub ucTimePicker_GotFocus(sender As Object, e As System.Windows.RoutedEventArgs)
+    Private Sub ucTimePicker_GotFocus(sender As Object, e As System.Windows.RoutedEventArgs) Handles Me.GotFocus
         ' An invalid picker keeps its mandatory border on focus instead of showing the focus
         ' border.
         If Valid Then
@@ -21,7 +21,7 @@ Public Class ucTimePicker
         End If
     End Sub
 
-    Private Sub ucTimePicker_LostFocus(sender As Object, e As System.Windows.RoutedEventArgs)
+    Private Sub ucTimePicker_LostFocus(sender As Object, e As System.Windows.RoutedEventArgs) Handles Me.LostFocus
         brdMain.Style = FindResource("brdNormal")
     End Sub
 #End Region

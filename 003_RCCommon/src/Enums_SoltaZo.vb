@@ -144,6 +144,12 @@ Public Class Enums_SoltaZo
         TransportOrder = 160
         VendorComplyTemporary = 10000
     End Enum
+    Public Enum RCListbarGroupID
+        VendorManagement = 151
+    End Enum
+    Public Enum RCCompany
+        VendorProgram = 12
+    End Enum
     Public Enum RPMListbarGroup
         MainMenu = 800001
         NotificationsMenu = 800011
@@ -217,6 +223,8 @@ Public Class Enums_SoltaZo
         FindTransportOrder = 52
         FeedBack = 53
         TierTransferDaily = 55
+        <Description("Vendor Management")> CurrentVendorList = 56
+        Home = 57
         SiteConstruction = 10000
         <Description("Initial Setup")> InitialSetup = 10001
         <Description("Roles does not exist for this user or user does not have access to SoltaZo Desktop")> NoRoles = 10002
@@ -351,6 +359,10 @@ Public Class Enums_SoltaZo
         <Description("This action will remove the asset from ""On Hook"" Would you like to continue?")> ReverseOnHook = 56
         <Description("This Password Restriction already exists.")> ExistingPasswordRestriction = 57
         <Description("All the users within the company are required to change their passwords upon next login. Do you wish to continue?")> SavePasswordRestriction = 58
+        <Description("Please check your Internet Connection before using the SoltaZo Application.")> NoInternetConnection = 59
+        <Description("Access Denied")> AccessDenied = 60
+        <Description("SoltaZo Auto")> SoltaZoAuto = 61
+        <Description("Home")> Home = 62
     End Enum
 
     Public Enum RC_ToolTip
