@@ -330,7 +330,7 @@ Public Class TdsSession
     End Sub
 
     Sub Login()
-        Dim cs As New MySqlConnectionStringBuilder(Program.MariaDb) With {.AllowUserVariables = True, .UseAffectedRows = False, .ConvertZeroDateTime = True, .NoBackslashEscapes = True}
+        Dim cs As New MySqlConnectionStringBuilder(Program.MariaDb) With {.AllowUserVariables = True, .UseAffectedRows = False, .ConvertZeroDateTime = True, .NoBackslashEscapes = True, .GuidFormat = MySqlGuidFormat.None}
         db = New MySqlConnection(cs.ConnectionString)
         db.Open()
         Exec("SET SESSION sql_mode = 'STRICT_ALL_TABLES,NO_BACKSLASH_ESCAPES,PIPES_AS_CONCAT,NO_ENGINE_SUBSTITUTION,NO_AUTO_VALUE_ON_ZERO'")
