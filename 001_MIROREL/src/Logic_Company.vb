@@ -513,7 +513,7 @@ Public Class Logic_Company
             Case 2
                 Dim ObjCompanyQuery = (From Company In dcCompany.tblCompany_ALLs
                           Where Company.lCompanyID = pobjRequest_Company_Save.Company.lCompanyID
-                          Select Company).First
+                          Select Company).FirstOrDefault
 
                 objCompany = ObjCompanyQuery
                 If objCompany Is Nothing Then
@@ -810,7 +810,7 @@ Public Class Logic_Company
                         .szBillAddress2 = objCompany.szAddress2
                         .szBillCity = objCompany.szCity
                         .szBillZipcode = objCompany.szZipcode
-                        .lShipStateID = objCompany.lStateID
+                        .lBillStateID = objCompany.lStateID
                         .szBillCounty = objCompany.szCounty
                         .lBillCountryID = objCompany.lCountryID
                         .lTimeZone = 0
