@@ -73,7 +73,7 @@ Public Class Logic_VendorManagement
                 Case 1
                     pResult_VendorManagementLoad.Col_RCO = New ObservableCollection(Of Model_ListBoxItem)(collModel_ListBoxItems)
                 Case 2
-                    pResult_VendorManagementLoad.Col_RCO = New ObservableCollection(Of Model_ListBoxItem)(collModel_ListBoxItems)
+                    pResult_VendorManagementLoad.Col_RCM = New ObservableCollection(Of Model_ListBoxItem)(collModel_ListBoxItems)
                 Case 3
                     pResult_VendorManagementLoad.Col_LotInspections = New ObservableCollection(Of Model_ListBoxItem)(collModel_ListBoxItems)
             End Select
