@@ -166,12 +166,12 @@ Public Class Logic_Authentication
 
                 strQueryString.Append(blnAccessModule & ";")
                 strQueryString.Append(If(objRequest.ModuleID <> 0, objRequest.ModuleID, 1000) & ";")
-                strQueryString.Append(False & ";")
                 If tblUser.szLoginID.ToUpper.EndsWith("CALMETEC") Or tblUser.lUserTypeID = Enums_SoltaZo.UserType.CalmeTecAdmin Then
                     strQueryString.Append(True & ";")
                 Else
                     strQueryString.Append(False & ";")
                 End If
+                strQueryString.Append(False & ";")
                 With objResult
                     .AuthenticationToken = HelperLibrary.Helper_EncryptDecrypt.EncryptString(strQueryString.ToString & ";" & Now.ToUniversalTime.ToString)
                     .StatusCode = Enums_SoltaZo.AuthenticateResult.AuthenticationSuccessful
@@ -434,12 +434,12 @@ Public Class Logic_Authentication
                     strQueryString.Append(blnAccessModule & ";")
                     strQueryString.Append(objRequest_Authenticate.ModuleID & ";")
 
+                    strQueryString.Append(objResult.CalmeTecAdmin & ";")
                     If Not objResult.AccessModule Then
                         strQueryString.Append(fn_SkipAccessModule(strRoles, objResult) & ";")
                     Else
                         strQueryString.Append(False & ";")
                     End If
-                    strQueryString.Append(objResult.CalmeTecAdmin & ";")
 
                     With objResult
                         .AuthenticationToken = HelperLibrary.Helper_EncryptDecrypt.EncryptString(strQueryString.ToString & ";" & Now.ToUniversalTime.ToString)
@@ -529,7 +529,13 @@ Public Class Logic_Authentication
     End Function
 
     Private Function fn_ModuleAccess(ByVal pintModuleID As Integer, ByVal pintUserID As Integer) As Boolean
+        'The user holds an access row of an activated, unexpired module-user entry for the module
+        Dim objFeat_ModuleUser_DCD As New Feat_ModuleUser_DCDataContext(Me.mstrConnectionString)
 
+        Return (From Access In objFeat_ModuleUser_DCD.tblModuleUserAccess_Lists
+                Join ModuleUser In objFeat_ModuleUser_DCD.tblModuleUser_Lists On Access.lModuleUserID Equals ModuleUser.lModuleUserID
+                Where Access.lUserID = pintUserID And Access.bytDelete = 0 And ModuleUser.lModuleID = pintModuleID _
+                  And ModuleUser.bytActivated = 1 And Now.ToUniversalTime <= CDate(ModuleUser.dtRenewalDate).AddDays(1)).Any()
     End Function
 
     Public Function fn_Auth_AdminChallange(ByVal objRequest_AdminChallange As Request_AdminChallange) As Result_AdminChallenge
@@ -719,11 +725,11 @@ Public Class Logic_Authentication
     Public Function fn_Auth_NewPassword(objRequest_NewPassword As Request_NewPassword, ByVal pobjLogic_Authentication As Logic_VerifyAuthenticationToken) As Result_NewPassword
         Dim objResult As New Result_NewPassword
 
-        Dim tblUser = (From Users In UsersDC.tblUsers_Alls
-                                  Where Users.szLoginID = objRequest_NewPassword.UserName
-                                  Select Users).First()
-
         Try
+            Dim tblUser = (From Users In UsersDC.tblUsers_Alls
+                                      Where Users.szLoginID = objRequest_NewPassword.UserName
+                                      Select Users).First()
+
             If tblUser IsNot Nothing Then
                 If tblUser.sPassword <> objRequest_NewPassword.OldPassword Then
                     With objResult
@@ -872,7 +878,12 @@ Public Class Logic_Authentication
     End Sub
 
     Friend Function fn_Auth_RecordEventsLogin(pobjRequest_RecordEventsLogin As Request_RecordEventsLogin) As Boolean
-
+        'Audit record of the login attempt (UsersID is 0 when it failed); ExecuteCommand takes no Nothing arguments
+        With pobjRequest_RecordEventsLogin
+            Return UserEventDC.ExecuteCommand("INSERT INTO dbo.tblUserEventLogin (lOCID, lOLID, lUsersID, szLoginID, szBrivanoVersion, szDeviceName, szRemotePort, lPlatformID, dtInsertDate) " &
+                                              "VALUES ({0}, {1}, {2}, {3}, {4}, {5}, {6}, {7}, {8})",
+                                              .CompanyID, .CompanyLocationID, .UsersID, If(.LoginID, ""), If(.BrivanoVersion, ""), If(.DeviceName, ""), If(.RemotePort, ""), .PlatformID, Now.ToUniversalTime) = 1
+        End With
     End Function
 
     Protected Function fn_Auth_GetRoles(ByVal pintUsersID As Integer, ByVal pintUserTypeID As Integer, ByVal pintCompanyID As Integer, Optional ByVal pintRolesGroup As Enums_SoltaZo.RCRolesGroup = Nothing) As String

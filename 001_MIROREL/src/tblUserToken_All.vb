@@ -90,10 +90,10 @@ Public Class tblUserToken_All
     End Property
 
     ''' <summary>
-    ''' Must not be Nothing. Nothing in this class checks the length, so the 256-character limit is
+    ''' Must not be Nothing. Nothing in this class checks the length, so the 1024-character limit is
     ''' only enforced by the database on save.
     ''' </summary>
-    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_szAuthenticationToken", DbType:="VarChar(256) NOT NULL", CanBeNull:=false)> _
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_szAuthenticationToken", DbType:="VarChar(1024) NOT NULL", CanBeNull:=false)> _
     Public Property szAuthenticationToken() As String
         Get
             Return Me._szAuthenticationToken
