@@ -16,7 +16,7 @@ wait_port() { for _ in $(seq 1 120); do (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev
 bash "$ROOT/stubs/SqlServer/start-mariadb.sh" "$RUN/mariadb" 3307 >/dev/null; started "$(cat "$RUN/mariadb/mysqld.pid")"
 mono "$ROOT/stubs/SqlServer/bin/SqlServer.exe" --port 1433 --mariadb "Server=127.0.0.1;Port=3307;User ID=root;Database=dbo" \
   --log "$RUN/sqlserver.log" > "$RUN/sqlserver.out" 2>&1 & started $!
-for f in "$SRC"/Database/Schema.sql "$SRC"/Database/[0-9]*.sql; do mono "$ROOT/stubs/SqlServer/bin/SqlServer.exe" --apply "$f" --port 1433 >> "$RUN/schema.log"; done
+for f in "$SRC"/Database/*.sql; do mono "$ROOT/stubs/SqlServer/bin/SqlServer.exe" --apply "$f" --port 1433 >> "$RUN/schema.log"; done
 
 /usr/bin/python3 -u -m aiosmtpd -n -l 127.0.0.1:2525 > "$RUN/mail.log" 2>&1 & started $!
 fastcgi-mono-server4 --applications=/:"$SRC" --socket=tcp:127.0.0.1:9009 > "$RUN/fastcgi.log" 2>&1 & started $!

@@ -187,7 +187,6 @@ Public Class TSql
                         sawSet = True
                     ElseIf u = "IF" AndAlso {"TABLE", "VIEW", "PROCEDURE", "PROC", "INDEX", "DATABASE"}.Contains(p) Then
                     ElseIf (u = "DELETE" OrElse u = "UPDATE") AndAlso p = "ON" Then
-                    ElseIf u = "ALTER" AndAlso kind = "ALTER" Then ' ALTER TABLE t ALTER COLUMN
                     Else
                         Exit While
                     End If
@@ -328,13 +327,7 @@ Public Class TSql
             Case "VIEW"
                 Dim a = FindW(e, "AS", j)
                 Return $"CREATE {If(orAlter, "OR REPLACE ", "")}VIEW {Sq(X(e.GetRange(j + 1, a - j - 1)))} AS {Sq(X(e.GetRange(a + 1, e.Count - a - 1)))}"
-            Case "TABLE"
-                If e(0).U = "CREATE" Then Return Table(e, j + 1)
-                Dim k = FindW(e, "COLUMN", j) ' ALTER TABLE t ALTER COLUMN c type: MariaDB changes a column's type with MODIFY
-                If k > 0 AndAlso e(k - 1).U = "ALTER" Then
-                    Dim d = e.GetRange(k + 1, e.Count - k - 1), tyEnd = If(d.Count > 2 AndAlso Op(d(2), "("), Close(d, 2) + 1, 2)
-                    Return $"{Sq(X(e.GetRange(0, k - 1)))} MODIFY COLUMN {Sq({d(0)})} {DdlType(d.GetRange(1, tyEnd - 1))} {Sq(d.Skip(tyEnd))}"
-                End If
+            Case "TABLE" : If e(0).U = "CREATE" Then Return Table(e, j + 1)
         End Select
         Return Sq(X(e))
     End Function

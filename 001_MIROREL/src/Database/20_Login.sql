@@ -1,4 +1,4 @@
--- Sign-in and tokens (issue 8), applied after Schema.sql.
+-- Sign-in and tokens (issue 8), applied after 10_Schema.sql.
 
 -- Logic_Authentication.fn_Auth_RecordEventsLogin: one audit row per sign-in attempt (Request_RecordEventsLogin; lUsersID is
 -- 0 when it failed).
@@ -17,9 +17,3 @@ CREATE TABLE dbo.tblUserEventLogin (
 )
 GO
 
--- The token (AES, Base64) of companyID;locationID;usersID;loginID;password;userType;roles;... passes 256 characters once
--- its text reaches 192 bytes (a long login ID, a score of roles: up to about 450 characters). LINQ to SQL sends it as a
--- VarChar(8000) parameter, so the column refused it (Data too long; SQL Server: String or binary data would be truncated)
--- and Authenticate answered 999 with a token it had not stored. tblUserToken_All's mapping says VarChar(1024) with it.
-ALTER TABLE dbo.tblUserToken ALTER COLUMN szAuthenticationToken VARCHAR(1024) NOT NULL
-GO

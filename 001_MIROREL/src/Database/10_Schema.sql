@@ -39,7 +39,9 @@ CREATE TABLE dbo.tblUserToken (
     lUserTokenID INT IDENTITY(1,1) NOT NULL,
     lModuleID INT NOT NULL,
     lUsersID INT NOT NULL,
-    szAuthenticationToken VARCHAR(256) NOT NULL,
+    -- The token (AES, Base64, of companyID;locationID;usersID;loginID;password;userType;roles;...) passes 256 characters
+    -- once its text reaches 192 bytes (a long login ID, a score of roles: up to about 450 characters).
+    szAuthenticationToken VARCHAR(1024) NOT NULL,
     dtInsertDate DATETIME NOT NULL,
     dtLastUpdateDate DATETIME NULL,
     iConcurrencyID SMALLINT NULL,
