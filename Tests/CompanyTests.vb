@@ -95,7 +95,7 @@ Public Class CompanyTests
         Assert.Equal(1, objResult.StatusCode)
         ' ExcelPath's default is /tmp; the mail goes to start.sh's mail server, which writes $RUN_DIR/mail.log.
         Dim strFile = IO.Directory.GetFiles("/tmp", "RCLogs_*.zip").Single(Function(f) IO.File.ReadAllBytes(f).SequenceEqual(bytZip))
-        Dim strMail = IO.File.ReadAllText(IO.Path.Combine(If(Environment.GetEnvironmentVariable("RUN_DIR"), "/tmp/backend-run"), "mail.log"))
+        Dim strMail = MailLog()
         Assert.Contains("Subject: RC Error Logs - T9 Company 9004(9004)", strMail)
         Assert.Contains("filename=" & IO.Path.GetFileName(strFile), strMail)
     End Sub

@@ -360,7 +360,7 @@ Public Class LoginTests
 
     ''' <summary>The last mail the SMTP server (start.sh's aiosmtpd) logged for the address.</summary>
     Private Shared Function MailTo(strAddress As String) As String
-        Dim strLog = IO.File.ReadAllText(IO.Path.Combine(If(Environment.GetEnvironmentVariable("RUN_DIR"), "/tmp/backend-run"), "mail.log"))
+        Dim strLog = MailLog()
         Dim intAt = strLog.LastIndexOf(vbLf & "To: " & strAddress & vbLf)
         Assert.True(intAt >= 0, "no mail to " & strAddress)
         Dim intStart = strLog.LastIndexOf("MESSAGE FOLLOWS", intAt)

@@ -26,4 +26,9 @@ Public Module Service
             End Using
         End Using
     End Function
+
+    ''' <summary>All that the mail server start.sh started has logged: $RUN_DIR/mail.log.</summary>
+    Public Function MailLog() As String
+        Return IO.File.ReadAllText(IO.Path.Combine(If(Environment.GetEnvironmentVariable("RUN_DIR"), "/tmp/backend-run"), "mail.log"))
+    End Function
 End Module
