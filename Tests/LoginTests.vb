@@ -329,7 +329,8 @@ Public Class LoginTests
         Next
         If intCompanyID <> 1 Then
             Service.Sql("DELETE FROM dbo.tblCompany WHERE lCompanyID = @p0", intCompanyID)
-            Service.Sql("INSERT INTO dbo.tblCompany (lCompanyID, lOCID, lOLID, szCompanyName, lCompanyTypeID, lCompanyRestrictionTypeID, bytLimitedUsers) VALUES (@p0, @p0, @p0, 'T8 Company', 2, 0, 0)", intCompanyID)
+            ' No restriction type, as a company that Company_Save adds: its users' tokens must still be read back.
+            Service.Sql("INSERT INTO dbo.tblCompany (lCompanyID, lOCID, lOLID, szCompanyName, lCompanyTypeID, lCompanyRestrictionTypeID, bytLimitedUsers) VALUES (@p0, @p0, @p0, 'T8 Company', 2, NULL, 0)", intCompanyID)
         End If
         Service.Sql("INSERT INTO dbo.tblUsers (lUsersID, lOCID, lOLID, lCompanyID, lCompanyLocationID, lUserTypeID, szLoginID, sPassword, szFullName, szFirstName, szLastName, szEmailAddress, " &
                     "dtLastLoginDate, dtPasswordDate, iPasswordDuration, bytPasswordNeverExpires, bytPasswordMustChangeAtLogin, bytUserDisabled, lStatus) " &

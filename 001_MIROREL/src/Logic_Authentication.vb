@@ -161,7 +161,7 @@ Public Class Logic_Authentication
                 strQueryString.Append(tblUser.lUserTypeID & ";")
                 strQueryString.Append(fn_Auth_GetRoles(tblUser.lUsersID, tblUser.lUserTypeID, tblUser.lCompanyID) & ";") 'User Roles
                 strQueryString.Append(tblCompany.lCompanyTypeID & ";")
-                strQueryString.Append(tblCompany.lCompanyRestrictionTypeID & ";")
+                strQueryString.Append(If(tblCompany.lCompanyRestrictionTypeID, 0) & ";")
                 strQueryString.Append(If(tblCompany.bytLimitedUsers, False) & ";")
 
                 strQueryString.Append(blnAccessModule & ";")
@@ -428,7 +428,7 @@ Public Class Logic_Authentication
                     strQueryString.Append(tblUser.lUserTypeID & ";")
                     strQueryString.Append(strRoles & ";") 'User Roles
                     strQueryString.Append(tblCompany.lCompanyTypeID & ";")
-                    strQueryString.Append(tblCompany.lCompanyRestrictionTypeID & ";")
+                    strQueryString.Append(If(tblCompany.lCompanyRestrictionTypeID, 0) & ";")
                     strQueryString.Append(If(tblCompany.bytLimitedUsers, False) & ";")
 
                     strQueryString.Append(blnAccessModule & ";")
