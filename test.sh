@@ -8,7 +8,8 @@ bash start.sh
 trap 'bash stop.sh' EXIT
 out=$(mktemp)
 set +e
-mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" Tests/bin/Debug/Tests.dll -noshadow -parallel none | tee "$out"
+packages=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
+mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" Tests/bin/Debug/Tests.dll -noshadow -parallel none | tee "$out"
 rc=${PIPESTATUS[0]}
 set -e
 total=$(grep -oP 'Total: \K\d+' "$out" | tail -1); failed=$(grep -oP 'Failed: \K\d+' "$out" | tail -1); errors=$(grep -oP 'Errors: \K\d+' "$out" | tail -1)
