@@ -12,9 +12,7 @@ Public Class CompanyTests
         Service.Sql("DELETE FROM dbo.tblUsers WHERE lUsersID = @p0", pintID)
         Service.Sql("DELETE FROM dbo.tblCompany WHERE lCompanyID = @p0", pintID)
         Service.Sql("INSERT INTO dbo.tblCompany (lCompanyID, lOCID, lOLID, szCompanyName, lCompanyTypeID) VALUES (@p0, @p0, @p0, @p1, 2)", pintID, "T9 Company " & pintID)
-        Service.Sql("INSERT INTO dbo.tblUsers (lUsersID, lOCID, lOLID, lCompanyID, lCompanyLocationID, lUserTypeID, szLoginID, szFirstName, szLastName, dtLastLoginDate, bytUserDisabled) " &
-                    "VALUES (@p0, @p0, @p0, @p0, @p0, 13, @p1, 'Test', 'User', @p2, 0)", pintID, "t9" & pintID, Now)
-        Return HelperLibrary.Helper_EncryptDecrypt.EncryptString(String.Join(";", pintID, pintID, pintID, "t9" & pintID, "", 13, "22", 2, 0, False, True, 5, False))
+        Return Service.SignIn(pintID, "t9" & pintID, "22", 2)
     End Function
 
     Private Shared Function NewCompany(pstrToken As String, pstrName As String) As MIROREL.Request_Company_Save
@@ -125,7 +123,7 @@ Public Class CompanyTests
     Public Sub BadTokenIsRefused()
         SignIn(9007)
         ' The user's own fields, but another location than the user's.
-        Dim strToken = HelperLibrary.Helper_EncryptDecrypt.EncryptString(String.Join(";", 9007, 9008, 9007, "t99007", "", 13, "22", 2, 0, False, True, 5, False))
+        Dim strToken = Service.Token(9007, 9008, "t99007", "22", 2)
         Dim objClient = Service.Client()
 
         Assert.Equal(2, objClient.Company_Save(NewCompany(strToken, "T9 Refused")).StatusCode)

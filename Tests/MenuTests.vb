@@ -11,17 +11,9 @@ Public Class MenuTests
     ''' Logic_Authentication makes it (Contract Comply module), saved in tblUserToken as Authenticate saves it.
     ''' </summary>
     Private Shared Function Token(pintID As Integer, pstrRoles As String) As String
-        Dim strLogin = "t10user" & pintID
-        Sql("INSERT INTO dbo.tblUsers (lUsersID, lOCID, lOLID, lCompanyID, lCompanyLocationID, lUserTypeID, szLoginID, szFirstName, szLastName, dtLastLoginDate, bytUserDisabled) " &
-            "VALUES (@p0, @p0, @p0, @p0, @p0, 13, @p1, 'Test', 'User', @p2, 0)", pintID, strLogin, Now)
-        Dim strToken = MakeToken(pintID, strLogin, pstrRoles)
+        Dim strToken = SignIn(pintID, "t10user" & pintID, pstrRoles, 1)
         Sql("INSERT INTO dbo.tblUserToken (lModuleID, lUsersID, szAuthenticationToken, dtInsertDate, dtLastUpdateDate) VALUES (5, @p0, @p1, @p2, @p2)", pintID, strToken, Now.ToUniversalTime)
         Return strToken
-    End Function
-
-    Private Shared Function MakeToken(pintID As Integer, pstrLogin As String, pstrRoles As String) As String
-        Dim strFields = String.Join(";", pintID, pintID, pintID, pstrLogin, "", 13, pstrRoles, 1, 0, False, True, CInt(Common.Enums_SoltaZo.Modules.CC), False, False) & ";"
-        Return HelperLibrary.Helper_EncryptDecrypt.EncryptString(strFields & ";" & Now.ToUniversalTime.ToString)
     End Function
 
     ''' <summary>Grants role pintRoleID the web list bar groups (type 1) and items (type 2).</summary>
@@ -131,7 +123,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub ATokenOfNoKnownUserIsNotVerified()
-        Dim strToken = MakeToken(10011, "t10nobody", "")
+        Dim strToken = Service.Token(10011, 10011, "t10nobody", "", 1)
 
         Assert.Equal(2, Client().MainMenu_Load(New MIROREL.Request_MainMenu_Load With {.AuthenticationToken = strToken}).StatusCode)
         Assert.Equal(2, Client().MainMenu_Click(New MIROREL.Request_MainMenu_Click With {.AuthenticationToken = strToken, .ListBarGroupID = 130}).StatusCode)

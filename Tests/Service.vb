@@ -27,6 +27,24 @@ Public Module Service
         End Using
     End Function
 
+    ''' <summary>
+    ''' Seeds an enabled user pintID (user type 13) of company and location pintID, and returns its token (see Token).
+    ''' </summary>
+    Public Function SignIn(pintID As Integer, pstrLoginID As String, pstrRoles As String, pintCompanyTypeID As Integer) As String
+        Sql("INSERT INTO dbo.tblUsers (lUsersID, lOCID, lOLID, lCompanyID, lCompanyLocationID, lUserTypeID, szLoginID, szFirstName, szLastName, dtLastLoginDate, bytUserDisabled) " &
+            "VALUES (@p0, @p0, @p0, @p0, @p0, 13, @p1, 'Test', 'User', @p2, 0)", pintID, pstrLoginID, Now)
+        Return Token(pintID, pintID, pstrLoginID, pstrRoles, pintCompanyTypeID)
+    End Function
+
+    ''' <summary>
+    ''' A Contract Comply token of user and company pintID at the location, made as Logic_Authentication writes it
+    ''' (the fields Logic_VerifyAuthenticationToken reads, then the time).
+    ''' </summary>
+    Public Function Token(pintID As Integer, pintLocationID As Integer, pstrLoginID As String, pstrRoles As String, pintCompanyTypeID As Integer) As String
+        Return HelperLibrary.Helper_EncryptDecrypt.EncryptString(String.Join(";", pintID, pintLocationID, pintID, pstrLoginID, "", 13, pstrRoles, pintCompanyTypeID, 0, False, True,
+                                                                             CInt(Common.Enums_SoltaZo.Modules.CC), False, False) & ";;" & Now.ToUniversalTime.ToString)
+    End Function
+
     ''' <summary>All that the mail server start.sh started has logged: $RUN_DIR/mail.log.</summary>
     Public Function MailLog() As String
         Return IO.File.ReadAllText(IO.Path.Combine(If(Environment.GetEnvironmentVariable("RUN_DIR"), "/tmp/backend-run"), "mail.log"))
