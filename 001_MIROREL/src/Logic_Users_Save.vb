@@ -41,6 +41,7 @@ Partial Public Class Logic_Users
                     .szLoginID = objUserInfo.LoginID
                     .sPassword = System.Web.Security.FormsAuthentication.HashPasswordForStoringInConfigFile(objUserInfo.Password, "SHA1")
                     .dtPasswordDate = Now.ToUniversalTime
+                    .dtLastLoginDate = Now.ToUniversalTime
                     .bytPasswordNeverExpires = 0
                     .bytUserDisabled = 0
                     .lStatus = UserStatus.Active
