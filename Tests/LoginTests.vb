@@ -133,7 +133,7 @@ Public Class LoginTests
         ' A Status Browser user without RC Office access gets the module-skip flag set; only CalmeTec admins (the flag
         ' Logic_VerifyAuthenticationToken reads) skip the stored-token check, so the first login's token stops working.
         SeedUser(8012, "t8twice", "T8twice01")
-        Service.Sql("INSERT INTO dbo.tblRCRolePermissions (lOCID, lOLID, lRCRoleID, lUserID, lUserTypeID, lEditMode) VALUES (8012, 8012, 47, 8012, 2, 1)")
+        Service.Sql("INSERT INTO dbo.tblRCRolePermissions (lOCID, lOLID, lRCRoleID, lUserID, lUserTypeID, lEditMode) VALUES (8012, 8012, 60, 8012, 2, 1)")
         Dim strFirst = Login("t8twice", "T8twice01").AuthenticationToken
         Threading.Thread.Sleep(1100) ' the token ends with the time in seconds
         Dim strSecond = Login("t8twice", "T8twice01").AuthenticationToken
@@ -197,7 +197,7 @@ Public Class LoginTests
     Public Sub AdminChallenge_CalmeTecUser_AddsTheirRolesToTheToken()
         SeedUser(8030, "t8session", "T8session1")
         SeedUser(8031, "t8challenger", "T8challenge1", intCompanyID:=1)
-        Service.Sql("INSERT INTO dbo.tblRCRolePermissions (lOCID, lOLID, lRCRoleID, lUserID, lUserTypeID, lEditMode) VALUES (1, 1, 51, 8031, 2, 1)")
+        Service.Sql("INSERT INTO dbo.tblRCRolePermissions (lOCID, lOLID, lRCRoleID, lUserID, lUserTypeID, lEditMode) VALUES (1, 1, 64, 8031, 2, 1)")
         Dim strToken = Login("t8session", "T8session1").AuthenticationToken
 
         Dim objResult = Service.Client().AdminChallenge(New Request_AdminChallange With {.AuthenticationToken = strToken, .UserName = "t8challenger", .Password = Hash("T8challenge1")})
@@ -206,7 +206,7 @@ Public Class LoginTests
         Dim strFields = HelperLibrary.Helper_EncryptDecrypt.DecryptString(objResult.AuthToken).Split(";"c)
         Assert.Equal("8031", strFields(2))
         Assert.Equal("t8challenger", strFields(3))
-        Assert.Contains("51", strFields(6).Split(","c))
+        Assert.Contains("64", strFields(6).Split(","c))
     End Sub
 
     <Fact>

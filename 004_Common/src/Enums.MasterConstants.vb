@@ -3256,20 +3256,20 @@ Public Class Enums_SoltaZo
     End Enum
 
     ''' <summary>
-    ''' More lRCRoleID values: they share RCRoles' numbering, so they start after its 40.
+    ''' More lRCRoleID values: they share RC_Common's RCRoles numbering, so they start after its 53.
     ''' </summary>
     Public Enum Roles
-        CalmeTecAdminStatsScreen = 41
-        Disputes = 42
-        ImpoundInventory = 43
-        InvoiceReports = 44
-        QueueStats = 45
-        RCNotificationTypeAssignment = 46
-        StatusBrowser = 47
-        TakeBackQueue = 48
-        TripSheet = 49
-        UserLoginActivity = 50
-        SuperAdmin = 51
+        CalmeTecAdminStatsScreen = 54
+        Disputes = 55
+        ImpoundInventory = 56
+        InvoiceReports = 57
+        QueueStats = 58
+        RCNotificationTypeAssignment = 59
+        StatusBrowser = 60
+        TakeBackQueue = 61
+        TripSheet = 62
+        UserLoginActivity = 63
+        SuperAdmin = 64
     End Enum
 
     ''' <summary>

@@ -967,17 +967,17 @@ INSERT INTO dbo.tblValidRCRoleGroup (lRCRoleGroupID, szRCRoleGroupName, iSequenc
 -- The roles the code looks for in a token: Enums_SoltaZo.RCRoles.CompanyOptions (Helper_Permissions) and Enums_SoltaZo.Roles
 -- (Logic_Authentication's landing page, module skip and notifications).
 INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (22, 'Company Options', 3, 22)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (41, 'CalmeTec Admin Stats Screen', 1, 41)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (42, 'Disputes', 2, 42)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (43, 'Impound Inventory', 2, 43)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (44, 'Invoice Reports', 2, 44)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (45, 'Queue Stats', 2, 45)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (46, 'Assignment Notifications', 4, 46)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (47, 'Status Browser', 2, 47)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (48, 'Take Back Queue', 2, 48)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (49, 'Trip Sheet', 2, 49)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (50, 'User Login Activity', 2, 50)
-INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (51, 'Super Admin', 5, 51)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (54, 'CalmeTec Admin Stats Screen', 1, 54)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (55, 'Disputes', 2, 55)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (56, 'Impound Inventory', 2, 56)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (57, 'Invoice Reports', 2, 57)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (58, 'Queue Stats', 2, 58)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (59, 'Assignment Notifications', 4, 59)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (60, 'Status Browser', 2, 60)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (61, 'Take Back Queue', 2, 61)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (62, 'Trip Sheet', 2, 62)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (63, 'User Login Activity', 2, 63)
+INSERT INTO dbo.tblValidRCRoles (lRCRoleID, szRCRoleName, lRCRoleGroupID, iSequence) VALUES (64, 'Super Admin', 5, 64)
 
 -- Enums_SoltaZo.PasswordOptions. Group 3 (global) rules apply to every company; group 2 ones are not checked against a
 -- password. NoLoginID and PasswordLength have "x" replaced by the login ID and by the value.
