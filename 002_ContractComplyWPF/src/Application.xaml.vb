@@ -1,3 +1,4 @@
+Imports RC_Common
 Imports ContractComplyWPF.CC_V1
 
 ''' <summary>
@@ -5,7 +6,8 @@ Imports ContractComplyWPF.CC_V1
 ''' user's login name and password as its own sign-in gave them back (Result_Authenticate.LoginName and
 ''' .Password). The client signs in to CC_V1 with them for the CC module and keeps the user's fields every screen
 ''' reads; then MainWindowCC (StartupUri) opens and loads the menu. Started without them, or when the sign-in
-''' gives no token, the client opens the App Exchange instead and ends.
+''' is not a successful one (or a CalmeTec admin's) with the CC module, the client opens the App Exchange instead
+''' and ends.
 ''' </summary>
 Class Application
 
@@ -21,8 +23,10 @@ Class Application
                 Dim objResult As Result_Authenticate = objCCV1.Authenticate(New Request_Authenticate With {.UserName = e.Args(0), .Password = e.Args(1), .ModuleID = Enums_SoltaZoModules.CC,
                     .DeviceName = Environment.MachineName, .SoftwarePackageAndVersion = "ContractComplyWPF " & Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString()})
 
-                ' The service hands a token only to a signed-in user.
-                If Not String.IsNullOrEmpty(objResult.AuthenticationToken) Then
+                ' The service also hands a token when the password must be changed or has expired, and to a user
+                ' without the CC module; only a successful sign-in with the module opens the main window.
+                Dim blnSignedIn As Boolean = objResult.StatusCode = Enums_SoltaZo.AuthenticateResult.AuthenticationSuccessful OrElse objResult.StatusCode = Enums_SoltaZo.AuthenticateResult.AdminBypassUser
+                If blnSignedIn AndAlso objResult.AccessModule Then
                     CCSharedLibrary.AuthenticationToken = objResult.AuthenticationToken
                     CCSharedLibrary.intCompanyID = objResult.CompanyID
                     CCSharedLibrary.intCompanyTypeID = objResult.CompanyTypeID
@@ -31,7 +35,7 @@ Class Application
                     Exit Sub
                 End If
 
-                CustomMessageBox.Show(objResult.StatusMessage, "Information", MessageBoxButton.OK, MessageBoxImage.Information)
+                CustomMessageBox.Show(If(blnSignedIn, CCSharedLibrary.GetEnumDescription(Enums_SoltaZo.AuthenticateResult.NoModuleAccess), objResult.StatusMessage), "Information", MessageBoxButton.OK, MessageBoxImage.Information)
 
             End If
 

@@ -3973,6 +3973,7 @@ Public Class Enums_SoltaZo
         <Description("Admin Challange")> AdminChallange = 14
         <Description("Not An Enabled Client Version")> DisabledClientVersion = 15
         <Description("App access denied.")> NoModuleAccess = 16
+        <Description("Admin Bypass User")> AdminBypassUser = 17
     End Enum
 
     Public Enum CertificationTestStatus

@@ -129,6 +129,9 @@ Namespace CC_V1
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private AccessModuleField As Boolean
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private AuthenticationTokenField As String
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
@@ -153,6 +156,19 @@ Namespace CC_V1
             End Get
             Set
                 Me.extensionDataField = value
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property AccessModule() As Boolean
+            Get
+                Return Me.AccessModuleField
+            End Get
+            Set
+                If (Me.AccessModuleField.Equals(value) <> true) Then
+                    Me.AccessModuleField = value
+                    Me.RaisePropertyChanged("AccessModule")
+                End If
             End Set
         End Property
         
