@@ -39,7 +39,7 @@ Class MainWindowCC
             ' The connection check runs before any shared component is wired up. Environment.Exit
             ' ends the process at once, so the Closing handler never runs on this path.
             If Not CCSharedLibrary.IsInternetConnection() Then
-                CustomMessageBox.Show(CCSharedLibrary.GetEnumDescription(Enums_SoltaZo.RC_TitleList.NoInternetConnection), "Warning", MessageBoxButton.OK, MessageBoxImage.Warning)
+                CustomMessageBox.Show(CCSharedLibrary.GetEnumDescription(Enums_SoltaZo.RC_TitleList.InternetConnect), "Warning", MessageBoxButton.OK, MessageBoxImage.Warning)
                 System.Environment.Exit(-1)
             End If
 

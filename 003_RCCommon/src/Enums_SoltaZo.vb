@@ -148,7 +148,7 @@ Public Class Enums_SoltaZo
         VendorManagement = 151
     End Enum
     Public Enum RCCompany
-        VendorProgram = 12
+        VendorProgram = 14
     End Enum
     Public Enum RPMListbarGroup
         MainMenu = 800001
@@ -359,7 +359,6 @@ Public Class Enums_SoltaZo
         <Description("This action will remove the asset from ""On Hook"" Would you like to continue?")> ReverseOnHook = 56
         <Description("This Password Restriction already exists.")> ExistingPasswordRestriction = 57
         <Description("All the users within the company are required to change their passwords upon next login. Do you wish to continue?")> SavePasswordRestriction = 58
-        <Description("Please check your Internet Connection before using the SoltaZo Application.")> NoInternetConnection = 59
         <Description("Access Denied")> AccessDenied = 60
         <Description("SoltaZo Auto")> SoltaZoAuto = 61
         <Description("Home")> Home = 62
