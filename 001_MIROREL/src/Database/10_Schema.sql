@@ -1005,7 +1005,8 @@ INSERT INTO dbo.tblValidMasterSettings (lMasterSettingID) VALUES (2)
 INSERT INTO dbo.tblValidMasterSettings (lMasterSettingID) VALUES (3)
 INSERT INTO dbo.tblValidMasterSettings (lMasterSettingID) VALUES (4)
 
--- Enums_SoltaZo.CompanyType: the names ViewCompany_RC gives and the company types CompanyInfo_Load lists.
+-- Enums_SoltaZo.CompanyType and RC_Common's RCCompany.VendorProgram (14): the names ViewCompany_RC gives and the company
+-- types CompanyInfo_Load lists.
 INSERT INTO dbo.tblValidCompanyType (lCompanyTypeID, szCompanyTypeName, iSequence) VALUES (1, 'Recovery', 1)
 INSERT INTO dbo.tblValidCompanyType (lCompanyTypeID, szCompanyTypeName, iSequence) VALUES (2, 'Client', 2)
 INSERT INTO dbo.tblValidCompanyType (lCompanyTypeID, szCompanyTypeName, iSequence) VALUES (3, 'Administration', 3)
@@ -1019,6 +1020,7 @@ INSERT INTO dbo.tblValidCompanyType (lCompanyTypeID, szCompanyTypeName, iSequenc
 INSERT INTO dbo.tblValidCompanyType (lCompanyTypeID, szCompanyTypeName, iSequence) VALUES (11, 'PAR Client', 11)
 INSERT INTO dbo.tblValidCompanyType (lCompanyTypeID, szCompanyTypeName, iSequence) VALUES (12, 'Forwarder', 12)
 INSERT INTO dbo.tblValidCompanyType (lCompanyTypeID, szCompanyTypeName, iSequence) VALUES (13, 'Bailiff', 13)
+INSERT INTO dbo.tblValidCompanyType (lCompanyTypeID, szCompanyTypeName, iSequence) VALUES (14, 'Vendor Program', 14)
 
 -- A few states, with the IDs of Enums_SoltaZo.State: Company_Save's address check and the views read the state code.
 INSERT INTO dbo.tblValidState (lStateID, szStateName, sStateCode, iSequence) VALUES (2, 'California', 'CA', 1)
