@@ -16,20 +16,21 @@ Public Class MenuTests
         Return strToken
     End Function
 
-    ''' <summary>Grants role pintRoleID the web list bar groups (type 1) and items (type 2).</summary>
-    Private Shared Sub Grant(pintRoleID As Integer, pintGroups As Integer(), pintItems As Integer())
-        Dim intID = pintRoleID * 10
+    ''' <summary>Gives company pintCompanyID a role (of the same ID) granted the web list bar groups (type 1) and items (type 2).</summary>
+    Private Shared Sub Grant(pintCompanyID As Integer, pintGroups As Integer(), pintItems As Integer())
+        Sql("INSERT INTO dbo.tblRoles (lRolesID, lOCID, lCompanyID, szRolesName, lRoleTypeID) VALUES (@p0, @p0, @p0, 't10 Role', 1)", pintCompanyID)
+        Dim intID = pintCompanyID * 10
         For Each intGroup In pintGroups
-            Sql("INSERT INTO dbo.tblRolePermissions (lRolePermissionsID, lRolesID, lPermissionsID, lPermissionTypeID) VALUES (@p0, @p1, @p2, 1)", intID, pintRoleID, intGroup) : intID += 1
+            Sql("INSERT INTO dbo.tblRolePermissions (lRolePermissionsID, lRolesID, lPermissionsID, lPermissionTypeID) VALUES (@p0, @p1, @p2, 1)", intID, pintCompanyID, intGroup) : intID += 1
         Next
         For Each intItem In pintItems
-            Sql("INSERT INTO dbo.tblRolePermissions (lRolePermissionsID, lRolesID, lPermissionsID, lPermissionTypeID) VALUES (@p0, @p1, @p2, 2)", intID, pintRoleID, intItem) : intID += 1
+            Sql("INSERT INTO dbo.tblRolePermissions (lRolePermissionsID, lRolesID, lPermissionsID, lPermissionTypeID) VALUES (@p0, @p1, @p2, 2)", intID, pintCompanyID, intItem) : intID += 1
         Next
     End Sub
 
     <Fact>
     Public Sub MainMenuLoadGivesTheGroupsAndItemsOfTheRolesAndTheLotFields()
-        Dim strToken = Token(10001, "10001")
+        Dim strToken = Token(10001, "")
         Grant(10001, {130, 150}, {57})
         Sql("INSERT INTO dbo.tblLotInspections (lInspectionID, lCalmeTecCompanyID, lRequestorID, lInspectedCompID, szRequestor, szInspectedCompName, lAddressID, szAddress1, szCity, lStateID, szState, szZipcode, " &
             "dblLatitude, dblLongitude, szContactName, sContactPhone, szContactEmail, lServiceID, szService, lStatusID, szStatus, dtStatusDate, bytValidated) " &
@@ -50,14 +51,20 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub MainMenuLoadHidesAGroupTheRolesDoNotGrantAndItsItems()
-        Dim strToken = Token(10002, "10002")
-        Grant(10002, {150}, {57})
+    Public Sub MainMenuLoadOfACompanyAddedWithCompanySaveGivesItsDefaultPermissions()
+        Sql("DELETE FROM dbo.tblRolesPermissionsDefault WHERE lUserTypeID = 13 AND lPermisionsID IN (150, 57)")
+        Sql("INSERT INTO dbo.tblRolesPermissionsDefault (lUserTypeID, lPermisionsID, lPermisionTypeID) VALUES (13, 150, 1), (13, 57, 2)")
+        Dim objSave = Client().Company_Save(New MIROREL.Request_Company_Save With {.AuthenticationToken = Token(10002, ""), .EditMode = 1,
+            .Company = New MIROREL.tblCompany_ALL With {.szCompanyName = "t10 Added", .lCompanyTypeID = 8}, .Person = New MIROREL.tblPerson_ALL With {.szLastName = "Lee"},
+            .PersonPhoneNumber = New MIROREL.tblPersonPhoneNumber_ALL With {.sPhoneNumber = "5550101"}, .CompanyImage = {1}})
+        Assert.Equal(1, objSave.StatusCode)
 
-        Dim objResult = Client().MainMenu_Load(New MIROREL.Request_MainMenu_Load With {.AuthenticationToken = strToken})
+        ' The added company's user, seeded with the ID Company_Save gave the company (procPDSANextID, from 1000).
+        Dim objResult = Client().MainMenu_Load(New MIROREL.Request_MainMenu_Load With {.AuthenticationToken = Token(objSave.CompanyID, "")})
 
         Assert.Equal(1, objResult.StatusCode)
         Assert.Equal(150, Assert.Single(objResult.Col_Model_ListBarGroup).ListBarGroupID)
+        Assert.Equal(57, Assert.Single(objResult.Col_Model_ListBarItem).ListBarItemID)
     End Sub
 
     <Fact>

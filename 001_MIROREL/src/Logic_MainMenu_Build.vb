@@ -4,7 +4,8 @@ Imports Common
 Partial Public Class Logic_MainMenu
 
     ''' <summary>
-    ''' The menu is the web list bar: the groups and items that the token's roles are given in
+    ''' The menu is the web list bar: the groups and items that the roles of the token's company
+    ''' (dbo.tblRoles.lCompanyID, such as the Limited User role Company_Save adds) are given in
     ''' dbo.tblRolePermissions (permission types WebListbarGroup and WebListbarItem, the permission ID
     ''' being the group or item ID), each in sequence; an item shows only under a group that shows.
     ''' CertifiedLots counts the company's validated lot inspections; LotCertificationID is the
@@ -14,11 +15,11 @@ Partial Public Class Logic_MainMenu
         Dim objResult As New Result_MainMenu_Load
         Try
             Dim intCompanyID As Integer = mobjLogic_VerifyAuthenticationToken.intCompanyID
-            Dim intRoles As Integer() = (From strRole In mobjLogic_VerifyAuthenticationToken.strRolesID.Split(","c) Where IsNumeric(strRole) Select CInt(strRole)).ToArray
 
             RolePermissionsDC = New RolePermissions_DCDataContext(mstrConnectionString)
             Dim colPermissions = (From RolePermission In RolePermissionsDC.tblRolePermission_Alls
-                                  Where intRoles.Contains(RolePermission.lRolesID)
+                                  Join Role In RolePermissionsDC.GetTable(Of tblRole_All)() On Role.lRolesID Equals RolePermission.lRolesID
+                                  Where Role.lCompanyID = intCompanyID
                                   Select RolePermission.lPermissionTypeID, RolePermission.lPermissionsID).ToList
             Dim intGroups As Integer() = (From Permission In colPermissions Where Permission.lPermissionTypeID = Enums_SoltaZo.PermissionType.WebListbarGroup Select CInt(Permission.lPermissionsID)).ToArray
             Dim intItems As Integer() = (From Permission In colPermissions Where Permission.lPermissionTypeID = Enums_SoltaZo.PermissionType.WebListbarItem Select CInt(Permission.lPermissionsID)).ToArray
