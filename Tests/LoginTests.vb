@@ -18,12 +18,14 @@ Public Class LoginTests
     <Fact>
     Public Sub Authenticate_SeededUser_GetsTokenStoredAndAudited()
         SeedUser(8001, "t8login", "T8login01")
+        GrantModule(8001, Enums_SoltaZo.Modules.CC)
 
-        Dim objResult = Login("t8login", "T8login01")
+        Dim objResult = Login("t8login", "T8login01", Enums_SoltaZo.Modules.CC)
 
         Assert.Equal(Enums_SoltaZo.AuthenticateResult.AuthenticationSuccessful, CType(objResult.StatusCode, Enums_SoltaZo.AuthenticateResult))
         Assert.Equal(8001, objResult.UsersID)
-        Assert.Equal(objResult.AuthenticationToken, Service.Sql("SELECT szAuthenticationToken FROM dbo.tblUserToken WHERE lUsersID = 8001 AND lModuleID = 1"))
+        Assert.True(objResult.AccessModule)
+        Assert.Equal(objResult.AuthenticationToken, Service.Sql("SELECT szAuthenticationToken FROM dbo.tblUserToken WHERE lUsersID = 8001 AND lModuleID = 5"))
         Assert.Equal(1, CInt(Service.Sql("SELECT COUNT(*) FROM dbo.tblUserEventLogin WHERE szLoginID = 't8login' AND lUsersID = 8001 AND szDeviceName = 't8device'")))
     End Sub
 
@@ -321,8 +323,8 @@ Public Class LoginTests
                                 Optional strEmail As String = Nothing, Optional bytMustChange As Byte = 0, Optional strFullName As String = "T8 User")
         If intCompanyID = 0 Then intCompanyID = intUserID
         For Each strSql In {"DELETE FROM dbo.tblUserToken WHERE lUsersID = @p0", "DELETE FROM dbo.tblUserPasswordHistory WHERE lUsersID = @p0",
-                            "DELETE FROM dbo.tblRCRolePermissions WHERE lUserID = @p0", "DELETE FROM dbo.tblModuleUserAccess WHERE lUserID = @p0",
-                            "DELETE FROM dbo.tblModuleUser WHERE lOLID = @p0", "DELETE FROM dbo.tblUsers WHERE lUsersID = @p0",
+                            "DELETE FROM dbo.tblRCRolePermissions WHERE lUserID = @p0", "DELETE FROM dbo.tblModuleCompanyAccess WHERE lUserID = @p0",
+                            "DELETE FROM dbo.tblModuleCompany WHERE lOCID = @p0", "DELETE FROM dbo.tblUsers WHERE lUsersID = @p0",
                             "DELETE FROM dbo.tblLoginEvent WHERE szLoginID = @p1", "DELETE FROM dbo.tblUserEventLogin WHERE szLoginID = @p1",
                             "DELETE FROM dbo.tblEmailLog WHERE szPrimaryKey = @p2"}
             Service.Sql(strSql, intUserID, strLoginID, intUserID.ToString)
@@ -338,15 +340,16 @@ Public Class LoginTests
                     intUserID, intCompanyID, strLoginID, Hash(strPassword), strFullName, strEmail, Date.UtcNow, bytMustChange)
     End Sub
 
-    ''' <summary>An activated, unexpired module-user entry of the user's company for the module, with the user's access row.</summary>
+    ''' <summary>The module at company level (Logic_Modules.fn_Mod_GetModules): a row of the user's company within its renewal date,
+    ''' with the user's access row.</summary>
     Private Shared Sub GrantModule(intUserID As Integer, enumModule As Enums_SoltaZo.Modules)
-        Service.Sql("INSERT INTO dbo.tblModuleUser (lOCID, lOLID, lModuleID, lTotalUsers, bytActivated, dtActivationDate, dtRenewalDate, lBillingCycle) VALUES (@p0, @p0, @p1, 1, 1, @p2, @p3, 1)",
+        Service.Sql("INSERT INTO dbo.tblModuleCompany (lOCID, lOLID, lModuleID, lTotalUsers, bytActivated, dtActivationDate, dtRenewalDate, lBillingCycle) VALUES (@p0, @p0, @p1, 1, 1, @p2, @p3, 1)",
                     intUserID, CInt(enumModule), Date.UtcNow.AddDays(-1), Date.UtcNow.AddYears(1))
-        Service.Sql("INSERT INTO dbo.tblModuleUserAccess (lOCID, lOLID, lModuleUserID, lUserID, bytDelete) SELECT lOCID, lOLID, lModuleUserID, @p0, 0 FROM dbo.tblModuleUser WHERE lOLID = @p0", intUserID)
+        Service.Sql("INSERT INTO dbo.tblModuleCompanyAccess (lOCID, lOLID, lModuleCompanyID, lUserID, bytDelete) SELECT lOCID, lOLID, lModuleCompanyID, @p0, 0 FROM dbo.tblModuleCompany WHERE lOCID = @p0", intUserID)
     End Sub
 
-    Private Shared Function Login(strLoginID As String, strPassword As String) As Result_Authenticate
-        Return Service.Client().Authenticate(New Request_Authenticate With {.UserName = strLoginID, .Password = Hash(strPassword), .ModuleID = Enums_SoltaZo.Modules.RCD,
+    Private Shared Function Login(strLoginID As String, strPassword As String, Optional enumModule As Enums_SoltaZo.Modules = Enums_SoltaZo.Modules.RCD) As Result_Authenticate
+        Return Service.Client().Authenticate(New Request_Authenticate With {.UserName = strLoginID, .Password = Hash(strPassword), .ModuleID = enumModule,
                                                                              .PlatformID = Enums_SoltaZo.Platform.Web, .DeviceName = "t8device", .SoftwarePackageAndVersion = "LoginTests 1.0"})
     End Function
 

@@ -529,13 +529,11 @@ Public Class Logic_Authentication
     End Function
 
     Private Function fn_ModuleAccess(ByVal pintModuleID As Integer, ByVal pintUserID As Integer) As Boolean
-        'The user holds an access row of an activated, unexpired module-user entry for the module
-        Dim objFeat_ModuleUser_DCD As New Feat_ModuleUser_DCDataContext(Me.mstrConnectionString)
+        'The module is the user's when Logic_Modules.fn_Mod_GetModules lists it: the user's company-, location- and user-level access rows, each within its renewal date
+        Dim objToken As New Logic_VerifyAuthenticationToken With {.intUserID = pintUserID,
+            .intCompanyID = (From Users In UsersDC.tblUsers_Alls Where Users.lUsersID = pintUserID Select Users.lCompanyID).First}
 
-        Return (From Access In objFeat_ModuleUser_DCD.tblModuleUserAccess_Lists
-                Join ModuleUser In objFeat_ModuleUser_DCD.tblModuleUser_Lists On Access.lModuleUserID Equals ModuleUser.lModuleUserID
-                Where Access.lUserID = pintUserID And Access.bytDelete = 0 And ModuleUser.lModuleID = pintModuleID _
-                  And ModuleUser.bytActivated = 1 And Now.ToUniversalTime <= CDate(ModuleUser.dtRenewalDate).AddDays(1)).Any()
+        Return New Logic_Modules(Me.mstrConnectionString, objToken).fn_Mod_GetModules().Contains(pintModuleID)
     End Function
 
     Public Function fn_Auth_AdminChallange(ByVal objRequest_AdminChallange As Request_AdminChallange) As Result_AdminChallenge

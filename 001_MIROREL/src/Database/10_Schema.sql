@@ -186,8 +186,8 @@ CREATE TABLE dbo.tblPasswordRestrictionDetail (
 )
 GO
 
--- The modules a company activated and the users given each (Feat_ModuleUser_DC): what fn_ModuleAccess is
--- to check, and the RC Office and RC Mobile columns of viewCCVendorManagement.
+-- The modules a company activated and the users given each (Feat_ModuleUser_DC): the user level of
+-- Logic_Modules.fn_Mod_GetModules (fn_ModuleAccess), and the RC Office and RC Mobile columns of viewCCVendorManagement.
 CREATE TABLE dbo.tblModuleUser (
     lModuleUserID INT IDENTITY(1,1) NOT NULL,
     lOCID INT NOT NULL,
@@ -225,6 +225,89 @@ CREATE TABLE dbo.tblModuleUserAccess (
     dtLastUpdateDate DATETIME NULL,
     iConcurrencyID SMALLINT NULL,
     PRIMARY KEY (lModuleUserAccessID)
+)
+GO
+
+-- The company and location levels of Logic_Modules.fn_Mod_GetModules (fn_ModuleAccess): a company's or location's
+-- modules (Feat_ModuleCompany_DC, Feat_ModuleLocation_DC) and the users given each.
+CREATE TABLE dbo.tblModuleCompany (
+    lModuleCompanyID INT IDENTITY(1,1) NOT NULL,
+    lOCID INT NOT NULL,
+    lORID INT NULL,
+    lOLID INT NOT NULL,
+    lModuleID INT NOT NULL,
+    lTotalUsers INT NOT NULL,
+    bytActivated TINYINT NOT NULL,
+    dtActivationDate DATETIME NULL,
+    dtRenewalDate DATETIME NULL,
+    lBillingCycle INT NOT NULL,
+    dtLastSyncDate DATETIME NULL,
+    szInsertID VARCHAR(50) NULL,
+    dtInsertDate DATETIME NULL,
+    szLastUpdateID VARCHAR(50) NULL,
+    dtLastUpdateDate DATETIME NULL,
+    iConcurrencyID SMALLINT NULL,
+    lModuleCompanyTypeID INT NULL,
+    PRIMARY KEY (lModuleCompanyID)
+)
+GO
+
+CREATE TABLE dbo.tblModuleCompanyAccess (
+    lModuleCompanyAccessID INT IDENTITY(1,1) NOT NULL,
+    lOCID INT NOT NULL,
+    lORID INT NULL,
+    lOLID INT NOT NULL,
+    lModuleCompanyID INT NOT NULL,
+    lUserID INT NULL,
+    bytDelete TINYINT NOT NULL,
+    dtLastSyncDate DATETIME NULL,
+    szInsertID VARCHAR(50) NULL,
+    dtInsertDate DATETIME NULL,
+    szLastUpdateID VARCHAR(50) NULL,
+    dtLastUpdateDate DATETIME NULL,
+    iConcurrencyID SMALLINT NULL,
+    PRIMARY KEY (lModuleCompanyAccessID)
+)
+GO
+
+CREATE TABLE dbo.tblModuleLocation (
+    lModuleLocationID INT IDENTITY(1,1) NOT NULL,
+    lOCID INT NOT NULL,
+    lORID INT NULL,
+    lOLID INT NOT NULL,
+    lModuleID INT NOT NULL,
+    lCompanyLocationID INT NOT NULL,
+    lTotalUsers INT NULL,
+    bytActivated TINYINT NOT NULL,
+    dtActivationDate DATETIME NULL,
+    dtRenewalDate DATETIME NULL,
+    lBillingCycle INT NOT NULL,
+    dtLastSyncDate DATETIME NULL,
+    szInsertID VARCHAR(50) NULL,
+    dtInsertDate DATETIME NULL,
+    szLastUpdateID VARCHAR(50) NULL,
+    dtLastUpdateDate DATETIME NULL,
+    iConcurrencyID SMALLINT NULL,
+    lModuleCompanyTypeID INT NULL,
+    PRIMARY KEY (lModuleLocationID)
+)
+GO
+
+CREATE TABLE dbo.tblModuleLocationAccess (
+    lModuleLocationAccessID INT IDENTITY(1,1) NOT NULL,
+    lOCID INT NOT NULL,
+    lORID INT NULL,
+    lOLID INT NOT NULL,
+    lModuleLocationID INT NOT NULL,
+    lUserID INT NULL,
+    bytDelete TINYINT NOT NULL,
+    dtLastSyncDate DATETIME NULL,
+    szInsertID VARCHAR(50) NULL,
+    dtInsertDate DATETIME NULL,
+    szLastUpdateID VARCHAR(50) NULL,
+    dtLastUpdateDate DATETIME NULL,
+    iConcurrencyID SMALLINT NULL,
+    PRIMARY KEY (lModuleLocationAccessID)
 )
 GO
 
