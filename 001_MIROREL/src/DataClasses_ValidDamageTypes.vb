@@ -75,10 +75,10 @@ Public Class tblValidDamageType
     End Sub
 
 	''' <summary>
-	''' No member of this class carries IsPrimaryKey. LINQ to SQL treats a keyless class as
+	''' This member carries IsPrimaryKey. LINQ to SQL treats a keyless class as
 	''' read-only and will not submit updates or deletes for it.
 	''' </summary>
-	<Column(Storage:="_lDamageTypeID", DbType:="Int NOT NULL")> _
+	<Column(Storage:="_lDamageTypeID", DbType:="Int NOT NULL", IsPrimaryKey:=True)> _
         Public Property lDamageTypeID() As Integer
             Get
                 Return Me._lDamageTypeID
