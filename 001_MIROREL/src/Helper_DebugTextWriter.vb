@@ -12,6 +12,10 @@ Public Class Helper_DebugTextWriter
         Debug.Write(value)
     End Sub
 
+    Public Overrides Sub Write(ByVal value As Char)
+        Debug.Write(value.ToString())
+    End Sub
+
     Public Overrides ReadOnly Property Encoding As System.Text.Encoding
         Get
             Return System.Text.Encoding.Default
