@@ -135,6 +135,15 @@ Public Class Logic_CompanyServices
 
                     objDatabase.tblCompanyServiceSetting_ALLs.InsertOnSubmit(nTblCompanyServiceSetting_Insert)
 
+                Else
+
+                    With objResult_CompanyServices_Save
+                        .StatusCode = 0
+                        .StatusMessage = "Service settings already exist for this company."
+                    End With
+
+                    Return objResult_CompanyServices_Save
+
                 End If
 
             Case Common.Enums_SoltaZo.EditMode.Update 'UPDATE
