@@ -76,8 +76,14 @@ Public Class Logic_ErrorHandler
             msbErrorMessage.Append(vbNewLine & ex.Message)
             mstrErrorMessage = msbErrorMessage.ToString
 
-            Fn_EH_Send_Email_Message()
-            fn_EH_Create_Log_Entry()
+            Try
+                Fn_EH_Send_Email_Message()
+            Catch
+            End Try
+            Try
+                fn_EH_Create_Log_Entry()
+            Catch
+            End Try
         End Try
 
         Return mobjResult_fn_EH_Log_Error_Message
@@ -131,7 +137,7 @@ Public Class Logic_ErrorHandler
                 mstrErrorSeverity = pobjRequest_fn_EH_Log_Error_Message.ErrorSeverity
                 mintTicketID = objErrorTA.lZenDeskLastTicket 'Do not pass TicketID to this procedure because there is a logic condition that will always create a new ticket.
 
-                objErrorToAddresses = objErrorTA.szEmailToAddress.Split(";"c)
+                objErrorToAddresses = objErrorTA.szEmailToAddress.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
                 For Each objStrTo In objErrorToAddresses
                     objToAddresses.Add(objStrTo)
                 Next
@@ -174,8 +180,14 @@ Public Class Logic_ErrorHandler
             msbErrorMessage.Append(vbNewLine & ex.Message)
             mstrErrorMessage = msbErrorMessage.ToString
 
-            Fn_EH_Send_Email_Message()
-            fn_EH_Create_Log_Entry()
+            Try
+                Fn_EH_Send_Email_Message()
+            Catch
+            End Try
+            Try
+                fn_EH_Create_Log_Entry()
+            Catch
+            End Try
         End Try
 
         Return mobjResult_fn_EH_Log_Error_Message
@@ -204,6 +216,9 @@ Public Class Logic_ErrorHandler
             mstrErrorMessage = msbErrorMessage.ToString
 
             fn_EH_Create_Log_Entry()
+        Finally
+            objMailMessage.Dispose()
+            objSmtpClient.Dispose()
         End Try
 
     End Sub
@@ -224,7 +239,11 @@ Public Class Logic_ErrorHandler
 
         objEventLog.Log = objEventSourceCreationData.LogName
         objEventLog.Source = objEventSourceCreationData.Source
-        objEventLog.WriteEntry(mstrErrorSubject & vbNewLine & "Error Message: " & mstrErrorMessage)
+        Try
+            objEventLog.WriteEntry(mstrErrorSubject & vbNewLine & "Error Message: " & mstrErrorMessage)
+        Finally
+            objEventLog.Dispose()
+        End Try
     End Sub
 
     Public Class Request_fn_EH_Log_Error_Message
