@@ -35,8 +35,11 @@ Public Class Logic_Logs
             'Save ZIP to Disk
             strFilePath = My.Settings.ExcelPath & "\" & "RCLogs_" & Guid.NewGuid.ToString & ".zip"
             objDoc = New System.IO.FileStream(strFilePath, System.IO.FileMode.Create)
-            objDoc.Write(pobjRequest.zipBytes, 0, pobjRequest.zipBytes.Length)
-            objDoc.Close()
+            Try
+                objDoc.Write(pobjRequest.zipBytes, 0, pobjRequest.zipBytes.Length)
+            Finally
+                objDoc.Close()
+            End Try
 
             'Attach Logs and send email to support
             objRequest_SendEmail = New Request_SendEmail
