@@ -57,12 +57,10 @@ Public Class Logic_UserPermissions
         If queryRolePermissions.Count > 0 Then
             Dim colRolePermissions As New ObservableCollection(Of tblRolePermission_All)(queryRolePermissions)
             For Each RolePermission In colRolePermissions
-                ' Duplicate request pairs make SingleOrDefault throw.
-                Dim objPermissionResult = colPermissionResults.ToList().SingleOrDefault(Function(i) (i.PermissionID = RolePermission.lPermissionsID) AndAlso (i.PermissionTypeID = RolePermission.lPermissionTypeID))
-
-                If objPermissionResult IsNot Nothing Then
+                ' Every request matching the pair is marked, duplicate requests included.
+                For Each objPermissionResult In colPermissionResults.ToList().Where(Function(i) (i.PermissionID = RolePermission.lPermissionsID) AndAlso (i.PermissionTypeID = RolePermission.lPermissionTypeID))
                     objPermissionResult.Enabled = True
-                End If
+                Next
             Next
         End If
 
