@@ -199,8 +199,9 @@ Partial Public Class Logic_UserSettings
 
         Select Case pobjRequest_UserSettings_Save.MasterSettingID
             Case 1, 3, 4
+                Dim intTargetUserID As Integer = If(pobjRequest_UserSettings_Save.UsersID = 0 OrElse Not fn_IsCompanyUser(pobjRequest_UserSettings_Save.UsersID), mobjLogic_VerifyAuthenticationToken.intUserID, pobjRequest_UserSettings_Save.UsersID)
                 Dim objtblRCSetting_All_Existing As tblRCSetting_All = (From UserSetting In objRCSettings_DCDataContext.tblRCSetting_Alls
-                                                                               Where UserSetting.lUsersID = pobjRequest_UserSettings_Save.UsersID And
+                                                                               Where UserSetting.lUsersID = intTargetUserID And
                                                                                      UserSetting.lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID And
                                                                                      UserSetting.lMasterSettingID = pobjRequest_UserSettings_Save.MasterSettingID).FirstOrDefault
                 If objtblRCSetting_All_Existing IsNot Nothing Then
@@ -220,7 +221,7 @@ Partial Public Class Logic_UserSettings
                         .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
                         .lMasterSettingID = pobjRequest_UserSettings_Save.MasterSettingID
                         .lChildSettingID = pobjRequest_UserSettings_Save.ChildSettingID
-                        .lUsersID = mobjLogic_VerifyAuthenticationToken.intUserID
+                        .lUsersID = intTargetUserID
                         .dtInsertDate = Now.ToUniversalTime
                         .dtLastSyncDate = Now.ToUniversalTime
                         .dtLastUpdateDate = Now.ToUniversalTime
@@ -236,7 +237,7 @@ Partial Public Class Logic_UserSettings
 
                 If pobjRequest_UserSettings_Save.MasterSettingID = 1 Then
                     Dim objOtherOptions As IQueryable(Of tblRCSetting_List) = (From UserSetting In objRCSettings_DCDataContext.tblRCSetting_Lists
-                                                                               Where UserSetting.lUsersID = mobjLogic_VerifyAuthenticationToken.intUserID And
+                                                                               Where UserSetting.lUsersID = intTargetUserID And
                                                                                      UserSetting.lMasterSettingID = pobjRequest_UserSettings_Save.MasterSettingID)
                     objResult.Col_UserSettings = New ObservableCollection(Of tblRCSetting_List)(objOtherOptions.ToList)
                 End If
