@@ -1012,7 +1012,7 @@ Public Class Logic_Authentication
                                     objRequest_SendEmail.Subject = "Account Disabled"
                                     objRequest_SendEmail.HtmlFormat = True
 
-                                    objRequest_SendEmail.Body = "You have received this notification because your user account has been disabled." & vbNewLine &
+                                    objRequest_SendEmail.Body = "You have received this notification because your user account has been disabled.<br/>" &
                                     "Please contact your manager or system administrator for additional information."
                                     objRequest_SendEmail.LoginID = .szLoginID
                                     objRequest_SendEmail.CompanyID = objGridData(0).lOCID

@@ -753,7 +753,7 @@ Partial Public Class Logic_Users
             objStr_Special = objStr_Special.Substring(intZeroPosition + 1).Replace(",", "").Replace("]", "")
         End If
 
-        If minLength <= 0 Or maxLength <= 0 Or minLength > maxLength Then fn_RandomPassword = Nothing
+        If minLength <= 0 Or maxLength <= 0 Or minLength > maxLength Then Return Nothing
         Dim objChar_GroupsOfChar As Char()() = {
                                         objStr_Small.ToCharArray(),
                                         objStr_Big.ToCharArray(),
@@ -1057,7 +1057,7 @@ Partial Public Class Logic_Users
         objRequest_SendEmail.Subject = "Password Reset Request"
         objRequest_SendEmail.HtmlFormat = True
 
-        objRequest_SendEmail.Body = "You are receiving this email in response to a request made on our application to reset the password for your account.  You'll find your new password listed below." & vbNewLine & vbNewLine & "We recommend that you change this new password as soon as possible." & vbNewLine & vbNewLine & "Password: " & strPassword
+        objRequest_SendEmail.Body = "You are receiving this email in response to a request made on our application to reset the password for your account.  You'll find your new password listed below." & "<br/><br/>" & "We recommend that you change this new password as soon as possible." & "<br/><br/>" & "Password: " & strPassword
 
         objRequest_SendEmail.LoginID = mobjLogic_VerifyAuthenticationToken.strLoginID
         objRequest_SendEmail.CompanyID = mobjLogic_VerifyAuthenticationToken.intCompanyID
