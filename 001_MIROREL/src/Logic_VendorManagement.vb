@@ -14,6 +14,7 @@ Public Class Logic_VendorManagement
     Public Sub New(ByVal pstrConnectionString As String, Optional ByVal pAuthenticationToken As Logic_VerifyAuthenticationToken = Nothing)
         'CONSTRUCTOR
         mstrConnectionString = pstrConnectionString
+        mobjLogic_VerifyAuthenticationToken = pAuthenticationToken
     End Sub
 
     Public Function fn_VendorManagement_Load(ByVal pRequest_VendorManagementLoad As Request_VendorManagement_Load, ByVal pResult_VendorManagementLoad As Result_VendorManagement_Load) As Result_VendorManagement_Load
