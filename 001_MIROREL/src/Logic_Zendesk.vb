@@ -75,6 +75,7 @@ Public Class Logic_Zendesk
             msbErrorMessage.Append("Could not send Message Error.  " & vbNewLine)
             msbErrorMessage.Append(vbNewLine & ex.Message)
             mstrErrorMessage = msbErrorMessage.ToString
+            objRequest_fn_EH_Log_Error_Message.ErrorMessage = mstrErrorMessage
 
             'Log Error Message
             objErrorHandler.LogErrorMessage(objRequest_fn_EH_Log_Error_Message)
@@ -113,9 +114,11 @@ Public Class Logic_Zendesk
             msbErrorMessage.Append("Could not Process Zendesk Ticket Error.  " & vbNewLine)
             msbErrorMessage.Append(vbNewLine & ex.Message)
             mstrErrorMessage = msbErrorMessage.ToString
+            objRequest_fn_EH_Log_Error_Message.ErrorMessage = mstrErrorMessage
 
             'Process Error - Log Error Message
             objErrorHandler.LogErrorMessage(objRequest_fn_EH_Log_Error_Message)
+            Throw
         End Try
 
         Return mintTicketID
@@ -169,10 +172,12 @@ Public Class Logic_Zendesk
             msbErrorMessage.Append("Could not Process Zendesk Ticket Error.  " & vbNewLine)
             msbErrorMessage.Append(vbNewLine & ex.Message)
             mstrErrorMessage = msbErrorMessage.ToString
+            objRequest_fn_EH_Log_Error_Message.ErrorMessage = mstrErrorMessage
 
             'Process Error
             objErrorHandler.LogErrorMessage(objRequest_fn_EH_Log_Error_Message)
             mintTicketID = Nothing
+            Throw
 
         End Try
 
@@ -184,7 +189,7 @@ Public Class Logic_Zendesk
 
         Try
 
-            mobjRT = New ZendeskApi_v2.ZendeskApi("https://helpdesk.example", "support.agent@helpdesk.example", "YOUR_ZENDESK_PASSWORD")
+            mobjRT = New ZendeskApi_v2.ZendeskApi(My.Settings.ZendeskPath, My.Settings.ZendeskUser, My.Settings.ZendeskPassword)
 
             mobjTicket = New ZendeskApi_v2.Models.Tickets.Ticket
             mobjTicketComment = New ZendeskApi_v2.Models.Tickets.Comment
@@ -222,9 +227,11 @@ Public Class Logic_Zendesk
             msbErrorMessage.Append("Could not Process Zendesk Ticket Error.  " & vbNewLine)
             msbErrorMessage.Append(vbNewLine & ex.Message)
             mstrErrorMessage = msbErrorMessage.ToString
+            objRequest_fn_EH_Log_Error_Message.ErrorMessage = mstrErrorMessage
 
             'Process Error - Log Error Message
             objErrorHandler.LogErrorMessage(objRequest_fn_EH_Log_Error_Message)
+            Throw
 
         End Try
 
