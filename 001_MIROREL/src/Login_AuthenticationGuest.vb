@@ -25,7 +25,9 @@ Public Class Login_AuthenticationGuest
         UsersDC.Connection.ConnectionString = mstrConnectionString
 
         'Confirm Assignment from lAssignmentIdentity
-        Dim lstAssignments = (From Assignment In AssignmentDC.tblAssignment_Alls Where Assignment.lAssignmentIdentity = Convert.ToInt32(pstrBrivaNoID) Select Assignment).ToList
+        Dim intAssignmentID As Integer = 0
+        Dim bAssignmentIDValid As Boolean = pstrBrivaNoID Is Nothing OrElse Integer.TryParse(pstrBrivaNoID, intAssignmentID)
+        Dim lstAssignments = (From Assignment In AssignmentDC.tblAssignment_Alls Where bAssignmentIDValid AndAlso Assignment.lAssignmentIdentity = intAssignmentID Select Assignment).ToList
         ' Exactly one case must match and the serial suffix must be six characters. Otherwise the
         ' result is 1.
         If lstAssignments.Count = 1 AndAlso pstrLast6VIN IsNot Nothing AndAlso pstrLast6VIN.Length = 6 Then
