@@ -123,9 +123,10 @@ Public Class sproc_ProviderControlApprove
 
                 m_command.ExecuteNonQuery()
 
-                ' The output message is not read here. Any execution that completes without an
-                ' exception counts as True.
-                result = True
+                ' A non-empty output message carries the procedure's error, so it turns a
+                ' completed execution into False.
+                msg = Convert.ToString(p_szMsgText.Value)
+                result = String.IsNullOrEmpty(msg)
             End If
         Catch ex As Exception
             result = False
