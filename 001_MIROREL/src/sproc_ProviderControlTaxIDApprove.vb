@@ -111,8 +111,9 @@ Public Class sproc_ProviderControlTaxIDApprove
 
                 m_command.ExecuteNonQuery()
 
-                ' Any execution that completes returns True, whatever message the procedure set.
-                result = True
+                ' Success requires a completed execution and an empty or Nothing message afterwards.
+                msg = Convert.ToString(p_szMsgText.Value)
+                result = String.IsNullOrEmpty(msg)
             End If
         Catch ex As Exception
             result = False
