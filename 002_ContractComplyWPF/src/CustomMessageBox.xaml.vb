@@ -38,6 +38,7 @@ Public Class CustomMessageBox
         xWin.btnNo.Visibility = Windows.Visibility.Collapsed
         xWin.btnOK.Visibility = Windows.Visibility.Collapsed
         xWin.btnYes.Visibility = Windows.Visibility.Collapsed
+        mDialogResult = MessageBoxResult.None
 
         xWin.ShowDialog()
 
@@ -133,6 +134,7 @@ Public Class CustomMessageBox
         ' The choice is kept so that Escape and Enter in the KeyUp handler can map to the buttons
         ' shown.
         mbtnButtons = pbtnButtons
+        mDialogResult = MessageBoxResult.None
 
         Select Case pbtnButtons
             Case MessageBoxButton.OK
@@ -187,7 +189,7 @@ Public Class CustomMessageBox
 
             ' After "Ph:" the next two words are coloured and bold, so at least two words must
             ' follow the label.
-            If strWords(i).Trim = "Ph:" Then
+            If strWords(i).Trim = "Ph:" AndAlso i + 2 < strWords.Length Then
                 xRun.Text = strWords(i) & " "
                 xParagraph.Inlines.Add(xRun)
                 ' Each label run is added at once. The run for the last consumed word is added
@@ -205,7 +207,7 @@ Public Class CustomMessageBox
                 xRun.Text = strWords(i) & " "
                 xRun.Foreground = Me.FindResource("RCPrimaryColor1")
                 xRun.FontWeight = FontWeights.SemiBold
-            ElseIf strWords(i).Trim = "Email:" Then
+            ElseIf strWords(i).Trim = "Email:" AndAlso i + 1 < strWords.Length Then
                 xRun.Text = strWords(i) & " "
                 xParagraph.Inlines.Add(xRun)
                 i = i + 1
@@ -217,7 +219,7 @@ Public Class CustomMessageBox
                 xRun.TextDecorations = TextDecorations.Underline
                 xRun.Cursor = System.Windows.Input.Cursors.Hand
                 AddHandler xRun.PreviewMouseLeftButtonDown, AddressOf sb_OpenEmail
-            ElseIf strWords(i).Trim = "Assignment#" Or strWords(i).Trim.ToUpper = "REPROSID" Then
+            ElseIf (strWords(i).Trim = "Assignment#" Or strWords(i).Trim.ToUpper = "REPROSID") AndAlso i + 1 < strWords.Length Then
                 xRun.Text = strWords(i) & " "
                 xParagraph.Inlines.Add(xRun)
                 i = i + 1
