@@ -82,6 +82,7 @@ Class MainWindowCC
 
         Catch ex As Exception
             Dim intError As Integer = 0
+            CustomMessageBox.Show(CCSharedLibrary.ServiceError(Me.GetType().FullName, Reflection.MethodBase.GetCurrentMethod().Name, ex.StackTrace.ToString(), ex.Message.ToString()), "Error", MessageBoxButton.OK, MessageBoxImage.Error)
         End Try
 
     End Sub
