@@ -204,7 +204,7 @@ Public Class pgVendorMaintenance
         Try
             Call ExportGridToExcel.ExportDataGridToExcel(dgrdResults, "Vendor Maintenance")
         Catch ex As Exception
-
+            CustomMessageBox.Show("Error Exporting" & vbNewLine & vbNewLine & ex.Message, "Vendor Maintenance", MessageBoxButton.OK)
         End Try
     End Sub
 
