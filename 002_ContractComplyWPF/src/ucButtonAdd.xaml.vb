@@ -15,7 +15,7 @@ Public Class ucButtonAdd
 
 #Region "Members"
 
-    Private boolEnabled As Boolean
+    Private boolEnabled As Boolean = True
     Dim mboolTextVisible As Boolean
 
 #End Region
