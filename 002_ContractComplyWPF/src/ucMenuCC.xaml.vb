@@ -65,6 +65,7 @@ Public Class ucMenuCC
             biMenu.IsBusy = False
 
         Catch ex As Exception
+            biMenu.IsBusy = False
             CustomMessageBox.Show(ServiceError(Me.GetType.FullName, System.Reflection.MethodBase.GetCurrentMethod.Name, ex.StackTrace.ToString, ex.Message.ToString), "Error", MessageBoxButton.OK, MessageBoxImage.Error)
         End Try
     End Sub
@@ -169,6 +170,7 @@ Public Class ucMenuCC
 
 
         Catch ex As Exception
+            CustomMessageBox.Show(ServiceError(Me.GetType.FullName, System.Reflection.MethodBase.GetCurrentMethod.Name, ex.StackTrace.ToString, ex.Message.ToString), "Error", MessageBoxButton.OK, MessageBoxImage.Error)
         End Try
 
     End Sub
@@ -196,6 +198,7 @@ Public Class ucMenuCC
             MainFrame.Navigate(objNewPage)
         Catch ex As Exception
             intHist = 0
+            CustomMessageBox.Show(ServiceError(Me.GetType.FullName, System.Reflection.MethodBase.GetCurrentMethod.Name, ex.StackTrace.ToString, ex.Message.ToString), "Error", MessageBoxButton.OK, MessageBoxImage.Error)
         End Try
     End Sub
 
@@ -245,8 +248,10 @@ Public Class ucMenuCC
         da.To = 0
         da.Duration = New Duration(TimeSpan.FromMilliseconds(250))
         da.AccelerationRatio = 0.5
+        AddHandler da.Completed, Sub(s As Object, ev As EventArgs)
+                                     If boolisExpanded = False Then Visibility = Windows.Visibility.Collapsed
+                                 End Sub
         BeginAnimation(OpacityProperty, da)
-        Visibility = Windows.Visibility.Collapsed
     End Sub
 
     Private Sub ucMenu_MouseLeave(ByVal sender As Object, ByVal e As System.Windows.Input.MouseEventArgs)
