@@ -37,8 +37,16 @@ Public Class ucMultiSelect
                 Try
                     ' Items are copied into Col_Full, so it is the full list that SelectedItems,
                     ' SelectedValues and the tooltip read. If any item has no PropertyChanged
-                    ' event, the Catch leaves earlier items subscribed and the list box source
-                    ' unchanged.
+                    ' event, the Catch leaves the items before it subscribed and the list box
+                    ' shows the new items.
+                    If Not IsNothing(Col_Full) Then
+                        For Each itm In Col_Full
+                            Dim oldEvent As Reflection.EventInfo = itm.GetType.GetEvent("PropertyChanged")
+                            If Not IsNothing(oldEvent) Then
+                                oldEvent.GetRemoveMethod.Invoke(itm, {[Delegate].CreateDelegate(oldEvent.EventHandlerType, Me, Me.GetType().GetMethod("My_SelectionChanged"))})
+                            End If
+                        Next
+                    End If
                     Col_Full = New System.Collections.ObjectModel.ObservableCollection(Of Object)
                     For Each itm In value
                         Col_Full.Add(itm)
@@ -63,6 +71,8 @@ Public Class ucMultiSelect
                     Col_Filtered = New System.Collections.ObjectModel.ObservableCollection(Of Object)(Col_Full)
                     lbCustom.ItemsSource = Col_Filtered
                 Catch ex As Exception
+                    Col_Filtered = New System.Collections.ObjectModel.ObservableCollection(Of Object)(Col_Full)
+                    lbCustom.ItemsSource = Col_Filtered
 
                 End Try
 
@@ -158,9 +168,9 @@ Public Class ucMultiSelect
                 For Each itm In SelectedItems
                     'get the SelectedValuePath for this item
                     Dim pInfo As System.Reflection.PropertyInfo = itm.GetType.GetProperty(SelectedValuePath)
-                    Dim strValue As String = pInfo.GetValue(itm,
+                    Dim strValue As String = Convert.ToString(pInfo.GetValue(itm,
                                                             System.Reflection.BindingFlags.GetProperty,
-                                                            Nothing, Nothing, Nothing).ToString
+                                                            Nothing, Nothing, Nothing))
                     If strOut = "" Then
                         strOut = strValue
                     Else
@@ -216,7 +226,7 @@ Public Class ucMultiSelect
         Set(ByVal value As Boolean)
             _HideSelectAll = value
             If _HideSelectAll Then
-                grdSelectAll.Visibility = Visibility.Visible
+                grdSelectAll.Visibility = Visibility.Hidden
                 grdSelectNone.Visibility = Visibility.Hidden
             Else
                 grdSelectAll.Visibility = Visibility.Visible
@@ -398,7 +408,6 @@ Public Class ucMultiSelect
     Public Sub DropDownToggle_Click(ByVal sender As System.Object, ByVal e As System.Windows.RoutedEventArgs) Handles DropDownToggle.Click
         If puMain.IsOpen Then
             puMain.IsOpen = False
-            RaiseEvent DropDownClosed(Me, Nothing)
 
         Else
             puMain.IsOpen = True
