@@ -76,10 +76,12 @@ Public Class ucNotificationsCC
         widthAnimationIn.[To] = 0
         widthAnimationIn.Duration = New Duration(TimeSpan.FromMilliseconds(250))
         widthAnimationIn.AccelerationRatio = 0.5
-        Me.BeginAnimation(OpacityProperty, widthAnimationIn)
 
-        ' Make Hidden
-        Me.Visibility = Windows.Visibility.Hidden
+        ' Make Hidden once the fade has finished
+        AddHandler widthAnimationIn.Completed, Sub(s, ev)
+                                                   If Not boolisExpanded Then Me.Visibility = Windows.Visibility.Hidden
+                                               End Sub
+        Me.BeginAnimation(OpacityProperty, widthAnimationIn)
 
     End Sub
 
