@@ -310,7 +310,7 @@ Public Class ucPhone
             ' Only a 7-character value is applied. For example, "5551234" gives prefix 555 and
             ' number 1234. Any other length is ignored and the parts are left unchanged.
             If value.ToString.Trim.Length = 7 Then
-                txtPrefix.Text = value.Substring(0, 3).Trim
+                txtPrefix.Text = value.Trim.Substring(0, 3).Trim
                 txtNumber.Text = value.Trim.Substring(3, 4).Trim
             End If
         End Set
