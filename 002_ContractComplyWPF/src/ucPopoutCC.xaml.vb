@@ -28,13 +28,14 @@ Public Class ucPopoutCC
         ' Any window whose Tag is not MainWindow is treated as a popped-out window.
         If parentWindow.Tag = CCSharedLibrary.WindowsList.MainWindow Then
             ' Pop Out of the Main Window
+            If mPage.Tag = RC_Common.Enums_SoltaZo.RCListbarItem.Home Then Exit Sub
             CCSharedLibrary.MainFrame.Content = Nothing
             Me.Visibility = Windows.Visibility.Collapsed
             ' The current title is saved before it is reset to Home, so popping back in can
             ' restore it.
             mstrWindowTitle = CCSharedLibrary.SetPageTitle
 
-            ' The Home page is cleared from the frame, but no separate window is opened for it.
+            ' The Home page stays in the main frame and never gets a separate window.
             If mPage.Tag = RC_Common.Enums_SoltaZo.RCListbarItem.Home Then
             Else
                 Dim helperWindow As New HelperWindowCC(mPage, mstrWindowTitle, 2, True)
