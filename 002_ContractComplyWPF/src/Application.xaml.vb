@@ -22,6 +22,7 @@ Class Application
                 Dim objCCV1 As New CC_V1Client
                 Dim objResult As Result_Authenticate = objCCV1.Authenticate(New Request_Authenticate With {.UserName = e.Args(0), .Password = e.Args(1), .ModuleID = Enums_SoltaZoModules.CC,
                     .DeviceName = Environment.MachineName, .SoftwarePackageAndVersion = "ContractComplyWPF " & Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString()})
+                objCCV1.Close()
 
                 ' The service also hands a token when the password must be changed or has expired, and to a user
                 ' without the CC module; only a successful sign-in with the module opens the main window.

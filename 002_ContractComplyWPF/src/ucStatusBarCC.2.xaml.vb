@@ -46,7 +46,13 @@ Partial Public Class ucStatusBarCC
                 Dim request_Logs = New Request_Logs() With {.AuthenticationToken = CCSharedLibrary.AuthenticationToken, .zipBytes = zlogFileBytes}
                 Dim result_Logs As New Result_Logs
                 Dim oCCV1 = New CC_V1.CC_V1Client()
-                result_Logs = Await oCCV1.LogsAsync(request_Logs)
+                Try
+                    result_Logs = Await oCCV1.LogsAsync(request_Logs)
+                    oCCV1.Close()
+                Catch
+                    oCCV1.Abort()
+                    Throw
+                End Try
 
                 ' The folder and zip are deleted only after the service confirms the upload.
                 ' Otherwise both stay, and the zip is rebuilt on the next load.
