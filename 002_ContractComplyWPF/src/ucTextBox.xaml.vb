@@ -383,33 +383,33 @@ Partial Public Class ucTextBox
             Return False
         End If
 
-        ' The type patterns accept digits only and see the trimmed text with any separators still
-        ' in it, so only an unseparated number can return True and set a card type. The prefixes
+        ' The type patterns accept digits only and see the trimmed text with any spaces or dashes
+        ' removed, so a separated number sets the same card type as an unseparated one. The prefixes
         ' 4, 51-55, 34/37 and 6011/65 do not overlap, so the order of these checks does not change
         ' the result.
         rgxFormat = "^4[0-9]{12}(?:[0-9]{3})?$"         'Check for Visa
-        rgxMatch = Regex.Match(txtCustom.Text.Trim(), rgxFormat)
+        rgxMatch = Regex.Match(txtCustom.Text.Trim().Replace("-", "").Replace(" ", ""), rgxFormat)
         If rgxMatch.Success Then
             CreditCardType = RC_Common.Enums_SoltaZo.CardType.VISA
             Return True
         End If
 
         rgxFormat = "^5[1-5][0-9]{14}$"         'Check for MasterCard
-        rgxMatch = Regex.Match(txtCustom.Text.Trim(), rgxFormat)
+        rgxMatch = Regex.Match(txtCustom.Text.Trim().Replace("-", "").Replace(" ", ""), rgxFormat)
         If rgxMatch.Success Then
             CreditCardType = RC_Common.Enums_SoltaZo.CardType.Master
             Return True
         End If
 
         rgxFormat = "^3[47][0-9]{13}$"         'Check for American Express
-        rgxMatch = Regex.Match(txtCustom.Text.Trim(), rgxFormat)
+        rgxMatch = Regex.Match(txtCustom.Text.Trim().Replace("-", "").Replace(" ", ""), rgxFormat)
         If rgxMatch.Success Then
             CreditCardType = RC_Common.Enums_SoltaZo.CardType.Amex
             Return True
         End If
 
         rgxFormat = "^6(?:011|5[0-9]{2})[0-9]{12}$"         'Check for Discover
-        rgxMatch = Regex.Match(txtCustom.Text.Trim(), rgxFormat)
+        rgxMatch = Regex.Match(txtCustom.Text.Trim().Replace("-", "").Replace(" ", ""), rgxFormat)
         If rgxMatch.Success Then
             CreditCardType = RC_Common.Enums_SoltaZo.CardType.Discover
             Return True
@@ -496,7 +496,7 @@ Partial Public Class ucTextBox
         Dim strRegexExpression As String
         Dim rgxMatch As Match
 
-        strRegexExpression = "[A-Z,a-z,0-9,-,_]{5,50}$"
+        strRegexExpression = "^[A-Z,a-z,0-9,-,_]{5,50}$"
         rgxMatch = Regex.Match(Me.txtCustom.Text, strRegexExpression)
 
         If rgxMatch.Success Then
@@ -605,7 +605,7 @@ Partial Public Class ucTextBox
         Dim strRegexExpression As String
         Dim rgxMatch As Match
 
-        strRegexExpression = "\d+(\.\d{1,2})?"
+        strRegexExpression = "^\d+(\.\d{1,2})?$"
         rgxMatch = Regex.Match(Me.txtCustom.Text, strRegexExpression)
 
         If rgxMatch.Success Then
