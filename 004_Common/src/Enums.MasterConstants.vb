@@ -1816,7 +1816,7 @@ Public Class Enums_SoltaZo
         ''' extensions, not a single extension. A check against it has to split on commas and
         ''' compare the file's extension, dot included, without regard to case.
         ''' </summary>
-        <Description(".ADE,.ADP,.ASD,.ASF,.ASX,.BAS,.BAT,.CHM,.CIL,.CLASS,.CMD,.COM,.CPL,.CRT,.DAT,.DLL,.DOT,.EML,.EXE,>HCP,.HLP,.HTA,.HTE,.HTM,.HTML,.INF,.JS,.JSE,.LNK,.MDA,.MDB,.MDE,.MDW,.MSC,.MSI,.MSP,.NWS,.OCX,.PIF,.PL,.PM,.POT,.PPS,.PPT,.REG,.RTF,.SCR,.SCT,.SHB,.SHS,.SYS,.VB,.VBE,.VBS,.VCF,.WMD,.WMS,.WMZ,.WSC,.WSF,.WSH,.XLT,.XLW,.ZLB")>
+        <Description(".ADE,.ADP,.ASD,.ASF,.ASX,.BAS,.BAT,.CHM,.CIL,.CLASS,.CMD,.COM,.CPL,.CRT,.DAT,.DLL,.DOT,.EML,.EXE,.HCP,.HLP,.HTA,.HTE,.HTM,.HTML,.INF,.JS,.JSE,.LNK,.MDA,.MDB,.MDE,.MDW,.MSC,.MSI,.MSP,.NWS,.OCX,.PIF,.PL,.PM,.POT,.PPS,.PPT,.REG,.RTF,.SCR,.SCT,.SHB,.SHS,.SYS,.VB,.VBE,.VBS,.VCF,.WMD,.WMS,.WMZ,.WSC,.WSF,.WSH,.XLT,.XLW,.ZLB")>
         Excluded = 13
 
     End Enum
