@@ -1,10 +1,10 @@
 Public Class Logic_Logs
     Dim mstrConnectionString As String
-    Private mobjLogic_VerifyAuthenticationTolen As Logic_VerifyAuthenticationToken
+    Private mobjLogic_VerifyAuthenticationToken As Logic_VerifyAuthenticationToken
 
     Public Sub New(pstrConnectionString As String, pobjLogic_VerifyAuthenticationToken As Logic_VerifyAuthenticationToken)
         mstrConnectionString = pstrConnectionString
-        mobjLogic_VerifyAuthenticationTolen = pobjLogic_VerifyAuthenticationToken
+        mobjLogic_VerifyAuthenticationToken = pobjLogic_VerifyAuthenticationToken
     End Sub
 
     Public Function fn_Logs(pobjRequest As Request_Logs) As Result_Logs
@@ -30,7 +30,7 @@ Public Class Logic_Logs
             End If
 
             objLogic_Company = New Logic_Company(mstrConnectionString)
-            strCompanyName = objLogic_Company.fn_Co_GetCompanyName(mobjLogic_VerifyAuthenticationTolen.intCompanyID)
+            strCompanyName = objLogic_Company.fn_Co_GetCompanyName(mobjLogic_VerifyAuthenticationToken.intCompanyID)
 
             'Save ZIP to Disk
             strFilePath = My.Settings.ExcelPath & "\" & "RCLogs_" & Guid.NewGuid.ToString & ".zip"
@@ -49,18 +49,18 @@ Public Class Logic_Logs
 
             With objRequest_SendEmail
                 .Collection_ToEmail = objCollection_ToEmail
-                .Subject = "RC Error Logs - " & strCompanyName & "(" & mobjLogic_VerifyAuthenticationTolen.intCompanyID & ")"
+                .Subject = "RC Error Logs - " & strCompanyName & "(" & mobjLogic_VerifyAuthenticationToken.intCompanyID & ")"
                 .Body = "Please review the attached logs for SoltaZo."
                 .HtmlFormat = True
                 .Attachment = True
                 objCollection_Attachments = New System.Collections.ObjectModel.Collection(Of String)
                 objCollection_Attachments.Add(strFilePath)
                 .Collection_Attachments = objCollection_Attachments
-                .LoginID = mobjLogic_VerifyAuthenticationTolen.strLoginID
-                .CompanyID = mobjLogic_VerifyAuthenticationTolen.intCompanyID
-                .LocationID = mobjLogic_VerifyAuthenticationTolen.intLocationID
+                .LoginID = mobjLogic_VerifyAuthenticationToken.strLoginID
+                .CompanyID = mobjLogic_VerifyAuthenticationToken.intCompanyID
+                .LocationID = mobjLogic_VerifyAuthenticationToken.intLocationID
                 .EmailType = Common.Enums_SoltaZo.EmailType.EmailLogs
-                .PrimaryKey = mobjLogic_VerifyAuthenticationTolen.intUserID
+                .PrimaryKey = mobjLogic_VerifyAuthenticationToken.intUserID
             End With
 
             'Send Email

@@ -3,11 +3,11 @@ Imports HelperLibrary
 
 Public Class Logic_Roles
     Private mstrConnectionString As String
-    Private mobjLogic_VerifyAuthenticationTolen As Logic_VerifyAuthenticationToken
+    Private mobjLogic_VerifyAuthenticationToken As Logic_VerifyAuthenticationToken
 
     Sub New(pstrConnectionString As String, pobjLogic_VerifyAuthenticationToken As Logic_VerifyAuthenticationToken)
         mstrConnectionString = pstrConnectionString
-        mobjLogic_VerifyAuthenticationTolen = pobjLogic_VerifyAuthenticationToken
+        mobjLogic_VerifyAuthenticationToken = pobjLogic_VerifyAuthenticationToken
     End Sub
     Sub New(pstrConnectionString As String)
         mstrConnectionString = pstrConnectionString
@@ -142,7 +142,7 @@ Public Class Logic_Roles
 #Region "Private Subs"
     Private Function fn_Load(pobjRequest As Request_Roles_Load) As Result_Roles_Load
         Dim objResult As New Result_Roles_Load
-        Dim objCollections As Result_Roles_Collections = fn_Roles_Collections(pobjRequest.UserTypeID, pobjRequest.RoleGroup, pobjRequest.USerID, mobjLogic_VerifyAuthenticationTolen.intCompanyID)
+        Dim objCollections As Result_Roles_Collections = fn_Roles_Collections(pobjRequest.UserTypeID, pobjRequest.RoleGroup, pobjRequest.USerID, mobjLogic_VerifyAuthenticationToken.intCompanyID)
         With objResult
             .Col_Roles_Available = objCollections.Col_Roles_Available
             .Col_Roles_Existing = objCollections.Col_Roles_Existing
@@ -159,7 +159,7 @@ Public Class Logic_Roles
         Dim objValue As New Collection(Of Int32)
         Dim objRoleValue As tblValidRCRoleGroup_List
         Dim objTypeValue As tblValidUserType_ListBox
-        If mobjLogic_VerifyAuthenticationTolen.intCompanyID = 1 Then
+        If mobjLogic_VerifyAuthenticationToken.intCompanyID = 1 Then
             objValue.Add(1)
             objValue.Add(2)
             objValue.Add(3)
@@ -198,22 +198,22 @@ Public Class Logic_Roles
             If pobRequest.USerID <> 0 Then
                 objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lUserID = pobRequest.USerID And Permission.lRCRoleID = intRoleID).FirstOrDefault
             Else
-                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lOCID = mobjLogic_VerifyAuthenticationTolen.intCompanyID And Permission.lUserTypeID = CInt(pobRequest.UserTypeID) And Permission.lUserID = 0 And Permission.lRCRoleID = intRoleID).FirstOrDefault
+                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID And Permission.lUserTypeID = CInt(pobRequest.UserTypeID) And Permission.lUserID = 0 And Permission.lRCRoleID = intRoleID).FirstOrDefault
             End If
             If objCheck Is Nothing Then
                 objValue = New tblRCRolePermission_All
                 With objValue
-                    .lOCID = mobjLogic_VerifyAuthenticationTolen.intCompanyID
-                    .lOLID = mobjLogic_VerifyAuthenticationTolen.intLocationID
+                    .lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID
+                    .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
                     .lORID = Nothing
                     .lRCRoleID = intRoleID
                     .lUserID = pobRequest.USerID
                     .lUserTypeID = pobRequest.UserTypeID
-                    .szInsertID = mobjLogic_VerifyAuthenticationTolen.strLoginID
+                    .szInsertID = mobjLogic_VerifyAuthenticationToken.strLoginID
                     .dtInsertDate = Now.ToUniversalTime
                     .dtLastSyncDate = Now.ToUniversalTime
                     .dtLastUpdateDate = Now.ToUniversalTime
-                    .szLastUpdateID = mobjLogic_VerifyAuthenticationTolen.strLoginID
+                    .szLastUpdateID = mobjLogic_VerifyAuthenticationToken.strLoginID
                     .iConcurrencyID = 1
                     .lEditMode = 1
                 End With
@@ -228,14 +228,14 @@ Public Class Logic_Roles
                     objCheck.lEditMode = 1
                     objCheck.dtLastSyncDate = Now.ToUniversalTime
                     objCheck.dtLastUpdateDate = Now.ToUniversalTime
-                    objCheck.szLastUpdateID = mobjLogic_VerifyAuthenticationTolen.strLoginID
+                    objCheck.szLastUpdateID = mobjLogic_VerifyAuthenticationToken.strLoginID
                     blnNeedsUpdate = True
                 End If
 
             End If
         Next
         If blnNeedsUpdate Then objLinq.SubmitChanges()
-        objCollections = fn_Roles_Collections(pobRequest.UserTypeID, pobRequest.RoleGroup, pobRequest.USerID, mobjLogic_VerifyAuthenticationTolen.intCompanyID, True)
+        objCollections = fn_Roles_Collections(pobRequest.UserTypeID, pobRequest.RoleGroup, pobRequest.USerID, mobjLogic_VerifyAuthenticationToken.intCompanyID, True)
         With objResult
             .Col_Roles_Available = objCollections.Col_Roles_Available
             .Col_Roles_Existing = objCollections.Col_Roles_Existing
@@ -255,22 +255,22 @@ Public Class Logic_Roles
             If pobRequest.USerID <> 0 Then
                 objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lUserID = pobRequest.USerID And Permission.lRCRoleID = objRoles.lRCRoleID).FirstOrDefault
             Else
-                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lOCID = mobjLogic_VerifyAuthenticationTolen.intCompanyID And Permission.lUserTypeID = CInt(pobRequest.UserTypeID) And Permission.lUserID = 0 And Permission.lRCRoleID = objRoles.lRCRoleID).FirstOrDefault
+                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID And Permission.lUserTypeID = CInt(pobRequest.UserTypeID) And Permission.lUserID = 0 And Permission.lRCRoleID = objRoles.lRCRoleID).FirstOrDefault
             End If
             If objCheck Is Nothing Then
                 objValue = New tblRCRolePermission_All
                 With objValue
-                    .lOCID = mobjLogic_VerifyAuthenticationTolen.intCompanyID
-                    .lOLID = mobjLogic_VerifyAuthenticationTolen.intLocationID
+                    .lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID
+                    .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
                     .lORID = Nothing
                     .lRCRoleID = objRoles.lRCRoleID
                     .lUserID = pobRequest.USerID
                     .lUserTypeID = pobRequest.UserTypeID
-                    .szInsertID = mobjLogic_VerifyAuthenticationTolen.strLoginID
+                    .szInsertID = mobjLogic_VerifyAuthenticationToken.strLoginID
                     .dtInsertDate = Now.ToUniversalTime
                     .dtLastSyncDate = Now.ToUniversalTime
                     .dtLastUpdateDate = Now.ToUniversalTime
-                    .szLastUpdateID = mobjLogic_VerifyAuthenticationTolen.strLoginID
+                    .szLastUpdateID = mobjLogic_VerifyAuthenticationToken.strLoginID
                     .iConcurrencyID = 1
                     .lEditMode = 3
                 End With
@@ -285,13 +285,13 @@ Public Class Logic_Roles
                     objCheck.lEditMode = 3
                     objCheck.dtLastSyncDate = Now.ToUniversalTime
                     objCheck.dtLastUpdateDate = Now.ToUniversalTime
-                    objCheck.szLastUpdateID = mobjLogic_VerifyAuthenticationTolen.strLoginID
+                    objCheck.szLastUpdateID = mobjLogic_VerifyAuthenticationToken.strLoginID
                     blnNeedsUpdate = True
                 End If
             End If
         Next
         If blnNeedsUpdate Then objLinq.SubmitChanges()
-        objCollections = fn_Roles_Collections(pobRequest.UserTypeID, pobRequest.RoleGroup, pobRequest.USerID, mobjLogic_VerifyAuthenticationTolen.intCompanyID, True)
+        objCollections = fn_Roles_Collections(pobRequest.UserTypeID, pobRequest.RoleGroup, pobRequest.USerID, mobjLogic_VerifyAuthenticationToken.intCompanyID, True)
         With objResult
             .Col_Roles_Available = objCollections.Col_Roles_Available
             .Col_Roles_Existing = objCollections.Col_Roles_Existing
@@ -303,8 +303,8 @@ Public Class Logic_Roles
     Private Function fn_Import(pobjRequest As Request_Roles_Import) As Result_Roles_Update
         Dim objResult As New Result_Roles_Update
         Dim objlinq As New Feat_Roles_DCDataContext(mstrConnectionString)
-        objlinq.procRCRoles_Import(mobjLogic_VerifyAuthenticationTolen.intCompanyID, mobjLogic_VerifyAuthenticationTolen.intLocationID, mobjLogic_VerifyAuthenticationTolen.strLoginID, pobjRequest.USerID)
-        Dim objCollections As Result_Roles_Collections = fn_Roles_Collections(pobjRequest.UserTypeID, pobjRequest.RoleGroup, pobjRequest.USerID, mobjLogic_VerifyAuthenticationTolen.intCompanyID, True)
+        objlinq.procRCRoles_Import(mobjLogic_VerifyAuthenticationToken.intCompanyID, mobjLogic_VerifyAuthenticationToken.intLocationID, mobjLogic_VerifyAuthenticationToken.strLoginID, pobjRequest.USerID)
+        Dim objCollections As Result_Roles_Collections = fn_Roles_Collections(pobjRequest.UserTypeID, pobjRequest.RoleGroup, pobjRequest.USerID, mobjLogic_VerifyAuthenticationToken.intCompanyID, True)
         With objResult
             .Col_Roles_Available = objCollections.Col_Roles_Available
             .Col_Roles_Existing = objCollections.Col_Roles_Existing
