@@ -187,18 +187,18 @@ Public Class Logic_Roles
         Return objResult
     End Function
 
-    Private Function fn_Save(pobRequest As Request_Roles_Save) As Result_Roles_Update
+    Private Function fn_Save(pobjRequest As Request_Roles_Save) As Result_Roles_Update
         Dim objResult As New Result_Roles_Update
         Dim objCollections As Result_Roles_Collections
         Dim objLinq As New Feat_Roles_DCDataContext(mstrConnectionString)
         Dim blnNeedsUpdate As Boolean = False
         Dim objValue As tblRCRolePermission_All
-        For Each intRoleID In pobRequest.Col_Roles
+        For Each intRoleID In pobjRequest.Col_Roles
             Dim objCheck As tblRCRolePermission_All
-            If pobRequest.USerID <> 0 Then
-                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lUserID = pobRequest.USerID And Permission.lRCRoleID = intRoleID).FirstOrDefault
+            If pobjRequest.USerID <> 0 Then
+                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lUserID = pobjRequest.USerID And Permission.lRCRoleID = intRoleID).FirstOrDefault
             Else
-                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID And Permission.lUserTypeID = CInt(pobRequest.UserTypeID) And Permission.lUserID = 0 And Permission.lRCRoleID = intRoleID).FirstOrDefault
+                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID And Permission.lUserTypeID = CInt(pobjRequest.UserTypeID) And Permission.lUserID = 0 And Permission.lRCRoleID = intRoleID).FirstOrDefault
             End If
             If objCheck Is Nothing Then
                 objValue = New tblRCRolePermission_All
@@ -207,8 +207,8 @@ Public Class Logic_Roles
                     .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
                     .lORID = Nothing
                     .lRCRoleID = intRoleID
-                    .lUserID = pobRequest.USerID
-                    .lUserTypeID = pobRequest.UserTypeID
+                    .lUserID = pobjRequest.USerID
+                    .lUserTypeID = pobjRequest.UserTypeID
                     .szInsertID = mobjLogic_VerifyAuthenticationToken.strLoginID
                     .dtInsertDate = Now.ToUniversalTime
                     .dtLastSyncDate = Now.ToUniversalTime
@@ -235,7 +235,7 @@ Public Class Logic_Roles
             End If
         Next
         If blnNeedsUpdate Then objLinq.SubmitChanges()
-        objCollections = fn_Roles_Collections(pobRequest.UserTypeID, pobRequest.RoleGroup, pobRequest.USerID, mobjLogic_VerifyAuthenticationToken.intCompanyID, True)
+        objCollections = fn_Roles_Collections(pobjRequest.UserTypeID, pobjRequest.RoleGroup, pobjRequest.USerID, mobjLogic_VerifyAuthenticationToken.intCompanyID, True)
         With objResult
             .Col_Roles_Available = objCollections.Col_Roles_Available
             .Col_Roles_Existing = objCollections.Col_Roles_Existing
@@ -244,18 +244,18 @@ Public Class Logic_Roles
         End With
         Return objResult
     End Function
-    Private Function fn_Delete(pobRequest As Request_Roles_Delete) As Result_Roles_Update
+    Private Function fn_Delete(pobjRequest As Request_Roles_Delete) As Result_Roles_Update
         Dim objResult As New Result_Roles_Update
         Dim objCollections As Result_Roles_Collections
         Dim objLinq As New Feat_Roles_DCDataContext(mstrConnectionString)
         Dim blnNeedsUpdate As Boolean = False
         Dim objValue As tblRCRolePermission_All
-        For Each objRoles In pobRequest.Col_RolesPermissions
+        For Each objRoles In pobjRequest.Col_RolesPermissions
             Dim objCheck As tblRCRolePermission_All
-            If pobRequest.USerID <> 0 Then
-                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lUserID = pobRequest.USerID And Permission.lRCRoleID = objRoles.lRCRoleID).FirstOrDefault
+            If pobjRequest.USerID <> 0 Then
+                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lUserID = pobjRequest.USerID And Permission.lRCRoleID = objRoles.lRCRoleID).FirstOrDefault
             Else
-                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID And Permission.lUserTypeID = CInt(pobRequest.UserTypeID) And Permission.lUserID = 0 And Permission.lRCRoleID = objRoles.lRCRoleID).FirstOrDefault
+                objCheck = objLinq.tblRCRolePermission_Alls.Where(Function(Permission) Permission.lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID And Permission.lUserTypeID = CInt(pobjRequest.UserTypeID) And Permission.lUserID = 0 And Permission.lRCRoleID = objRoles.lRCRoleID).FirstOrDefault
             End If
             If objCheck Is Nothing Then
                 objValue = New tblRCRolePermission_All
@@ -264,8 +264,8 @@ Public Class Logic_Roles
                     .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
                     .lORID = Nothing
                     .lRCRoleID = objRoles.lRCRoleID
-                    .lUserID = pobRequest.USerID
-                    .lUserTypeID = pobRequest.UserTypeID
+                    .lUserID = pobjRequest.USerID
+                    .lUserTypeID = pobjRequest.UserTypeID
                     .szInsertID = mobjLogic_VerifyAuthenticationToken.strLoginID
                     .dtInsertDate = Now.ToUniversalTime
                     .dtLastSyncDate = Now.ToUniversalTime
@@ -291,7 +291,7 @@ Public Class Logic_Roles
             End If
         Next
         If blnNeedsUpdate Then objLinq.SubmitChanges()
-        objCollections = fn_Roles_Collections(pobRequest.UserTypeID, pobRequest.RoleGroup, pobRequest.USerID, mobjLogic_VerifyAuthenticationToken.intCompanyID, True)
+        objCollections = fn_Roles_Collections(pobjRequest.UserTypeID, pobjRequest.RoleGroup, pobjRequest.USerID, mobjLogic_VerifyAuthenticationToken.intCompanyID, True)
         With objResult
             .Col_Roles_Available = objCollections.Col_Roles_Available
             .Col_Roles_Existing = objCollections.Col_Roles_Existing
