@@ -92,7 +92,7 @@ Partial Public Class Logic_CompanyPasswordRestrictions
             Dim strRules As New System.Text.StringBuilder
 
             objFeat_PasswordRestriction_DCDataContext = New Feat_PasswordRestriction_DCDataContext(mstrConnectionString)
-            Dim col_UserPasswordRstriction = fn_PasswordRestrictions()
+            Dim col_UserPasswordRestriction = fn_PasswordRestrictions()
             Dim col_Rules As List(Of tblValidPasswordOption_All) = (From Rules In objFeat_PasswordRestriction_DCDataContext.tblValidPasswordOption_Alls
                                                                     Where Rules.lPasswordGroup = 3).ToList()
 
@@ -105,10 +105,10 @@ Partial Public Class Logic_CompanyPasswordRestrictions
                 objUserPassword.lPasswordGroup = objtblValidPasswordOption.lPasswordGroup
                 objUserPassword.szRegex = objtblValidPasswordOption.szRegex
 
-                col_UserPasswordRstriction.Add(objUserPassword)
+                col_UserPasswordRestriction.Add(objUserPassword)
             Next
-            If col_UserPasswordRstriction.Count <> 0 Then
-                For Each objUserPasswordRules In col_UserPasswordRstriction
+            If col_UserPasswordRestriction.Count <> 0 Then
+                For Each objUserPasswordRules In col_UserPasswordRestriction
                     If objUserPasswordRules.lPasswordOptionID = PasswordOptions.PasswordDuration Then
                         objResult_PasswordRules.Duration = CInt(objUserPasswordRules.szValue)
                     Else
@@ -119,7 +119,7 @@ Partial Public Class Logic_CompanyPasswordRestrictions
             End If
             With objResult_PasswordRules
                 .Rules = strRules.ToString
-                .Col_Rules = New ObservableCollection(Of ViewPasswordRestriction_All)(From PD In col_UserPasswordRstriction
+                .Col_Rules = New ObservableCollection(Of ViewPasswordRestriction_All)(From PD In col_UserPasswordRestriction
                                                                                       Where PD.lPasswordGroup <> 2)
                 .StatusCode = 1
                 .StatusMessage = "Success"
@@ -152,10 +152,10 @@ Partial Public Class Logic_CompanyPasswordRestrictions
                     Dim regularExpression = PR.szRegex.ToString().Trim()
                     Result = Regex.Match(pstrPassword, regularExpression.Replace("x", PR.szValue)).Success
                 ElseIf PR.lPasswordOptionID = PasswordOptions.PasswordReuseDays Then
-                    Dim objUserPasswowrdDataContext As New UserPasswordHistory_DCDataContext(mstrConnectionString)
+                    Dim objUserPasswordDataContext As New UserPasswordHistory_DCDataContext(mstrConnectionString)
                     Dim HashedPassword As String = System.Web.Security.FormsAuthentication.HashPasswordForStoringInConfigFile(pstrPassword, "SHA1")
-                    Dim col_UserPassword = From Passowrd In objUserPasswowrdDataContext.tblUserPasswordHistory_Lists
-                                           Where Passowrd.lUsersID = pintUserID And Passowrd.sPassword = HashedPassword And Passowrd.dtPasswordHistoryDate >= Now.ToUniversalTime.AddDays(-CInt(PR.szValue))
+                    Dim col_UserPassword = From Password In objUserPasswordDataContext.tblUserPasswordHistory_Lists
+                                           Where Password.lUsersID = pintUserID And Password.sPassword = HashedPassword And Password.dtPasswordHistoryDate >= Now.ToUniversalTime.AddDays(-CInt(PR.szValue))
 
                     If col_UserPassword.Count() > 0 Then
                         With objResult_Status
@@ -166,8 +166,8 @@ Partial Public Class Logic_CompanyPasswordRestrictions
                     End If
                     Result = True
                 ElseIf PR.lPasswordOptionID = PasswordOptions.DoNotChangePwdTwice Then
-                    Dim objUserPasswowrdDataContext As New UserPasswordHistory_DCDataContext(mstrConnectionString)
-                    Dim col_UserPassword = From PasswordHistory In objUserPasswowrdDataContext.tblUserPasswordHistory_Lists
+                    Dim objUserPasswordDataContext As New UserPasswordHistory_DCDataContext(mstrConnectionString)
+                    Dim col_UserPassword = From PasswordHistory In objUserPasswordDataContext.tblUserPasswordHistory_Lists
                                            Where PasswordHistory.lUsersID = pintUserID And PasswordHistory.dtPasswordHistoryDate >= Now.ToUniversalTime.AddDays(-CInt(PR.szValue))
 
                     If col_UserPassword.Count() > 0 Then
@@ -280,13 +280,13 @@ Partial Public Class Logic_CompanyPasswordRestrictions
 
 #Region "Helper Functions"
 
-    Private Function fn_CreateHistoryRecord(ByVal pstrDesctipion As String) As tblCompanyOptionsHistory_All
+    Private Function fn_CreateHistoryRecord(ByVal pstrDescription As String) As tblCompanyOptionsHistory_All
         Dim objNewHistoryItem = New tblCompanyOptionsHistory_All
         With objNewHistoryItem
             .lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID
             .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
             .lCompanyOptionsGroupID = CompanyOptionsGroup.PasswordRestrictions
-            .szDescription = pstrDesctipion
+            .szDescription = pstrDescription
             .dtInsertDate = Now.ToUniversalTime
             .dtLastSyncDate = Now.ToUniversalTime
             .dtLastUpdateDate = Now.ToUniversalTime
