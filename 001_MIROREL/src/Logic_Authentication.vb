@@ -9,7 +9,7 @@ Public Class Logic_Authentication
     Protected ValidAssignmentTypeDC As ValidAssignmentTypeDataContext
     Protected ValidAssignmentStatusDC As ValidAssignmentStatus_DCDataContext
     Protected ValidStateDC As ValidState_DCDataContext
-    Protected ValidSourceDodeDC As ValidationSourceCode_DCDataContext
+    Protected ValidSourceCodeDC As ValidationSourceCode_DCDataContext
 
     Protected ValidDebtorTypeDC As ValidDebtorTypeDataContext
     Protected ValidAddressTypeDC As ValidAddressTypeDataContext
@@ -28,7 +28,7 @@ Public Class Logic_Authentication
     Protected SignupUsersDC As AutoSignupUsers_DCDataContext
     Protected CompanyDC As Company_DCDataContext
     Protected CompanyLocationDC As CompanyLocation_DCDataContext
-    Protected IRepoCompanyLocationRelationshpDC As IRepoCompanyLocationRelationship_DCDataContext
+    Protected IRepoCompanyLocationRelationshipDC As IRepoCompanyLocationRelationship_DCDataContext
     Protected RCClientVersionDC As RCClientVersionController_DCDataContext
     Protected mstrConnectionString As String
 #End Region
@@ -49,7 +49,7 @@ Public Class Logic_Authentication
         ValidAssignmentTypeDC = New ValidAssignmentTypeDataContext(Me.mstrConnectionString)
         ValidAssignmentStatusDC = New ValidAssignmentStatus_DCDataContext(Me.mstrConnectionString)
         ValidStateDC = New ValidState_DCDataContext(Me.mstrConnectionString)
-        ValidSourceDodeDC = New ValidationSourceCode_DCDataContext(Me.mstrConnectionString)
+        ValidSourceCodeDC = New ValidationSourceCode_DCDataContext(Me.mstrConnectionString)
 
         ValidDebtorTypeDC = New ValidDebtorTypeDataContext(Me.mstrConnectionString)
         ValidAddressTypeDC = New ValidAddressTypeDataContext(Me.mstrConnectionString)
@@ -66,7 +66,7 @@ Public Class Logic_Authentication
         SignupUsersDC = New AutoSignupUsers_DCDataContext(Me.mstrConnectionString)
         CompanyDC = New Company_DCDataContext(Me.mstrConnectionString)
         CompanyLocationDC = New CompanyLocation_DCDataContext(Me.mstrConnectionString)
-        IRepoCompanyLocationRelationshpDC = New IRepoCompanyLocationRelationship_DCDataContext(Me.mstrConnectionString)
+        IRepoCompanyLocationRelationshipDC = New IRepoCompanyLocationRelationship_DCDataContext(Me.mstrConnectionString)
         RCClientVersionDC = New RCClientVersionController_DCDataContext(Me.mstrConnectionString)
     End Sub
 
@@ -1158,7 +1158,7 @@ Public Class Logic_Authentication
         tblCompany_ListBox.szCompanyName = "All Transport Companies"
         objResult_Authenticate.Col_TransportCompanies.Insert(0, tblCompany_ListBox)
 
-        Dim BrivanoCompanyID_Entity = (From IRepoCompanyLocationRelationship In IRepoCompanyLocationRelationshpDC.tblIRepoCompanyLocationRelationship_Alls
+        Dim BrivanoCompanyID_Entity = (From IRepoCompanyLocationRelationship In IRepoCompanyLocationRelationshipDC.tblIRepoCompanyLocationRelationship_Alls
                                       Where IRepoCompanyLocationRelationship.lOCID = Convert.ToInt32(objResult_Authenticate.CompanyID)).Select(Function(IRepoCompanyLocationRelationship) IRepoCompanyLocationRelationship.lBrivaNoCompanyID)
 
 
@@ -1176,11 +1176,11 @@ Public Class Logic_Authentication
         objResult_Authenticate.Col_Vendors.Insert(0, tblCompany_ListBox)
 
         'LoadAssignmentType for primary tab
-        Dim qryAssigmentType = (From AssigmentType In ValidAssignmentTypeDC.tblValidAssignmentType_ListBoxes
-                                Order By AssigmentType.iSequence
-                                Select AssigmentType)
+        Dim qryAssignmentType = (From AssignmentType In ValidAssignmentTypeDC.tblValidAssignmentType_ListBoxes
+                                Order By AssignmentType.iSequence
+                                Select AssignmentType)
 
-        objResult_Authenticate.Col_AssignmentTypes = New ObservableCollection(Of tblValidAssignmentType_ListBox)(qryAssigmentType)
+        objResult_Authenticate.Col_AssignmentTypes = New ObservableCollection(Of tblValidAssignmentType_ListBox)(qryAssignmentType)
 
         Dim objModelValidationEntity As New Model_Validation
 
@@ -1190,11 +1190,11 @@ Public Class Logic_Authentication
         objResult_Authenticate.Col_AssignmentTypes.Insert(0, tblValidAssignmentType_ListBox)
 
         'LoadAssignmentStatus for primary tab
-        Dim qryAssigmentStatus = (From AssigmentStatus In ValidAssignmentStatusDC.tblValidAssignmentStatus_ListBoxes
-                                Order By AssigmentStatus.iSequence
-                                Select AssigmentStatus)
+        Dim qryAssignmentStatus = (From AssignmentStatus In ValidAssignmentStatusDC.tblValidAssignmentStatus_ListBoxes
+                                Order By AssignmentStatus.iSequence
+                                Select AssignmentStatus)
 
-        objResult_Authenticate.Col_AssignmentStatus = New ObservableCollection(Of tblValidAssignmentStatus_ListBox)(qryAssigmentStatus)
+        objResult_Authenticate.Col_AssignmentStatus = New ObservableCollection(Of tblValidAssignmentStatus_ListBox)(qryAssignmentStatus)
 
         Dim tblValidAssignmentStatus_ListBox As New tblValidAssignmentStatus_ListBox
         tblValidAssignmentStatus_ListBox.lAssignmentStatusID = -1
@@ -1203,7 +1203,7 @@ Public Class Logic_Authentication
         objResult_Authenticate.Col_AssignmentStatus.Insert(0, tblValidAssignmentStatus_ListBox)
 
         'LoadSourceType for primary tab
-        Dim SourceType = (From SourceCode In ValidSourceDodeDC.tblValidSourceCode_ListBoxes
+        Dim SourceType = (From SourceCode In ValidSourceCodeDC.tblValidSourceCode_ListBoxes
                                 Order By SourceCode.lOriginSourceCode
                                 Select SourceCode)
 
