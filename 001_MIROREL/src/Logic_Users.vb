@@ -1130,8 +1130,8 @@ Partial Public Class Logic_Users
 
         ' Validation rules when disabling a user (go a head if you enabling the user).
         Dim objViewAssignmentOverviewList_DCDataContext As New ViewAssignmentOverviewList_DCDataContext(mstrConnectionString)
-        IQueryable_Assignments = From Assingments In objViewAssignmentOverviewList_DCDataContext.viewAssignmentOverviewList_Users
-                                 Where Assingments.lUsersID = pintUserID
+        IQueryable_Assignments = From Assignments In objViewAssignmentOverviewList_DCDataContext.viewAssignmentOverviewList_Users
+                                 Where Assignments.lUsersID = pintUserID
 
         ' No disable for users with active assignments.
         If IQueryable_Assignments.Count <> 0 Then
