@@ -21,8 +21,8 @@ Partial Public Class Logic_MainMenu
                                   Join Role In RolePermissionsDC.GetTable(Of tblRole_All)() On Role.lRolesID Equals RolePermission.lRolesID
                                   Where Role.lCompanyID = intCompanyID
                                   Select RolePermission.lPermissionTypeID, RolePermission.lPermissionsID).ToList
-            Dim intGroups As Integer() = (From Permission In colPermissions Where Permission.lPermissionTypeID = Enums_SoltaZo.PermissionType.WebListbarGroup Select CInt(Permission.lPermissionsID)).ToArray
-            Dim intItems As Integer() = (From Permission In colPermissions Where Permission.lPermissionTypeID = Enums_SoltaZo.PermissionType.WebListbarItem Select CInt(Permission.lPermissionsID)).ToArray
+            Dim intGroups As Integer() = (From Permission In colPermissions Where Permission.lPermissionTypeID = Enums_SoltaZo.PermissionType.WebListbarGroup Select Permission.lPermissionsID).ToArray
+            Dim intItems As Integer() = (From Permission In colPermissions Where Permission.lPermissionTypeID = Enums_SoltaZo.PermissionType.WebListbarItem Select Permission.lPermissionsID).ToArray
 
             objResult.Col_Model_ListBarGroup = New ObservableCollection(Of Model_ListBarGroup)(
                 From ListBarGroup In RolePermissionsDC.GetTable(Of tblWebListBarGroup_All)()
