@@ -1182,8 +1182,6 @@ Public Class Logic_Authentication
 
         objResult_Authenticate.Col_AssignmentTypes = New ObservableCollection(Of tblValidAssignmentType_ListBox)(qryAssignmentType)
 
-        Dim objModelValidationEntity As New Model_Validation
-
         Dim tblValidAssignmentType_ListBox As New tblValidAssignmentType_ListBox
         tblValidAssignmentType_ListBox.lAssignmentTypeID = 0
         tblValidAssignmentType_ListBox.szAssignmentTypeName = "All Assignment Types"

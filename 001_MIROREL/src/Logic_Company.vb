@@ -118,7 +118,6 @@ Public Class Logic_Company
     Public Function fn_Co_CompanyBalance_Load(pintCompanyID As Integer) As Result_CompanyBalance_Load
         Dim objResult As New Result_CompanyBalance_Load
         Try
-            Dim intBillOCID As String = String.Empty
             Dim rcb_TB As New TransactionBillingCompany_DCDataContext(mstrConnectionString)
 
             Dim objQuery = (From TransactionBillingCompany In rcb_TB.tblTransactionBillingCompany_Balances

@@ -18,8 +18,6 @@ Public Class Logic_UserPermissions
     ''' CDbl throws.
     ''' </summary>
     Public Function fn_UP_Load(pstrRoleID As String, pcolPermissionRequests As ObservableCollection(Of PermissionRequest)) As ObservableCollection(Of PermissionResult)
-        Dim strEnabledPermissionsID As New StringBuilder
-        Dim strEnabledPermissionTypeID As New StringBuilder
         Dim colPermissionResults As New ObservableCollection(Of PermissionResult)
         ' With no requests both arrays are empty (Count - 1 = -1 gives length 0), so nothing
         ' matches and an empty collection is returned.

@@ -382,7 +382,6 @@ Public Class Result_RepoRoute
             Try
                 strMessage = value
             Catch ex As Exception
-                Dim i As Integer = 0
             End Try
         End Set
     End Property

@@ -103,7 +103,6 @@ Public Class sproc_ProviderControlApprove
     'PROCEDURES ********************************************************************************************************************
 
     Public Function Update(lOCID As Integer, Range As String, lUsersID As Integer, szName As String, bytMode As Integer) As Boolean
-        Dim myReturnValue As Integer = -0
         Dim result As Boolean = False
         Dim msg As String = Nothing
         Try

@@ -92,7 +92,6 @@ Public Class sproc_ProviderControlTaxIDApprove
     'PROCEDURES ********************************************************************************************************************
 
     Public Function Update(lOCID As Integer, Range As String, lUsersID As Integer, bytMode As Integer) As Boolean
-        Dim myReturnValue As Integer = -0
         Dim result As Boolean = False
         Dim msg As String = Nothing
         Try
