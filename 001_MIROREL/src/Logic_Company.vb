@@ -503,13 +503,13 @@ Public Class Logic_Company
 
         Dim intNewID As Integer
         Select Case pobjRequest_Company_Save.EditMode
-            Case 1
+            Case EditMode.Add
                 objCompany = New tblCompany_ALL
                 objCompanyLocation = New tblCompanyLocation_All
                 objPerson = New tblPerson_ALL
                 objPersonPhoneNumber = New tblPersonPhoneNumber_ALL
                 objCompanyImage = New tblCompanyImage
-            Case 2
+            Case EditMode.Update
                 Dim ObjCompanyQuery = (From Company In dcCompany.tblCompany_ALLs
                           Where Company.lCompanyID = pobjRequest_Company_Save.Company.lCompanyID
                           Select Company).FirstOrDefault
@@ -680,7 +680,7 @@ Public Class Logic_Company
         End With
 
         Select Case pobjRequest_Company_Save.EditMode
-            Case 1
+            Case EditMode.Add
                 intNewID = dcPDSASQL.procPDSANextID("tblCompany")
 
                 With objCompany
@@ -795,7 +795,7 @@ Public Class Logic_Company
                     Dim objLogic_CompanyLocation As New Logic_Location(mstrConnectionString)
 
                     objLocationRequest.CompanyLocation = New tblCompanyLocation_All
-                    objLocationRequest.EditMode = 1
+                    objLocationRequest.EditMode = EditMode.Add
                     objLocationRequest.CompanyID = objCompany.lCompanyID
                     With objLocationRequest.CompanyLocation
                         .szLocationName = objCompany.szCompanyName + " " + objCompany.szCity
@@ -838,7 +838,7 @@ Public Class Logic_Company
 
                     End If
                 End If
-            Case 2
+            Case EditMode.Update
                 dcCompany.SubmitChanges()
                 dcPerson.SubmitChanges()
                 dcPersonPhoneNumber.SubmitChanges()

@@ -130,7 +130,7 @@ Public Class Logic_CompanyDNUL
         ' EditMode 1 flags the vendor and EditMode 3 clears the flag. Any other value returns
         ' StatusCode 0 before anything is written or reloaded.
         Select Case pobjRequest_Company_DNUL_Save.EditMode
-            Case 1
+            Case Common.Enums_SoltaZo.EditMode.Add
                 ' An existing row is flagged again with the new note, and its insert fields are
                 ' left unchanged.
                 If objOutsourceDoNotUse IsNot Nothing Then
@@ -162,7 +162,7 @@ Public Class Logic_CompanyDNUL
                     End With
                     odcOutsourceDoNotUseList.tblOutsourceDoNotUseList_ALLs.InsertOnSubmit(objNewDoNotUseVendor)
                 End If
-            Case 3
+            Case Common.Enums_SoltaZo.EditMode.Delete
                 If objOutsourceDoNotUse IsNot Nothing Then
                     With objOutsourceDoNotUse
                         ' Clearing keeps the row and its note and only sets bytDisabled to 0. A

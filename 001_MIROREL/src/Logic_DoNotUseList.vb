@@ -66,7 +66,7 @@ Partial Public Class Logic_DoNotUseList
 
             Dim dcDoNotUse As New RCAgentDNU_DCDataContext(mstrConnectionString)
 
-            If pobjRequest.EditMode = 1 Then
+            If pobjRequest.EditMode = Common.Enums_SoltaZo.EditMode.Add Then
 
                 For Each intAgentID As Int32 In pobjRequest.Col_Agents
 
@@ -94,7 +94,7 @@ Partial Public Class Logic_DoNotUseList
 
                 dcDoNotUse.SubmitChanges()
 
-            ElseIf pobjRequest.EditMode = 3 Then
+            ElseIf pobjRequest.EditMode = Common.Enums_SoltaZo.EditMode.Delete Then
 
                 For Each intAgentID As Int32 In pobjRequest.Col_Agents
 

@@ -59,7 +59,7 @@ Public Class Logic_Location
     Public Function fn_CL_CompanyLocation_Save(ByVal pobjLogic_VerifyAuthentication As Logic_VerifyAuthenticationToken, ByVal pobjRequest_CompanyLocation_Save As Request_CompanyLocation_Save) As Result_CompanyLocation_Save
         Dim objResult As New Result_CompanyLocation_Save
         Try
-            If pobjRequest_CompanyLocation_Save.EditMode <> 1 Then
+            If pobjRequest_CompanyLocation_Save.EditMode <> EditMode.Add Then
                 With objResult
                     .StatusCode = 0
                     .StatusMessage = "Edit mode was not valid"
