@@ -206,8 +206,8 @@ Public Class ucMultiSelect
 
                             If sel.Trim = itmVal Then
                                 'this is the one to select
-                                Dim pInfectedItm As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
-                                pInfectedItm.SetValue(itm, True, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
+                                Dim pInfoIsSelected As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
+                                pInfoIsSelected.SetValue(itm, True, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
                             End If
                         Next
                     End If
@@ -239,10 +239,10 @@ Public Class ucMultiSelect
             If Not IsNothing(lbCustom.ItemsSource) Then
                 If Col_Full.Count > 1 Then
                     For Each itm In Col_Full
-                        Dim pInfectedItm As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
+                        Dim pInfoIsSelected As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
                         ' Every item is deselected through its own IsSelected property, which the
                         ' container bindings follow.
-                        pInfectedItm.SetValue(itm, False, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
+                        pInfoIsSelected.SetValue(itm, False, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
                         Dim blnBreak As Integer = 0
                     Next
                     Me.tbText.Text = ""
@@ -559,8 +559,8 @@ Public Class ucMultiSelect
         Try
             blnChangingSelections = True
             For Each itm In Col_Full
-                Dim pInfectedItm As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
-                pInfectedItm.SetValue(itm, False, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
+                Dim pInfoIsSelected As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
+                pInfoIsSelected.SetValue(itm, False, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
             Next
             ' Restoring the full list makes items hidden by a filter visible again after the bulk
             ' change.
@@ -583,8 +583,8 @@ Public Class ucMultiSelect
         Try
             blnChangingSelections = True
             For Each itm In Col_Full
-                Dim pInfectedItm As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
-                pInfectedItm.SetValue(itm, True, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
+                Dim pInfoIsSelected As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
+                pInfoIsSelected.SetValue(itm, True, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
             Next
             Col_Filtered = New System.Collections.ObjectModel.ObservableCollection(Of Object)(Col_Full)
             lbCustom.ItemsSource = Col_Filtered
