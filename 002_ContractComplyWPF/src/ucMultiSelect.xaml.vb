@@ -283,16 +283,16 @@ Public Class ucMultiSelect
             ' current template in place.
             If _DisplayMemberPath <> String.Empty Then
                 'Set the DisplayMemberPath as requested by the owner
-                Dim Foo As System.Text.StringBuilder = New StringBuilder()
-                Foo.Append("<DataTemplate ")
-                Foo.Append("xmlns=""http://schemas.microsoft.com/winfx/2006/xaml/presentation"" ")
-                Foo.Append("xmlns:x=""http://schemas.microsoft.com/winfx/2006/xaml"" >")
+                Dim sbDataTemplate As System.Text.StringBuilder = New StringBuilder()
+                sbDataTemplate.Append("<DataTemplate ")
+                sbDataTemplate.Append("xmlns=""http://schemas.microsoft.com/winfx/2006/xaml/presentation"" ")
+                sbDataTemplate.Append("xmlns:x=""http://schemas.microsoft.com/winfx/2006/xaml"" >")
                 ' The path is pasted into the markup as-is, so it must be a plain binding path
                 ' with no quotes or braces, or Parse throws here. The name chkSelected is what the
                 ' LostFocus handlers test for.
-                Foo.Append("<CheckBox x:Name=""chkSelected"" IsChecked=""{Binding RelativeSource={RelativeSource AncestorType=ListBoxItem}, Path=IsSelected, Mode=TwoWay}"" Content=""{Binding " & _DisplayMemberPath & "}"" />")
-                Foo.Append("</DataTemplate>")
-                lbCustom.ItemTemplate = XamlReader.Parse(Foo.ToString)
+                sbDataTemplate.Append("<CheckBox x:Name=""chkSelected"" IsChecked=""{Binding RelativeSource={RelativeSource AncestorType=ListBoxItem}, Path=IsSelected, Mode=TwoWay}"" Content=""{Binding " & _DisplayMemberPath & "}"" />")
+                sbDataTemplate.Append("</DataTemplate>")
+                lbCustom.ItemTemplate = XamlReader.Parse(sbDataTemplate.ToString)
             End If
         End Set
     End Property
