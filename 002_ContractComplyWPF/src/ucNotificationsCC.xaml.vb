@@ -57,31 +57,31 @@ Public Class ucNotificationsCC
         Me.Visibility = Windows.Visibility.Visible
 
         ' Opacity Animation
-        Dim widthAnimationIn As New Animation.DoubleAnimation
-        widthAnimationIn.[From] = 0
-        widthAnimationIn.[To] = 1
-        widthAnimationIn.Duration = New Duration(TimeSpan.FromMilliseconds(250))
+        Dim opacityAnimation As New Animation.DoubleAnimation
+        opacityAnimation.[From] = 0
+        opacityAnimation.[To] = 1
+        opacityAnimation.Duration = New Duration(TimeSpan.FromMilliseconds(250))
         ' The first half of the 250 ms (125 ms) speeds up; the rest runs at constant speed.
-        widthAnimationIn.AccelerationRatio = 0.5
+        opacityAnimation.AccelerationRatio = 0.5
         ' A new opacity animation replaces any fade still running on this control.
-        Me.BeginAnimation(OpacityProperty, widthAnimationIn)
+        Me.BeginAnimation(OpacityProperty, opacityAnimation)
 
     End Sub
 
     Private Sub sub_Not_AnimateOut()
 
         ' Opacity Animation
-        Dim widthAnimationIn As New Animation.DoubleAnimation
-        widthAnimationIn.[From] = 1
-        widthAnimationIn.[To] = 0
-        widthAnimationIn.Duration = New Duration(TimeSpan.FromMilliseconds(250))
-        widthAnimationIn.AccelerationRatio = 0.5
+        Dim opacityAnimation As New Animation.DoubleAnimation
+        opacityAnimation.[From] = 1
+        opacityAnimation.[To] = 0
+        opacityAnimation.Duration = New Duration(TimeSpan.FromMilliseconds(250))
+        opacityAnimation.AccelerationRatio = 0.5
 
         ' Make Hidden once the fade has finished
-        AddHandler widthAnimationIn.Completed, Sub(s, ev)
+        AddHandler opacityAnimation.Completed, Sub(s, ev)
                                                    If Not boolisExpanded Then Me.Visibility = Windows.Visibility.Hidden
                                                End Sub
-        Me.BeginAnimation(OpacityProperty, widthAnimationIn)
+        Me.BeginAnimation(OpacityProperty, opacityAnimation)
 
     End Sub
 
