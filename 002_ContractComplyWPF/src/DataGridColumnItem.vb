@@ -29,8 +29,6 @@ Public Class DataGridColumnItem
         Dim sourceItem As DataGridColumnItem = TryCast(dropInfo.Data, DataGridColumnItem)
         Dim targetItem As DataGridColumnItem = TryCast(dropInfo.TargetItem, DataGridColumnItem)
 
-        Dim j As Integer = 0
-
     End Sub
 
     Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged

@@ -81,7 +81,6 @@ Class MainWindowCC
             CCSharedLibrary.MainMenu.sub_Mm_Load()
 
         Catch ex As Exception
-            Dim intError As Integer = 0
             CustomMessageBox.Show(CCSharedLibrary.ServiceError(Me.GetType().FullName, Reflection.MethodBase.GetCurrentMethod().Name, ex.StackTrace.ToString(), ex.Message.ToString()), "Error", MessageBoxButton.OK, MessageBoxImage.Error)
         End Try
 

@@ -177,7 +177,6 @@ Public Class ucMenuCC
 
     Friend Sub sb_MM_OpenPage(pintListBarItemID As RC_Common.Enums_SoltaZo.RCListbarItem, pstrTitle As String)
         Dim objNewPage As New Page
-        Dim intHist As Integer
 
         Try
             ' Only CurrentVendorList maps to a page. Any other id navigates to the blank Page
@@ -185,7 +184,6 @@ Public Class ucMenuCC
             Select Case pintListBarItemID
                 Case RC_Common.Enums_SoltaZo.RCListbarItem.CurrentVendorList
                     objNewPage = New pgVendorMaintenance
-                    intHist = 0
             End Select
 
             ' A blank title falls back to the enum's description.
@@ -197,7 +195,6 @@ Public Class ucMenuCC
             SetPageTitle = pstrTitle
             MainFrame.Navigate(objNewPage)
         Catch ex As Exception
-            intHist = 0
             CustomMessageBox.Show(ServiceError(Me.GetType.FullName, System.Reflection.MethodBase.GetCurrentMethod.Name, ex.StackTrace.ToString, ex.Message.ToString), "Error", MessageBoxButton.OK, MessageBoxImage.Error)
         End Try
     End Sub

@@ -243,7 +243,6 @@ Public Class ucMultiSelect
                         ' Every item is deselected through its own IsSelected property, which the
                         ' container bindings follow.
                         pInfoIsSelected.SetValue(itm, False, System.Reflection.BindingFlags.Default, Nothing, Nothing, Nothing)
-                        Dim blnBreak As Integer = 0
                     Next
                     Me.tbText.Text = ""
                     ToolTipService.SetToolTip(Me, Nothing)
