@@ -43,8 +43,8 @@ Public Class HelperWindowCC
         ' sizes to content and locks resizing later.
         Select Case mintWindowState
             Case 2
-                Me.MinHeight = Convert.ToDouble(CCSharedLibrary.SoltaZoHeight)
-                Me.MinWidth = Convert.ToDouble(CCSharedLibrary.SoltaZoWidth)
+                Me.MinHeight = CCSharedLibrary.SoltaZoHeight
+                Me.MinWidth = CCSharedLibrary.SoltaZoWidth
             Case 1
                 Me.SizeToContent = SizeToContent.WidthAndHeight
                 mboolNoResize = True

@@ -38,7 +38,7 @@ Public Class ucButtonAdd
             If boolEnabled Then
                 Me.grdMain.Opacity = 1
             Else
-                Me.grdMain.Opacity = CDbl(CCSharedLibrary.Opacity)
+                Me.grdMain.Opacity = CCSharedLibrary.Opacity
 
             End If
         End Set
