@@ -79,7 +79,7 @@ Partial Public Class ucMenuCC
 
                 ' Only this group asks the service for a value before opening. Every other link
                 ' opens its URL as it stands.
-                If objModel_ListBarGroup.ListBarGroupID = 130 Then
+                If objModel_ListBarGroup.ListBarGroupID = Enums_SoltaZo.RCListbarGroup.MBSIQ Then
 
                     ' The inner Try catches every exception, so the busy flag below is always
                     ' cleared.

@@ -60,7 +60,7 @@ Public Class ucMenuCC
             MenuDocking()
 
             ' The refresh time is stamped in UTC.
-            txtRefreshDate.Text = FormatString(Now.ToUniversalTime, 4)
+            txtRefreshDate.Text = FormatString(Now.ToUniversalTime, DateFormat.ShortTime)
             wrpRefresh.Visibility = Windows.Visibility.Visible
             biMenu.IsBusy = False
 
