@@ -6,7 +6,7 @@ Imports MIROREL
 Imports Xunit
 
 ''' <summary>
-''' Issue 8: sign-in and tokens through the hosted CC_V1 (Authenticate, Impersonate, AdminChallenge, ForgotPassword,
+''' Sign-in and tokens through the hosted CC_V1 (Authenticate, Impersonate, AdminChallenge, ForgotPassword,
 ''' GetPasswordRules, NewPassword, AuthenticationToken_Save, AuthenticationToken, AuthenticationToken_Validate). Each test
 ''' seeds its own company and users (IDs 8000-8999, login IDs starting "t8"); passwords are stored, and sent, as the
 ''' SHA1 hex FormsAuthentication gives, which is what Logic_Authentication compares.
