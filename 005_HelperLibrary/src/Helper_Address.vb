@@ -69,18 +69,18 @@ Public Class Helper_Address
 
             ' A non-numeric coordinate becomes 0 instead of raising an error.
             Dim dblLat1 As Double = CType(If(IsNumeric(pstrLat1), pstrLat1, 0), Double)
-            Dim dblLat2 As Double = CType(If(IsNumeric(pstrLong1), pstrLong1, 0), Double)
-            Dim dblLon1 As Double = CType(If(IsNumeric(pstrLat2), pstrLat2, 0), Double)
+            Dim dblLon1 As Double = CType(If(IsNumeric(pstrLong1), pstrLong1, 0), Double)
+            Dim dblLat2 As Double = CType(If(IsNumeric(pstrLat2), pstrLat2, 0), Double)
             Dim dblLon2 As Double = CType(If(IsNumeric(pstrLong2), pstrLong2, 0), Double)
 
             ' Theta is the second argument minus the fourth, so those two are used as the
             ' longitudes.
-            Dim dblTheta As Double = dblLat2 - dblLon2
-            decDist = Math.Sin(Degree2Radius(dblLat1)) * Math.Sin(Degree2Radius(dblLon1)) + Math.Cos(Degree2Radius(dblLat1)) * Math.Cos(Degree2Radius(dblLon1)) * Math.Cos(Degree2Radius(dblTheta))
+            Dim dblTheta As Double = dblLon1 - dblLon2
+            decDist = Math.Sin(Degree2Radian(dblLat1)) * Math.Sin(Degree2Radian(dblLat2)) + Math.Cos(Degree2Radian(dblLat1)) * Math.Cos(Degree2Radian(dblLat2)) * Math.Cos(Degree2Radian(dblTheta))
             ' A NaN or out-of-range result cannot be stored in the Decimal, so the catch returns
             ' 0.
             decDist = Math.Acos(decDist)
-            decDist = Radius2Degree(decDist)
+            decDist = Radian2Degree(decDist)
             ' One degree is 60 nautical miles, and 60 * 1.1515 gives 69.09 statute miles.
             decDist = decDist * 60 * 1.1515
         Catch ex As Exception
@@ -231,10 +231,10 @@ Public Class Helper_Address
     End Function
 
 
-    Private Function Degree2Radius(ByVal Deg As Double) As Double
+    Private Function Degree2Radian(ByVal Deg As Double) As Double
         Return (Deg * Math.PI) / 180
     End Function
-    Private Function Radius2Degree(ByVal Rad As Double) As Double
+    Private Function Radian2Degree(ByVal Rad As Double) As Double
         Return (Rad / Math.PI) * 180
     End Function
 End Class
