@@ -144,7 +144,7 @@ Public Class Helper_Address
     Public Function fn_HA_ComputeDistance(ByVal pstrZipCod1 As String, ByVal pstrZipCod2 As String) As Double
         ' Starts at 99999 so that an unmatched zip reports 99999 instead of the 0 returned for
         ' empty input.
-        Dim decDist As Decimal = CType(99999, Decimal)
+        Dim decDist As Decimal = 99999
 
         Try
 
@@ -160,13 +160,13 @@ Public Class Helper_Address
                 pstrZipCod2 = pstrZipCod2.Substring(0, 5)
                 If IsNumeric(pstrZipCod1) = True AndAlso IsNumeric(pstrZipCod2) = True Then
                     Dim intRslt1, intRslt2 As Integer
-                    intRslt1 = CType(0, Integer)
-                    intRslt2 = CType(0, Integer)
+                    intRslt1 = 0
+                    intRslt2 = 0
 
-                    Dim strLat1 As String = CType(0, String)
-                    Dim strLong1 As String = CType(0, String)
-                    Dim strLat2 As String = CType(0, String)
-                    Dim strLong2 As String = CType(0, String)
+                    Dim strLat1 As String = "0"
+                    Dim strLong1 As String = "0"
+                    Dim strLat2 As String = "0"
+                    Dim strLong2 As String = "0"
                     ' If a lookup throws, its result stays 0 and the distance stays 99999.
                     Try
                         'Get LAt/Long for the first Zip code
@@ -185,9 +185,7 @@ Public Class Helper_Address
 
 
                     If intRslt1 <> 0 AndAlso intRslt2 <> 0 Then
-                        Dim dblDist As Double = CType(0, Double)
-                        dblDist = fn_HA_ComputeDistance(strLat1, strLong1, strLat2, strLong2)
-                        decDist = CType(dblDist, Decimal)
+                        decDist = CType(fn_HA_ComputeDistance(strLat1, strLong1, strLat2, strLong2), Decimal)
                     End If
                 End If
             End If
@@ -227,7 +225,7 @@ Public Class Helper_Address
         End Try
 
         ' 0 means the state was not found.
-        Return CInt(0)
+        Return 0
     End Function
 
 
