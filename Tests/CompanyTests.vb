@@ -17,7 +17,7 @@ Public Class CompanyTests
 
     Private Shared Function NewCompany(pstrToken As String, pstrName As String) As MIROREL.Request_Company_Save
         Return New MIROREL.Request_Company_Save With {
-            .AuthenticationToken = pstrToken, .EditMode = 1, .AddressCheck = True,
+            .AuthenticationToken = pstrToken, .EditMode = Common.Enums_SoltaZo.EditMode.Add, .AddressCheck = True,
             .Company = New MIROREL.tblCompany_ALL With {.szCompanyName = pstrName, .lCompanyTypeID = 8, .szAddress1 = "1 Rodeo Dr", .szAddress2 = "Suite 2",
                 .szCity = "Beverly Hills", .lStateID = 2, .szZipcode = "90210", .sMainAreaCode = "310", .sMainPhoneNumber = "5550100"},
             .Person = New MIROREL.tblPerson_ALL With {.szFirstName = "Ann", .szLastName = "Lee", .szEmailAddress = "ann@example.com"},
@@ -63,7 +63,7 @@ Public Class CompanyTests
 
         Dim objRequest = NewCompany(strToken, "T9 Updated")
         With objRequest
-            .EditMode = 2 : .AddressCheck = False
+            .EditMode = Common.Enums_SoltaZo.EditMode.Update : .AddressCheck = False
             .Company.lCompanyID = 9103 : .Company.szAddress1 = "5 Ocean Dr" : .Company.szCity = "Miami" : .Company.lStateID = 28 : .Company.szZipcode = "33101"
             .Person.lPersonID = 9103 : .Person.szFirstName = "Bo" : .PersonPhoneNumber.lPersonPhoneNumberID = 9103
         End With
@@ -101,7 +101,7 @@ Public Class CompanyTests
     <Fact>
     Public Sub UpdateOfMissingCompanyIsNotFound()
         Dim objRequest = NewCompany(SignIn(9005), "T9 Missing")
-        objRequest.EditMode = 2 : objRequest.AddressCheck = False : objRequest.Company.lCompanyID = 9999
+        objRequest.EditMode = Common.Enums_SoltaZo.EditMode.Update : objRequest.AddressCheck = False : objRequest.Company.lCompanyID = 9999
         Dim objResult = Service.Client().Company_Save(objRequest)
 
         Assert.Equal(0, objResult.StatusCode)

@@ -54,7 +54,7 @@ Public Class MenuTests
     Public Sub MainMenuLoadOfACompanyAddedWithCompanySaveGivesItsDefaultPermissions()
         Sql("DELETE FROM dbo.tblRolesPermissionsDefault WHERE lUserTypeID = 13 AND lPermisionsID IN (150, 57)")
         Sql("INSERT INTO dbo.tblRolesPermissionsDefault (lUserTypeID, lPermisionsID, lPermisionTypeID) VALUES (13, 150, 1), (13, 57, 2)")
-        Dim objSave = Client().Company_Save(New MIROREL.Request_Company_Save With {.AuthenticationToken = Token(10002, ""), .EditMode = 1,
+        Dim objSave = Client().Company_Save(New MIROREL.Request_Company_Save With {.AuthenticationToken = Token(10002, ""), .EditMode = Common.Enums_SoltaZo.EditMode.Add,
             .Company = New MIROREL.tblCompany_ALL With {.szCompanyName = "t10 Added", .lCompanyTypeID = 8}, .Person = New MIROREL.tblPerson_ALL With {.szLastName = "Lee"},
             .PersonPhoneNumber = New MIROREL.tblPersonPhoneNumber_ALL With {.sPhoneNumber = "5550101"}, .CompanyImage = {1}})
         Assert.Equal(1, objSave.StatusCode)
