@@ -5,7 +5,7 @@ Imports Xunit
 Public Class HostingTests
 
     ''' <summary>
-    ''' The operations and parameter names of the client's proxy (CC_V1/Reference.8.vb): the element names on the wire.
+    ''' The operations and parameter names of the client's proxy (CC_V1/Reference.EnumsAndServiceContract.vb): the element names on the wire.
     ''' </summary>
     Private Shared ReadOnly ProxyOperations As String(,) = {
         {"Authenticate", "objRequest_Authenticate"},

@@ -1,4 +1,4 @@
--- Sign-in and tokens (issue 8), applied after 10_Schema.sql.
+-- Sign-in and tokens, applied after 10_Schema.sql.
 
 -- Logic_Authentication.fn_Auth_RecordEventsLogin: one audit row per sign-in attempt (Request_RecordEventsLogin; lUsersID is
 -- 0 when it failed).
