@@ -66,7 +66,6 @@ Public Class Logic_Zendesk
             Dim objRequest_fn_EH_Log_Error_Message = New Logic_ErrorHandler.Request_fn_EH_Log_Error_Message
             Dim objResult_fn_EH_Log_Error_Message = New Logic_ErrorHandler.Result_fn_EH_Log_Error_Message
             objRequest_fn_EH_Log_Error_Message.ErrorSubject = mstrErrorSubject
-            objRequest_fn_EH_Log_Error_Message.ErrorMessage = mstrErrorMessage
             objRequest_fn_EH_Log_Error_Message.LogSource = mstrLogSource
             objRequest_fn_EH_Log_Error_Message.Logname = mstrLogName
             objRequest_fn_EH_Log_Error_Message.CreateLog = True
@@ -105,7 +104,6 @@ Public Class Logic_Zendesk
             Dim objRequest_fn_EH_Log_Error_Message = New Logic_ErrorHandler.Request_fn_EH_Log_Error_Message
             Dim objResult_fn_EH_Log_Error_Message = New Logic_ErrorHandler.Result_fn_EH_Log_Error_Message
             objRequest_fn_EH_Log_Error_Message.ErrorSubject = mstrErrorSubject
-            objRequest_fn_EH_Log_Error_Message.ErrorMessage = mstrErrorMessage
             objRequest_fn_EH_Log_Error_Message.LogSource = mstrLogSource
             objRequest_fn_EH_Log_Error_Message.Logname = mstrLogName
             objRequest_fn_EH_Log_Error_Message.CreateLog = True
@@ -163,7 +161,6 @@ Public Class Logic_Zendesk
             Dim objRequest_fn_EH_Log_Error_Message = New Logic_ErrorHandler.Request_fn_EH_Log_Error_Message
             Dim objResult_fn_EH_Log_Error_Message = New Logic_ErrorHandler.Result_fn_EH_Log_Error_Message
             objRequest_fn_EH_Log_Error_Message.ErrorSubject = mstrErrorSubject
-            objRequest_fn_EH_Log_Error_Message.ErrorMessage = mstrErrorMessage
             objRequest_fn_EH_Log_Error_Message.LogSource = mstrLogSource
             objRequest_fn_EH_Log_Error_Message.Logname = mstrLogName
             objRequest_fn_EH_Log_Error_Message.CreateLog = True
@@ -218,7 +215,6 @@ Public Class Logic_Zendesk
             Dim objRequest_fn_EH_Log_Error_Message = New Logic_ErrorHandler.Request_fn_EH_Log_Error_Message
             Dim objResult_fn_EH_Log_Error_Message = New Logic_ErrorHandler.Result_fn_EH_Log_Error_Message
             objRequest_fn_EH_Log_Error_Message.ErrorSubject = mstrErrorSubject
-            objRequest_fn_EH_Log_Error_Message.ErrorMessage = mstrErrorMessage
             objRequest_fn_EH_Log_Error_Message.LogSource = mstrLogSource
             objRequest_fn_EH_Log_Error_Message.Logname = mstrLogName
             objRequest_fn_EH_Log_Error_Message.CreateLog = True
