@@ -38,7 +38,6 @@ Public Class CustomMessageBox
         xWin.btnNo.Visibility = Windows.Visibility.Collapsed
         xWin.btnOK.Visibility = Windows.Visibility.Collapsed
         xWin.btnYes.Visibility = Windows.Visibility.Collapsed
-        mDialogResult = MessageBoxResult.None
 
         xWin.ShowDialog()
 
@@ -134,7 +133,6 @@ Public Class CustomMessageBox
         ' The choice is kept so that Escape and Enter in the KeyUp handler can map to the buttons
         ' shown.
         mbtnButtons = pbtnButtons
-        mDialogResult = MessageBoxResult.None
 
         Select Case pbtnButtons
             Case MessageBoxButton.OK
@@ -327,6 +325,9 @@ Public Class CustomMessageBox
     End Sub
 
     Private Sub CustomMessageBox_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
+        ' Every dialog starts without an answer, so closing it without a button does not return the
+        ' previous dialog's.
+        mDialogResult = MessageBoxResult.None
         ' The 10 units below the work area keep the window on screen. Longer messages scroll in
         ' the RichTextBox instead.
         Me.MaxHeight = SystemParameters.WorkArea.Height - 10
