@@ -362,6 +362,7 @@ Partial Public Class ucTextBox
     Private Function CreditCardNumberValidate() As Boolean
         Dim rgxFormat, rgxLuhn As String
         Dim rgxMatch As Match
+        Dim strCardDigits As String
 
         ' Reset first so every False return leaves the type at 0 rather than the type from an
         ' earlier call.
@@ -387,29 +388,30 @@ Partial Public Class ucTextBox
         ' removed, so a separated number sets the same card type as an unseparated one. The prefixes
         ' 4, 51-55, 34/37 and 6011/65 do not overlap, so the order of these checks does not change
         ' the result.
+        strCardDigits = txtCustom.Text.Trim().Replace("-", "").Replace(" ", "")
         rgxFormat = "^4[0-9]{12}(?:[0-9]{3})?$"         'Check for Visa
-        rgxMatch = Regex.Match(txtCustom.Text.Trim().Replace("-", "").Replace(" ", ""), rgxFormat)
+        rgxMatch = Regex.Match(strCardDigits, rgxFormat)
         If rgxMatch.Success Then
             CreditCardType = RC_Common.Enums_SoltaZo.CardType.VISA
             Return True
         End If
 
         rgxFormat = "^5[1-5][0-9]{14}$"         'Check for MasterCard
-        rgxMatch = Regex.Match(txtCustom.Text.Trim().Replace("-", "").Replace(" ", ""), rgxFormat)
+        rgxMatch = Regex.Match(strCardDigits, rgxFormat)
         If rgxMatch.Success Then
             CreditCardType = RC_Common.Enums_SoltaZo.CardType.Master
             Return True
         End If
 
         rgxFormat = "^3[47][0-9]{13}$"         'Check for American Express
-        rgxMatch = Regex.Match(txtCustom.Text.Trim().Replace("-", "").Replace(" ", ""), rgxFormat)
+        rgxMatch = Regex.Match(strCardDigits, rgxFormat)
         If rgxMatch.Success Then
             CreditCardType = RC_Common.Enums_SoltaZo.CardType.Amex
             Return True
         End If
 
         rgxFormat = "^6(?:011|5[0-9]{2})[0-9]{12}$"         'Check for Discover
-        rgxMatch = Regex.Match(txtCustom.Text.Trim().Replace("-", "").Replace(" ", ""), rgxFormat)
+        rgxMatch = Regex.Match(strCardDigits, rgxFormat)
         If rgxMatch.Success Then
             CreditCardType = RC_Common.Enums_SoltaZo.CardType.Discover
             Return True
