@@ -89,6 +89,18 @@ Public Class LoginTests
         Assert.False(String.IsNullOrEmpty(objResult.AuthenticationToken))
     End Sub
 
+    <Fact>
+    Public Sub Authenticate_IPRestrictions_OnlyTheCompanysRangeSignsIn()
+        SeedUser(8006, "t8iprange", "T8iprange1")
+        Service.Sql("DELETE FROM dbo.tblUserIPRestrictions WHERE lOCID = 8006")
+        Service.Sql("INSERT INTO dbo.tblUserIPRestrictions (lOCID, lOLID, lUserID, szIP, szIPEndRange, byIPRestrictionType) VALUES (8006, 8006, 0, '10.1.0.0', '10.1.255.255', 1)")
+        Service.Sql("INSERT INTO dbo.tblUserIPRestrictions (lOCID, lOLID, lUserID, szIP, szIPEndRange, byIPRestrictionType) VALUES (8006, 8006, 8006, '192.168.5.5', '', 0)")
+
+        Assert.Equal(Enums_SoltaZo.AuthenticateResult.AuthenticationIPRestriction, CType(Login("t8iprange", "T8iprange1", strIP:="10.2.0.1").StatusCode, Enums_SoltaZo.AuthenticateResult))
+        Assert.Equal(Enums_SoltaZo.AuthenticateResult.AuthenticationSuccessful, CType(Login("t8iprange", "T8iprange1", strIP:="10.1.2.3").StatusCode, Enums_SoltaZo.AuthenticateResult))
+        Assert.Equal(Enums_SoltaZo.AuthenticateResult.AuthenticationSuccessful, CType(Login("t8iprange", "T8iprange1", strIP:="192.168.5.5").StatusCode, Enums_SoltaZo.AuthenticateResult))
+    End Sub
+
 #End Region
 
 #Region "AuthenticationToken_Validate"
@@ -348,9 +360,11 @@ Public Class LoginTests
         Service.Sql("INSERT INTO dbo.tblModuleCompanyAccess (lOCID, lOLID, lModuleCompanyID, lUserID, bytDelete) SELECT lOCID, lOLID, lModuleCompanyID, @p0, 0 FROM dbo.tblModuleCompany WHERE lOCID = @p0", intUserID)
     End Sub
 
-    Private Shared Function Login(strLoginID As String, strPassword As String, Optional enumModule As Enums_SoltaZo.Modules = Enums_SoltaZo.Modules.RCD) As Result_Authenticate
+    Private Shared Function Login(strLoginID As String, strPassword As String, Optional enumModule As Enums_SoltaZo.Modules = Enums_SoltaZo.Modules.RCD,
+                                  Optional strIP As String = Nothing) As Result_Authenticate
         Return Service.Client().Authenticate(New Request_Authenticate With {.UserName = strLoginID, .Password = Hash(strPassword), .ModuleID = enumModule,
-                                                                             .PlatformID = Enums_SoltaZo.Platform.Web, .DeviceName = "t8device", .SoftwarePackageAndVersion = "LoginTests 1.0"})
+                                                                             .PlatformID = Enums_SoltaZo.Platform.Web, .DeviceName = "t8device", .SoftwarePackageAndVersion = "LoginTests 1.0",
+                                                                             .IP = strIP})
     End Function
 
     Private Shared Function Validate(strToken As String, Optional enumModule As Enums_SoltaZo.Modules = Enums_SoltaZo.Modules.RCD) As Result_AuthenticationToken_Validate

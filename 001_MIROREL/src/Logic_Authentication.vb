@@ -243,6 +243,26 @@ Public Class Logic_Authentication
         End If
     End Function
 
+    ''' <summary>
+    ''' Whether pstrIP is the restriction's IP (Single_IP), or lies from its szIP to its szIPEndRange (Range), as IPv4 numbers.
+    ''' </summary>
+    Private Function fn_IPInRestriction(ByVal pstrIP As String, ByVal pobjRestriction As ViewUserIPRestriction_All) As Boolean
+        Dim IPNumber = Function(pstrAddress As String) As Long
+                           Dim objAddress As System.Net.IPAddress = Nothing
+                           If Not System.Net.IPAddress.TryParse(If(pstrAddress, String.Empty).Trim, objAddress) OrElse
+                              objAddress.AddressFamily <> System.Net.Sockets.AddressFamily.InterNetwork Then
+                               Return -1
+                           End If
+                           Return objAddress.GetAddressBytes().Aggregate(0L, Function(lngNumber, bytPart) lngNumber * 256 + bytPart)
+                       End Function
+        Dim lngIP As Long = IPNumber(pstrIP)
+
+        If pobjRestriction.byIPRestrictionType = Enums_SoltaZo.IPRestrictionType.Range Then
+            Return lngIP >= 0 AndAlso lngIP >= IPNumber(pobjRestriction.szIP) AndAlso lngIP <= IPNumber(pobjRestriction.szIPEndRange)
+        End If
+        Return lngIP >= 0 AndAlso lngIP = IPNumber(pobjRestriction.szIP)
+    End Function
+
     Private Function fn_SkipAccessModule(ByVal pstrRoles As String, ByVal objLoginResponse As Result_Authenticate) As Boolean
         If objLoginResponse.CompanyID = 1 Then
             Return True
@@ -326,17 +346,23 @@ Public Class Logic_Authentication
                 End If
             End If
 
-            'Check IP Restriction
-            If Not objRequest_Authenticate.PlatformID = 1 Then ' Restrict Only Public IP From Web
-                If objResult.StatusCode = Enums_SoltaZo.AuthenticateResult.AuthenticationIPRestriction Then
-                    Return objResult
-                End If
-            End If
-
             Dim objViewUserIPRestriction As IQueryable(Of ViewUserIPRestriction_All) =
                 From Restriction In objViewUserIPRestriction_DC.ViewUserIPRestriction_Alls
                 Where Restriction.lOCID = tblUser.lOCID And
                 (Restriction.lUserID = tblUser.lUsersID Or Restriction.lUserID = 0)
+
+            'Check IP Restriction: where the company has restrictions for the user, the request's IP must match one. CalmeTec
+            'logins (Impersonate signs in with no IP) are exempt, as they are from the token check below.
+            If Not objRequest_Authenticate.PlatformID = 1 Then ' Restrict Only Public IP From Web
+                If tblUser IsNot Nothing AndAlso objRequest_Authenticate.UserName.ToUpper.EndsWith("CALMETEC") = False AndAlso objViewUserIPRestriction.Any() AndAlso
+                   Not objViewUserIPRestriction.AsEnumerable().Any(Function(Restriction) fn_IPInRestriction(objRequest_Authenticate.IP, Restriction)) Then
+                    objResult.StatusCode = Enums_SoltaZo.AuthenticateResult.AuthenticationIPRestriction
+                    objResult.StatusMessage = Helper_SharedFunctions.fn_HSF_GetEnumDescription(Enums_SoltaZo.AuthenticateResult.AuthenticationIPRestriction)
+                End If
+                If objResult.StatusCode = Enums_SoltaZo.AuthenticateResult.AuthenticationIPRestriction Then
+                    Return objResult
+                End If
+            End If
 
             Dim strQueryString As New Text.StringBuilder
             Dim intCompanyID, intCompanyLocationID, intUsersID, intAuthentication As Integer

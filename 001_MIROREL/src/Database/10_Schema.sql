@@ -86,6 +86,26 @@ CREATE TABLE dbo.tblUserPasswordHistory (
 )
 GO
 
+-- Logic_Authentication.fn_Auth_Login (Authenticate): the IPs a company lets its users (lUserID 0: all of them) sign in from.
+CREATE TABLE dbo.tblUserIPRestrictions (
+    lIPRestrictID INT IDENTITY(1,1) NOT NULL,
+    lOCID INT NOT NULL,
+    lORID INT NULL,
+    lOLID INT NOT NULL,
+    lUserID INT NOT NULL,
+    szIP VARCHAR(20) NOT NULL,
+    szIPEndRange VARCHAR(20) NOT NULL,
+    byIPRestrictionType TINYINT NOT NULL,
+    dtLastSyncDate DATETIME NULL,
+    szInsertID VARCHAR(50) NULL,
+    dtInsertDate DATETIME NULL,
+    szLastUpdateID VARCHAR(50) NULL,
+    dtLastUpdateDate DATETIME NULL,
+    iConcurrencyID SMALLINT NULL,
+    PRIMARY KEY (lIPRestrictID)
+)
+GO
+
 -- Helper_SharedFunctions.fn_HSF_SendEmail (ForgotPassword, the lockout, Logs).
 CREATE TABLE dbo.tblEmailLog (
     lEmailLogID INT IDENTITY(1,1) NOT NULL,
@@ -962,6 +982,14 @@ SELECT p.lRCRolePermissionID, p.lOCID, p.lOLID, p.lRCRoleID, p.lUserID, p.lUserT
 FROM dbo.tblRCRolePermissions p
 INNER JOIN dbo.tblValidRCRoles r ON r.lRCRoleID = p.lRCRoleID
 INNER JOIN dbo.tblValidRCRoleGroup g ON g.lRCRoleGroupID = r.lRCRoleGroupID
+GO
+
+-- Logic_Authentication.fn_Auth_Login (Authenticate): IP restrictions with the user's name (none for lUserID 0).
+CREATE VIEW dbo.ViewUserIPRestrictions AS
+SELECT r.lIPRestrictID, r.lOCID, r.lORID, r.lOLID, r.lUserID, u.szFirstName, u.szLastName, u.szFullName, r.szIP, r.szIPEndRange,
+       r.byIPRestrictionType, r.dtLastSyncDate, r.szInsertID, r.dtInsertDate, r.szLastUpdateID, r.dtLastUpdateDate, r.iConcurrencyID
+FROM dbo.tblUserIPRestrictions r
+LEFT JOIN dbo.tblUsers u ON u.lUsersID = r.lUserID
 GO
 
 -- Logic_CompanyPasswordRestrictions (GetPasswordRules, NewPassword): a company's restrictions with their option.
