@@ -80,7 +80,10 @@ Public Class CompanyTests
         Assert.Equal({"All Locations", "T9 Yard"}, objInfo.Col_CompanyLocations.Select(Function(l) l.szLocationName))
         Assert.True(objInfo.CompanyOptions)
 
-        Dim objAddress = Service.Client().CompanyAddress_Load(New MIROREL.Request_Company With {.AuthenticationToken = strToken, .CompanyID = 9103})
+        ' The address panel shows the signed-in company's own address: 9003's token is refused for 9103, a user of 9103 reads it.
+        Assert.Equal(2, Service.Client().CompanyAddress_Load(New MIROREL.Request_Company With {.AuthenticationToken = strToken, .CompanyID = 9103}).StatusCode)
+        Service.Sql("DELETE FROM dbo.tblUsers WHERE lUsersID = 9103")
+        Dim objAddress = Service.Client().CompanyAddress_Load(New MIROREL.Request_Company With {.AuthenticationToken = Service.SignIn(9103, "t99103", "22", 2), .CompanyID = 9103})
         Assert.Equal(1, objAddress.StatusCode)
         Assert.Equal({"T9 Updated", "5 Ocean Dr Suite 2", "Miami", "FL", "33101"}, {objAddress.CompanyName, objAddress.Address, objAddress.City, objAddress.State, objAddress.ZipCode})
     End Sub

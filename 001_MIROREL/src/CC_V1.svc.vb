@@ -393,7 +393,8 @@ Public Class CC_V1
         Try
             Dim logVerifyAuthenticationToken As New MIROREL.Logic_VerifyAuthenticationToken(objRequest_Company.AuthenticationToken, HelperLibrary.Helper_EncryptDecrypt.DecryptString(My.Settings.BrivaNoConnectionString))
 
-            If logVerifyAuthenticationToken.boolVerified = True Then
+            ' The address is the signed-in company's own: a token of another company does not verify for it.
+            If logVerifyAuthenticationToken.boolVerified = True AndAlso objRequest_Company.CompanyID = logVerifyAuthenticationToken.intCompanyID Then
                 Dim logforecash As New MIROREL.Logic_Company(HelperLibrary.Helper_EncryptDecrypt.DecryptString(My.Settings.BrivaNoConnectionString))
                 Results = logforecash.fn_Co_CompanyAddress_Load(objRequest_Company.CompanyID)
             Else
