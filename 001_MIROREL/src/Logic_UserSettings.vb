@@ -197,9 +197,9 @@ Partial Public Class Logic_UserSettings
         Dim objResult As New Result_UserSettings_Save
         Dim objRCSettings_DCDataContext As New RCSettings_DCDataContext(mstrConnectionString)
 
+        Dim intTargetUserID As Integer = If(pobjRequest_UserSettings_Save.UsersID = 0 OrElse Not fn_IsCompanyUser(pobjRequest_UserSettings_Save.UsersID), mobjLogic_VerifyAuthenticationToken.intUserID, pobjRequest_UserSettings_Save.UsersID)
         Select Case pobjRequest_UserSettings_Save.MasterSettingID
             Case 1, 3, 4
-                Dim intTargetUserID As Integer = If(pobjRequest_UserSettings_Save.UsersID = 0 OrElse Not fn_IsCompanyUser(pobjRequest_UserSettings_Save.UsersID), mobjLogic_VerifyAuthenticationToken.intUserID, pobjRequest_UserSettings_Save.UsersID)
                 Dim objtblRCSetting_All_Existing As tblRCSetting_All = (From UserSetting In objRCSettings_DCDataContext.tblRCSetting_Alls
                                                                                Where UserSetting.lUsersID = intTargetUserID And
                                                                                      UserSetting.lOCID = mobjLogic_VerifyAuthenticationToken.intCompanyID And
@@ -245,7 +245,7 @@ Partial Public Class Logic_UserSettings
             Case 2
                 For Each objOtherOption As Model_AssignmentDetailOptions In pobjRequest_UserSettings_Save.Col_AssignmentDetailOptions
                     Dim objtblRCSetting_All_Existing As tblRCSetting_All = (From UserSetting In objRCSettings_DCDataContext.tblRCSetting_Alls
-                                                                               Where UserSetting.lUsersID = mobjLogic_VerifyAuthenticationToken.intUserID And
+                                                                               Where UserSetting.lUsersID = intTargetUserID And
                                                                                      UserSetting.lMasterSettingID = 2 And
                                                                                      UserSetting.lChildSettingID = objOtherOption.ChildSettingID).FirstOrDefault
                     If objtblRCSetting_All_Existing IsNot Nothing Then
@@ -264,7 +264,7 @@ Partial Public Class Logic_UserSettings
                                 .lOLID = mobjLogic_VerifyAuthenticationToken.intLocationID
                                 .lMasterSettingID = 2
                                 .lChildSettingID = objOtherOption.ChildSettingID
-                                .lUsersID = mobjLogic_VerifyAuthenticationToken.intUserID
+                                .lUsersID = intTargetUserID
                                 .dtInsertDate = Now.ToUniversalTime
                                 .dtLastSyncDate = Now.ToUniversalTime
                                 .dtLastUpdateDate = Now.ToUniversalTime
