@@ -300,6 +300,7 @@ Public Class ucMenuCC
 
                 If grdMenu.Tag = MenuParent.MainWindow Then
 
+                    MainPage.grdMenu.Children.Add(Me)
                     MainHeader.grdMenu.Visibility = Windows.Visibility.Hidden
                     boolDock = True
                     imgPopIn.Visibility = Windows.Visibility.Hidden
