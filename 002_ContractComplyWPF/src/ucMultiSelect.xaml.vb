@@ -237,7 +237,7 @@ Public Class ucMultiSelect
     Public Sub Clear()
         Try
             If Not IsNothing(lbCustom.ItemsSource) Then
-                If Col_Full.Count > 1 Then
+                If Col_Full.Count > 0 Then
                     For Each itm In Col_Full
                         Dim pInfoIsSelected As System.Reflection.PropertyInfo = itm.GetType.GetProperty("IsSelected")
                         ' Every item is deselected through its own IsSelected property, which the
