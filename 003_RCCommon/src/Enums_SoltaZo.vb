@@ -1992,7 +1992,7 @@ Public Class Enums_SoltaZo
         Validation
         NewAssignment
         AssignmentOverview
-        Search
+        Search = 9
         CompanyLocation = 8
         StorageLots = 10
         Vehicles = 12

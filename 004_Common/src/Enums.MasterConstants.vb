@@ -4145,7 +4145,7 @@ Public Class Enums_SoltaZo
         Validation = 5
         NewAssignment = 6
         AssignmentOverview = 7
-        Search = 8
+        Search = 9
         CompanyLocation = 8
         StorageLots = 10
         Vehicles = 12
